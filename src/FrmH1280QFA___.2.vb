@@ -62,9 +62,9 @@ Partial Public Class FrmH1280QFA_変更
     End Sub
     Private Sub FrmH1280QFA_変更_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
-        If e.KeyCode >= vbKeyF1 And e.KeyCode <= vbKeyF12 Then
+        If e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F12 Then
             ' F1 to F12 become function numbers 1 to 12.
-            CntFP.cntFkey_Down_Chk(e.KeyCode - vbKeyF1 + 1)
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
 
         ElseIf e.KeyCode = Keys.Up Then
             ' Up wraps from row 2 or lower to row 74, and Down wraps from row 74 back to row 2.

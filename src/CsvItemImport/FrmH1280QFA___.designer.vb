@@ -1,5 +1,3 @@
-Imports H1280QFA
-Namespace Global.CsvItemImport
 Partial Class FrmH1280QFA_変更
     Inherits System.Windows.Forms.Form
 
@@ -1075,4 +1073,3 @@ Partial Class FrmH1280QFA_変更
     End Sub
 
 End Class
-End Namespace

@@ -1,0 +1,6 @@
+-- Messages read by clsCommDB.FncGET_MSG, the print sequence of pfcGetRrinrSEQ_999.
+CREATE TABLE MSG (
+  NO   INTEGER PRIMARY KEY,
+  MSG  VARCHAR(200) NOT NULL
+);
+CREATE SEQUENCE PRINT_SEQ START 1;
