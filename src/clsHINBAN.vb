@@ -1,11 +1,46 @@
 Imports Oracle.DataAccess.Client
 
 Namespace Global.clsHINBAN
+    ''' <summary>
+    ''' 品番マスタ (HINBAN): the item numbers of each maker of one company.
+    ''' </summary>
     Public Class mclsHINBAN
-        Public Sub fncSQL_DataTable_Index_Get(ByVal p0 As DataTable)
-        End Sub
+
         Public mcnnMate As OracleConnection
-        Public mintKAISYA As Integer
         Public mobjcommDB As clsCommDB.mclsCommDB
+        Public mintKAISYA As Integer
+
+        ''' <summary>
+        ''' Fills the caller's table (key MAKER + HINBAN) with the company's item numbers. Every
+        ''' column the caller has added is filled from the HINBAN column of the same name. True when
+        ''' the query ran.
+        ''' </summary>
+        Public Function fncSQL_DataTable_Index_Get(ByVal dtbTable As DataTable) As Boolean
+
+            Dim strSQL As String = "SELECT MAKER, HINBAN FROM HINBAN WHERE KAISYA = :KAISYA ORDER BY MAKER, HINBAN"
+            Dim drw As DataRow
+
+            Try
+                Using cmd As New OracleCommand(strSQL, mcnnMate)
+                    cmd.Parameters.Add(New OracleParameter("KAISYA", mintKAISYA))
+                    Using drd As OracleDataReader = cmd.ExecuteReader()
+                        dtbTable.Clear()
+                        Do While drd.Read()
+                            drw = dtbTable.NewRow()
+                            For Each col As DataColumn In dtbTable.Columns
+                                drw(col) = drd(col.ColumnName)
+                            Next
+                            dtbTable.Rows.Add(drw)
+                        Loop
+                    End Using
+                End Using
+                Return True
+            Catch ex As Exception
+                mobjcommDB.psbログ出力ERR("clsHINBAN", strSQL, ex)
+                Return False
+            End Try
+
+        End Function
+
     End Class
 End Namespace
