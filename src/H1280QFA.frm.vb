@@ -24,7 +24,8 @@ Partial Public Class ProductEntryForm
 
     ''' <summary>
     ''' Copies one comma-split definition row into gudt項目Data(intI). strData needs at least eight
-    ''' elements (indexes 0 to 7), and any extra elements are ignored.
+    ''' elements (indexes 0 to 7), nine for item 3 (index 8 is its automatic-code flag), and any
+    ''' extra elements are ignored.
     ''' </summary>
     Private Sub sub各項目定義変換処理(ByVal strData() As String, _
                                            ByVal intI As Integer)
@@ -56,6 +57,7 @@ Partial Public Class ProductEntryForm
             .intNumeric = strData(5)                                '項目数値判定
             .intZero = strData(6)                                   '項目ゼロサプレス判定
             .intByte = strData(7)                                   '項目Byte数チェックフラグ
+            If intI = 3 Then .intSyohnAuto = Val(strData(8)) '商品自動発番
 
             ' Only enabled items widen the layout. gintMax_colam only ever grows, so it holds the
             ' widest enabled item seen so far.

@@ -426,6 +426,7 @@ Partial Public Class ProductEntryForm
             MsgBox("実行処理を終了しました。")
             Call sub画面初期化()
         Else
+            mtrnOracle.Rollback()
             MsgBox("実行中にエラーが発生しました。")
         End If
 

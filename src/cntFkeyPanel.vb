@@ -33,15 +33,18 @@ Namespace Global.cntFkeyPanel
 
         Public Sub New()
             Dim ii As Integer
+            mlblMsg.Name = "lblMsg"
             mlblMsg.AutoSize = False
             mlblMsg.TextAlign = ContentAlignment.MiddleLeft
             mlblMsg.ForeColor = Color.Blue
             mlblMsg.BorderStyle = BorderStyle.Fixed3D
             mlblMsg.Font = New Font("MS UI Gothic", 11.25!, FontStyle.Bold)
             Me.Controls.Add(mlblMsg)
+            mpgbBar.Name = "pgbBar"
             Me.Controls.Add(mpgbBar)
             For ii = 1 To PC_PAGE_KEYS
                 mbtnKey(ii) = New Button
+                mbtnKey(ii).Name = "btnKey" & ii
                 mbtnKey(ii).Tag = ii
                 mbtnKey(ii).TabStop = False
                 mbtnKey(ii).UseVisualStyleBackColor = False

@@ -22,17 +22,21 @@ Public Module ProgramDriver
         End Get
     End Property
 
+    ''' <summary>The test run's own database, so that runs side by side do not meet.</summary>
+    Public ReadOnly Database As String = "h1280qfa_" & Process.GetCurrentProcess().Id
+
     ''' <summary>
     ''' A new database from the schema, the shipped settings file, no item definition, the module's
     ''' globals as at a new start; then <paramref name="setup"/> (data, settings, definition) and
     ''' ProductEntryForm shown.
     ''' </summary>
     Public Function StartProgram(Optional setup As Action = Nothing) As ProductEntryForm
-        Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & Root & "/src/DB/create.sh""") With {.UseShellExecute = False})
+        Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & Root & "/src/DB/create.sh"" " & Database) With {.UseShellExecute = False})
             p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("create.sh failed")
         End Using
         IO.Directory.CreateDirectory(IniDir)
-        IO.File.Copy(Root & "/src/INI/初期設定.xml", IniDir & "/初期設定.xml", True)
+        IO.File.WriteAllText(IniDir & "/初期設定.xml", IO.File.ReadAllText(Root & "/src/INI/初期設定.xml").Replace(">h1280qfa<", ">" & Database & "<"))
         IO.File.Delete(IniDir & "/H1280QFA_商品CSV取込.xml")
         GetType(ModH1280QFA_Main).TypeInitializer.Invoke(Nothing, Nothing)
         If setup IsNot Nothing Then setup()
@@ -44,7 +48,7 @@ Public Module ProgramDriver
 
     ''' <summary>Runs SQL on the program's database.</summary>
     Public Function Sql(text As String) As Object
-        Using cnn As New OracleConnection("Data Source=h1280qfa")
+        Using cnn As New OracleConnection("Data Source=" & Database)
             cnn.Open()
             Using cmd As New OracleCommand(text, cnn)
                 Return cmd.ExecuteScalar()

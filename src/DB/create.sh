@@ -6,8 +6,8 @@ db=${1:-h1280qfa}
 user=${PGUSER:-h1280qfa}
 pass=${PGPASSWORD:-h1280qfa}
 here=$(cd "$(dirname "$0")" && pwd)
-su postgres -c "psql -q -v ON_ERROR_STOP=1" <<SQL
-DROP DATABASE IF EXISTS $db;
+su postgres -c "env -u PGHOST -u PGPORT -u PGUSER -u PGPASSWORD -u PGDATABASE psql -q -v ON_ERROR_STOP=1" <<SQL
+DROP DATABASE IF EXISTS $db WITH (FORCE);
 DO \$\$ BEGIN
   IF NOT EXISTS (SELECT 1 FROM pg_roles WHERE rolname = '$user') THEN
     CREATE ROLE $user LOGIN PASSWORD '$pass';

@@ -36,6 +36,7 @@ Namespace Oracle.DataAccess.Client
                 If Environment.GetEnvironmentVariable("PGPORT") <> "" Then pg.Port = CInt(Environment.GetEnvironmentVariable("PGPORT"))
                 pg.Username = Environment.GetEnvironmentVariable("PGUSER")
                 pg.Password = Environment.GetEnvironmentVariable("PGPASSWORD")
+                pg.Pooling = False
                 mcnnPg.ConnectionString = pg.ConnectionString
             End Set
         End Property
