@@ -39,8 +39,8 @@ Partial Public Class FrmH1280QFA_変更
         CntFP.mcntFPcolBColor(9) = gcolB削除
         CntFP.mcntFPcolFColor(9) = gcolF削除
 
-        CntFP.mcntFPintF_FUNC(5) = True         '１0
-        CntFP.mcntFPstrL_NAME(5) = "F10"         '初期化
+        CntFP.mcntFPintF_FUNC(5) = True         '５
+        CntFP.mcntFPstrL_NAME(5) = "F5"          '初期化
         CntFP.mcntFPstrB_NAME(5) = "初期化"
         CntFP.mcntFPcolBColor(5) = Color.LightGray
         CntFP.mcntFPcolFColor(5) = Color.Black
@@ -125,6 +125,7 @@ Partial Public Class FrmH1280QFA_変更
                 ' Nothing is saved and the form stays open unless the check passes.
                 If Fnc設定_Check() = True Then
                     Call Sub確定処理()
+                    Call Fnc定義_File_write(gstrAPL_PATH & mstr画面定義_File)
 
                     gblnSetFlag = True
                     Me.Close()
@@ -465,7 +466,7 @@ Partial Public Class FrmH1280QFA_変更
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 strStr1 = System.IO.Path.GetFileNameWithoutExtension(.FileName)
                 If gobjCommDB.mstrCSV_Write_Name <> Nothing Then
-                    intLNo = .FileName.LastIndexOf("\")
+                    intLNo = .FileName.LastIndexOfAny({"\"c, "/"c})
                     strStr2 = .FileName.Substring(intLNo + 1)
                     ' Like is made case-insensitive by upper-casing both sides. Example:
                     ' "C:\a\test.xml" does not match "H1280QFA_*.XML", so it becomes

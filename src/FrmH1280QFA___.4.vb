@@ -12,7 +12,7 @@ Partial Public Class FrmH1280QFA_変更
     '------------------------------------------------------------------------------------
     '備考：
     '------------------------------------------------------------------------------------
-    Private Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intI As Integer)
+    Friend Shared Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intI As Integer)
         '  商品情報
         With gudt項目Data(intI)
             ' Index 0 is never read, so each row starts with a placeholder field. Leading ASCII

@@ -24,8 +24,7 @@ Partial Public Class ProductEntryForm
 
     ''' <summary>
     ''' Copies one comma-split definition row into gudt項目Data(intI). strData needs at least eight
-    ''' elements (indexes 0 to 7), nine for item 3 (index 8 is its automatic-code flag), and any
-    ''' extra elements are ignored.
+    ''' elements (indexes 0 to 7), and any extra elements are ignored.
     ''' </summary>
     Private Sub sub各項目定義変換処理(ByVal strData() As String, _
                                            ByVal intI As Integer)
@@ -57,7 +56,6 @@ Partial Public Class ProductEntryForm
             .intNumeric = strData(5)                                '項目数値判定
             .intZero = strData(6)                                   '項目ゼロサプレス判定
             .intByte = strData(7)                                   '項目Byte数チェックフラグ
-            If intI = 3 Then .intSyohnAuto = Val(strData(8)) '商品自動発番
 
             ' Only enabled items widen the layout. gintMax_colam only ever grows, so it holds the
             ' widest enabled item seen so far.
@@ -178,7 +176,7 @@ Partial Public Class ProductEntryForm
             ' The two trailing commas make Split return ten elements. The name keeps its leading
             ' spaces because nothing trims it.
             strData = Split(strWork, ",")
-            Call sub各項目定義変換処理(strData, intI)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strData, intI)
 
         Next
 
@@ -192,7 +190,7 @@ Partial Public Class ProductEntryForm
         ' A byte count of 50 and numeric field "000" make this a free-text item.
         strWork = "Dummy,                       メモ,0000,000,00000,000,0000,0050,,"
         strData = Split(strWork, ",")
-        Call sub各項目定義変換処理(strData, 98)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strData, 98)
 
     End Sub
 
@@ -214,7 +212,7 @@ Partial Public Class ProductEntryForm
                     strWork = "Dummy,          最大発注数,0000,000,00000,001,0000,0006,,"
             End Select
             strData = Split(strWork, ",")
-            Call sub各項目定義変換処理(strData, intI)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strData, intI)
 
         Next
 
@@ -235,7 +233,7 @@ Partial Public Class ProductEntryForm
                     strWork = "Dummy,          画像ファイル名,0000,000,00000,000,0000,0030,,"
             End Select
             strData = Split(strWork, ",")
-            Call sub各項目定義変換処理(strData, intI)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strData, intI)
 
         Next
 

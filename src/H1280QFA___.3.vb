@@ -331,7 +331,7 @@ Partial Public Class FrmH1280QFA_変更
 
                 If gobjCommDB.mstrCSV_Raed_Name = Nothing Then                 'クライアント側
                 Else
-                    intWk = .FileName.LastIndexOf("\")
+                    intWk = .FileName.LastIndexOfAny({"\"c, "/"c})
                     strFile = .FileName.Substring(intWk + 1)
                     '商品CSV取込ファイル指定時
                     If strFile.ToUpper Like gobjCommDB.mstrCSV_Raed_Name.ToUpper Then

@@ -43,7 +43,7 @@ Partial Public Class ProductEntryForm
         strTemp = Split(mXml画面定義.Xmlタイトル, ",")
         ' The title is split again because strTemp was overwritten by the type and header entries.
         ' Row 0 takes the title definition, and row 1 is not filled in this method.
-        Call sub各項目定義変換処理(strTemp, 0)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 0)
 
 
         ' This is zeroed after row 0 is converted and before rows 2 onward, so any value left from
@@ -52,156 +52,156 @@ Partial Public Class ProductEntryForm
         ' Rows 2 to 74 are required and are split without a Nothing check. The order of calls does
         ' not matter, because each call writes only the row given in its second argument.
         strTemp = Split(mXml画面定義.Xml店舗, ",")
-        Call sub各項目定義変換処理(strTemp, 2)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 2)
         strTemp = Split(mXml画面定義.Xml商品, ",")
-        Call sub各項目定義変換処理(strTemp, 3)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 3)
         strTemp = Split(mXml画面定義.Xmlサブ, ",")
-        Call sub各項目定義変換処理(strTemp, 4)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 4)
         strTemp = Split(mXml画面定義.Xml漢字, ",")
-        Call sub各項目定義変換処理(strTemp, 5)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 5)
         strTemp = Split(mXml画面定義.Xmlカナ, ",")
-        Call sub各項目定義変換処理(strTemp, 6)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 6)
         strTemp = Split(mXml画面定義.Xml規格, ",")
-        Call sub各項目定義変換処理(strTemp, 7)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 7)
         strTemp = Split(mXml画面定義.Xml部門, ",")
-        Call sub各項目定義変換処理(strTemp, 8)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 8)
         strTemp = Split(mXml画面定義.Xmlメーカー, ",")
-        Call sub各項目定義変換処理(strTemp, 9)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 9)
         strTemp = Split(mXml画面定義.Xmlクラス, ",")
-        Call sub各項目定義変換処理(strTemp, 10)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 10)
         strTemp = Split(mXml画面定義.Xmlレポ, ",")
-        Call sub各項目定義変換処理(strTemp, 11)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 11)
         strTemp = Split(mXml画面定義.Xml品番, ",")
-        Call sub各項目定義変換処理(strTemp, 12)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 12)
         strTemp = Split(mXml画面定義.Xmlカラー, ",")
-        Call sub各項目定義変換処理(strTemp, 13)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 13)
         strTemp = Split(mXml画面定義.Xmlサイズ, ",")
-        Call sub各項目定義変換処理(strTemp, 14)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 14)
         strTemp = Split(mXml画面定義.Xml税売上, ",")
-        Call sub各項目定義変換処理(strTemp, 15)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 15)
         strTemp = Split(mXml画面定義.Xml税仕入, ",")
-        Call sub各項目定義変換処理(strTemp, 16)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 16)
         strTemp = Split(mXml画面定義.Xml委託, ",")
-        Call sub各項目定義変換処理(strTemp, 17)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 17)
         strTemp = Split(mXml画面定義.Xmlセット, ",")
-        Call sub各項目定義変換処理(strTemp, 18)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 18)
         strTemp = Split(mXml画面定義.Xml値引1, ",")
-        Call sub各項目定義変換処理(strTemp, 19)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 19)
         strTemp = Split(mXml画面定義.Xml値引2, ",")
-        Call sub各項目定義変換処理(strTemp, 20)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 20)
         strTemp = Split(mXml画面定義.Xmlポイント, ",")
-        Call sub各項目定義変換処理(strTemp, 21)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 21)
         strTemp = Split(mXml画面定義.Xmlミックス, ",")
-        Call sub各項目定義変換処理(strTemp, 22)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 22)
         strTemp = Split(mXml画面定義.Xml棚番, ",")
-        Call sub各項目定義変換処理(strTemp, 23)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 23)
         strTemp = Split(mXml画面定義.Xml担当者, ",")
-        Call sub各項目定義変換処理(strTemp, 24)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 24)
         strTemp = Split(mXml画面定義.Xml酒級, ",")
-        Call sub各項目定義変換処理(strTemp, 25)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 25)
         strTemp = Split(mXml画面定義.Xml度数, ",")
-        Call sub各項目定義変換処理(strTemp, 26)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 26)
         strTemp = Split(mXml画面定義.Xml容量, ",")
-        Call sub各項目定義変換処理(strTemp, 27)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 27)
         strTemp = Split(mXml画面定義.Xml入り数, ",")
-        Call sub各項目定義変換処理(strTemp, 28)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 28)
         strTemp = Split(mXml画面定義.Xml単位, ",")
-        Call sub各項目定義変換処理(strTemp, 29)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 29)
         strTemp = Split(mXml画面定義.Xml定価, ",")
-        Call sub各項目定義変換処理(strTemp, 30)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 30)
         strTemp = Split(mXml画面定義.Xml移動平均, ",")
-        Call sub各項目定義変換処理(strTemp, 31)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 31)
 
         strTemp = Split(mXml画面定義.Xml仕入先, ",")
-        Call sub各項目定義変換処理(strTemp, 32)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 32)
         strTemp = Split(mXml画面定義.Xml売価込, ",")
-        Call sub各項目定義変換処理(strTemp, 33)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 33)
         strTemp = Split(mXml画面定義.Xml売価, ",")
-        Call sub各項目定義変換処理(strTemp, 34)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 34)
         strTemp = Split(mXml画面定義.Xml原価込, ",")
-        Call sub各項目定義変換処理(strTemp, 35)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 35)
         strTemp = Split(mXml画面定義.Xml原価, ",")
-        Call sub各項目定義変換処理(strTemp, 36)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 36)
         strTemp = Split(mXml画面定義.Xml特売価込, ",")
-        Call sub各項目定義変換処理(strTemp, 37)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 37)
         strTemp = Split(mXml画面定義.Xml特売価, ",")
-        Call sub各項目定義変換処理(strTemp, 38)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 38)
         strTemp = Split(mXml画面定義.Xml特原価込, ",")
-        Call sub各項目定義変換処理(strTemp, 39)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 39)
         strTemp = Split(mXml画面定義.Xml特原価, ",")
-        Call sub各項目定義変換処理(strTemp, 40)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 40)
         strTemp = Split(mXml画面定義.Xml仕入先1, ",")
-        Call sub各項目定義変換処理(strTemp, 41)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 41)
         strTemp = Split(mXml画面定義.Xml売価1込, ",")
-        Call sub各項目定義変換処理(strTemp, 42)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 42)
         strTemp = Split(mXml画面定義.Xml売価1, ",")
-        Call sub各項目定義変換処理(strTemp, 43)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 43)
         strTemp = Split(mXml画面定義.Xml原価1込, ",")
-        Call sub各項目定義変換処理(strTemp, 44)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 44)
         strTemp = Split(mXml画面定義.Xml原価1, ",")
-        Call sub各項目定義変換処理(strTemp, 45)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 45)
         strTemp = Split(mXml画面定義.Xml仕入先2, ",")
-        Call sub各項目定義変換処理(strTemp, 46)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 46)
         strTemp = Split(mXml画面定義.Xml売価2込, ",")
-        Call sub各項目定義変換処理(strTemp, 47)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 47)
         strTemp = Split(mXml画面定義.Xml売価2, ",")
-        Call sub各項目定義変換処理(strTemp, 48)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 48)
         strTemp = Split(mXml画面定義.Xml原価2込, ",")
-        Call sub各項目定義変換処理(strTemp, 49)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 49)
         strTemp = Split(mXml画面定義.Xml原価2, ",")
-        Call sub各項目定義変換処理(strTemp, 50)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 50)
         strTemp = Split(mXml画面定義.Xml顧客単価1, ",")
-        Call sub各項目定義変換処理(strTemp, 51)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 51)
         strTemp = Split(mXml画面定義.Xml顧客単価2, ",")
-        Call sub各項目定義変換処理(strTemp, 52)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 52)
         strTemp = Split(mXml画面定義.Xml顧客単価3, ",")
-        Call sub各項目定義変換処理(strTemp, 53)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 53)
         strTemp = Split(mXml画面定義.Xml最終売上, ",")
-        Call sub各項目定義変換処理(strTemp, 54)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 54)
 
         strTemp = Split(mXml画面定義.Xml最初仕入, ",")
-        Call sub各項目定義変換処理(strTemp, 55)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 55)
         strTemp = Split(mXml画面定義.Xml最終仕入, ",")
-        Call sub各項目定義変換処理(strTemp, 56)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 56)
         strTemp = Split(mXml画面定義.Xmlカラー番, ",")
-        Call sub各項目定義変換処理(strTemp, 57)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 57)
         strTemp = Split(mXml画面定義.Xmlサイズ番, ",")
-        Call sub各項目定義変換処理(strTemp, 58)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 58)
         strTemp = Split(mXml画面定義.Xml季節, ",")
-        Call sub各項目定義変換処理(strTemp, 59)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 59)
         strTemp = Split(mXml画面定義.Xml原価金額, ",")
-        Call sub各項目定義変換処理(strTemp, 60)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 60)
         strTemp = Split(mXml画面定義.Xmlプレス, ",")
-        Call sub各項目定義変換処理(strTemp, 61)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 61)
         strTemp = Split(mXml画面定義.Xml企画1, ",")
-        Call sub各項目定義変換処理(strTemp, 62)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 62)
         strTemp = Split(mXml画面定義.Xml企画2, ",")
-        Call sub各項目定義変換処理(strTemp, 63)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 63)
         strTemp = Split(mXml画面定義.Xml企画3, ",")
-        Call sub各項目定義変換処理(strTemp, 64)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 64)
         strTemp = Split(mXml画面定義.Xml企画4, ",")
-        Call sub各項目定義変換処理(strTemp, 65)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 65)
         strTemp = Split(mXml画面定義.Xml企画5, ",")
-        Call sub各項目定義変換処理(strTemp, 66)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 66)
         strTemp = Split(mXml画面定義.Xml企画6, ",")
-        Call sub各項目定義変換処理(strTemp, 67)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 67)
         strTemp = Split(mXml画面定義.Xml品番1, ",")
-        Call sub各項目定義変換処理(strTemp, 68)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 68)
         strTemp = Split(mXml画面定義.Xml品番2, ",")
-        Call sub各項目定義変換処理(strTemp, 69)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 69)
         strTemp = Split(mXml画面定義.Xml在庫数量, ",")
-        Call sub各項目定義変換処理(strTemp, 70)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 70)
 
         strTemp = Split(mXml画面定義.Xml在庫下代, ",")
-        Call sub各項目定義変換処理(strTemp, 71)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 71)
 
         strTemp = Split(mXml画面定義.Xml在庫上代, ",")
-        Call sub各項目定義変換処理(strTemp, 72)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 72)
 
         strTemp = Split(mXml画面定義.Xml自由1, ",")
-        Call sub各項目定義変換処理(strTemp, 73)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 73)
         strTemp = Split(mXml画面定義.Xml緊急登録, ",")
-        Call sub各項目定義変換処理(strTemp, 74)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 74)
         ' A missing settlement date marks the definition as older. In that case rows 75 to 97 all
         ' come from subXml75_To_97_SET, and the jump skips every customer price, release date and
         ' deadline entry, even when the definition has them. For a String, "= Nothing" is also
@@ -213,59 +213,59 @@ Partial Public Class ProductEntryForm
         End If
 
         strTemp = Split(mXml画面定義.Xml決済日付, ",")
-        Call sub各項目定義変換処理(strTemp, 75)
+        Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 75)
         ' Customer prices take the even rows, and each S entry takes the odd row just after it.
         ' Price n goes to row 74 + 2n and its S entry to 75 + 2n, so price 3 uses rows 80 and 81.
         ' An entry that is missing leaves its row as it was, with no default.
         If mXml画面定義.Xml顧客売価1 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価1, ",")
-            Call sub各項目定義変換処理(strTemp, 76)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 76)
         End If
         If mXml画面定義.Xml顧客売価2 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価2, ",")
-            Call sub各項目定義変換処理(strTemp, 78)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 78)
         End If
         If mXml画面定義.Xml顧客売価3 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価3, ",")
-            Call sub各項目定義変換処理(strTemp, 80)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 80)
         End If
         If mXml画面定義.Xml顧客売価4 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価4, ",")
-            Call sub各項目定義変換処理(strTemp, 82)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 82)
         End If
         If mXml画面定義.Xml顧客売価5 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価5, ",")
-            Call sub各項目定義変換処理(strTemp, 84)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 84)
         End If
         If mXml画面定義.Xml顧客売価6 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価6, ",")
-            Call sub各項目定義変換処理(strTemp, 86)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 86)
         End If
         If mXml画面定義.Xml顧客売価7 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価7, ",")
-            Call sub各項目定義変換処理(strTemp, 88)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 88)
         End If
         If mXml画面定義.Xml顧客売価8 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価8, ",")
-            Call sub各項目定義変換処理(strTemp, 90)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 90)
         End If
         If mXml画面定義.Xml顧客売価9 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価9, ",")
-            Call sub各項目定義変換処理(strTemp, 92)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 92)
         End If
         If mXml画面定義.Xml顧客売価10 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価10, ",")
-            Call sub各項目定義変換処理(strTemp, 94)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 94)
         End If
 
         ' These odd rows pair with the even rows filled above. Each Split writes only its own row,
@@ -273,52 +273,52 @@ Partial Public Class ProductEntryForm
         If mXml画面定義.Xml顧客売価1S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価1S, ",")
-            Call sub各項目定義変換処理(strTemp, 77)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 77)
         End If
         If mXml画面定義.Xml顧客売価2S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価2S, ",")
-            Call sub各項目定義変換処理(strTemp, 79)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 79)
         End If
         If mXml画面定義.Xml顧客売価3S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価3S, ",")
-            Call sub各項目定義変換処理(strTemp, 81)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 81)
         End If
         If mXml画面定義.Xml顧客売価4S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価4S, ",")
-            Call sub各項目定義変換処理(strTemp, 83)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 83)
         End If
         If mXml画面定義.Xml顧客売価5S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価5S, ",")
-            Call sub各項目定義変換処理(strTemp, 85)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 85)
         End If
         If mXml画面定義.Xml顧客売価6S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価6S, ",")
-            Call sub各項目定義変換処理(strTemp, 87)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 87)
         End If
         If mXml画面定義.Xml顧客売価7S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価7S, ",")
-            Call sub各項目定義変換処理(strTemp, 89)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 89)
         End If
         If mXml画面定義.Xml顧客売価8S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価8S, ",")
-            Call sub各項目定義変換処理(strTemp, 91)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 91)
         End If
         If mXml画面定義.Xml顧客売価9S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価9S, ",")
-            Call sub各項目定義変換処理(strTemp, 93)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 93)
         End If
         If mXml画面定義.Xml顧客売価10S = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml顧客売価10S, ",")
-            Call sub各項目定義変換処理(strTemp, 95)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 95)
         End If
 
         ' The release date and deadline are read only when the settlement date exists. A missing
@@ -326,13 +326,13 @@ Partial Public Class ProductEntryForm
         If mXml画面定義.Xml発売日 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml発売日, ",")
-            Call sub各項目定義変換処理(strTemp, 96)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 96)
         End If
         If mXml画面定義.Xml締切日 = Nothing Then
             GoTo NextLine
         Else
             strTemp = Split(mXml画面定義.Xml締切日, ",")
-            Call sub各項目定義変換処理(strTemp, 97)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 97)
         End If
 ' This is reached both from the old-definition jump and from the normal path. Rows 98 onward are
 ' always converted, whatever the definition's age.
@@ -341,7 +341,7 @@ NextLine:
             Call subXml98_SET()
         Else
             strTemp = Split(mXml画面定義.Xmlメモ, ",")
-            Call sub各項目定義変換処理(strTemp, 98)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 98)
         End If
 
         ' The default routine runs only when the discount rate is missing. Rows 100 and 101 are
@@ -351,24 +351,24 @@ NextLine:
             Call subXml99_To_101_SET()
         Else
             strTemp = Split(mXml画面定義.Xml売上値引率, ",")
-            Call sub各項目定義変換処理(strTemp, 99)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 99)
         End If
 
         If mXml画面定義.Xml最小発注数 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml最小発注数, ",")
-            Call sub各項目定義変換処理(strTemp, 100)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 100)
         End If
         If mXml画面定義.Xml最大発注数 = Nothing Then
         Else
             strTemp = Split(mXml画面定義.Xml最大発注数, ",")
-            Call sub各項目定義変換処理(strTemp, 101)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 101)
         End If
         If mXml画面定義.Xml画像ファイル名 = Nothing Then
             Call subXml102_To_102_SET()
         Else
             strTemp = Split(mXml画面定義.Xml画像ファイル名, ",")
-            Call sub各項目定義変換処理(strTemp, 102)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 102)
         End If
         ' From here on the default is an inline definition string with the same comma layout as
         ' the XML. Its fourth field is one more than the target row: row 103 gets 104, row 104
@@ -377,64 +377,64 @@ NextLine:
             Dim strXml免税区分 As String
             strXml免税区分 = "Dummy,          　　　免税区分,0000,104,00000,001,0000,0001,,"
             strTemp = Split(strXml免税区分, ",")
-            Call sub各項目定義変換処理(strTemp, 103)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 103)
         Else
             strTemp = Split(mXml画面定義.Xml免税区分, ",")
-            Call sub各項目定義変換処理(strTemp, 103)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 103)
         End If
         If mXml画面定義.Xml付与ポイント = Nothing Then
             Dim strXml付与ポイント As String
             strXml付与ポイント = "Dummy,      付与ポイント,0000,105,00000,001,0000,0003,,"
             strTemp = Split(strXml付与ポイント, ",")
-            Call sub各項目定義変換処理(strTemp, 104)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 104)
         Else
             strTemp = Split(mXml画面定義.Xml付与ポイント, ",")
-            Call sub各項目定義変換処理(strTemp, 104)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 104)
         End If
         If mXml画面定義.Xml発注区分 = Nothing Then
             Dim strXml発注区分 As String
             strXml発注区分 = "Dummy,                  発注区分,0001,107,00000,001,0000,0001,,"
             strTemp = Split(strXml発注区分, ",")
-            Call sub各項目定義変換処理(strTemp, 106)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 106)
         Else
             strTemp = Split(mXml画面定義.Xml発注区分, ",")
-            Call sub各項目定義変換処理(strTemp, 106)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 106)
         End If
         If mXml画面定義.Xml発注単位 = Nothing Then
             Dim strXml発注単位 As String
             strXml発注単位 = "Dummy,                  発注単位,0001,108,00000,001,0000,0006,,"
             strTemp = Split(strXml発注単位, ",")
-            Call sub各項目定義変換処理(strTemp, 107)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 107)
         Else
             strTemp = Split(mXml画面定義.Xml発注単位, ",")
-            Call sub各項目定義変換処理(strTemp, 107)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 107)
         End If
         If mXml画面定義.Xml発注停止 = Nothing Then
             Dim strXml発注停止 As String
             strXml発注停止 = "Dummy,                  発注停止,0001,109,00000,001,0000,0008,,"
             strTemp = Split(strXml発注停止, ",")
-            Call sub各項目定義変換処理(strTemp, 108)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 108)
         Else
             strTemp = Split(mXml画面定義.Xml発注停止, ",")
-            Call sub各項目定義変換処理(strTemp, 108)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 108)
         End If
         If mXml画面定義.Xml発注点 = Nothing Then
             Dim strXml発注点 As String
             strXml発注点 = "Dummy,                  発注点,0001,110,00000,001,0000,0006,,"
             strTemp = Split(strXml発注点, ",")
-            Call sub各項目定義変換処理(strTemp, 109)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 109)
         Else
             strTemp = Split(mXml画面定義.Xml発注点, ",")
-            Call sub各項目定義変換処理(strTemp, 109)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 109)
         End If
         If mXml画面定義.Xml適正在庫 = Nothing Then
             Dim strXml適正在庫 As String
             strXml適正在庫 = "Dummy,                適正在庫,0001,111,00000,001,0000,0008,,"
             strTemp = Split(strXml適正在庫, ",")
-            Call sub各項目定義変換処理(strTemp, 110)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 110)
         Else
             strTemp = Split(mXml画面定義.Xml適正在庫, ",")
-            Call sub各項目定義変換処理(strTemp, 110)
+            Call FrmH1280QFA_変更.sub各項目定義変換処理(strTemp, 110)
         End If
         ' The report header goes into its own table at index 0, not into gudt項目Data. It has no
         ' Nothing check, so the definition must supply it.

@@ -5,7 +5,6 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
 
     <Flags()>
     Public Enum PdfPermissions
-        None = 0
         AllowPrint = 4
         AllowModifyContents = 8
         AllowCopy = 16

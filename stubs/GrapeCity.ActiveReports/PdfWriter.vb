@@ -28,31 +28,27 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
             End Function
         End Class
 
-        Private ReadOnly mLock As New Object
-
         Friend Sub Write(ByVal pages As List(Of List(Of String)), ByVal filePath As String)
-            SyncLock mLock
-                If GlobalFontSettings.FontResolver Is Nothing Then
-                    GlobalFontSettings.FontResolver = New IpaFontResolver
-                End If
+            If GlobalFontSettings.FontResolver Is Nothing Then
+                GlobalFontSettings.FontResolver = New IpaFontResolver
+            End If
 
-                Using doc As New PdfDocument
-                    Dim font As New XFont(FontName, FontSize)
-                    For Each lines As List(Of String) In pages
-                        Dim page As PdfPage = doc.AddPage()
-                        page.Size = PdfSharp.PageSize.A4
-                        page.Orientation = PdfSharp.PageOrientation.Landscape
-                        Using g As XGraphics = XGraphics.FromPdfPage(page)
-                            Dim y As Double = Margin + FontSize
-                            For Each s As String In lines
-                                If s <> "" Then g.DrawString(s, font, XBrushes.Black, New XPoint(Margin, y))
-                                y += LineHeight
-                            Next
-                        End Using
-                    Next
-                    doc.Save(filePath)
-                End Using
-            End SyncLock
+            Using doc As New PdfDocument
+                Dim font As New XFont(FontName, FontSize)
+                For Each lines As List(Of String) In pages
+                    Dim page As PdfPage = doc.AddPage()
+                    page.Size = PdfSharp.PageSize.A4
+                    page.Orientation = PdfSharp.PageOrientation.Landscape
+                    Using g As XGraphics = XGraphics.FromPdfPage(page)
+                        Dim y As Double = Margin + FontSize
+                        For Each s As String In lines
+                            If s <> "" Then g.DrawString(s, font, XBrushes.Black, New XPoint(Margin, y))
+                            y += LineHeight
+                        Next
+                    End Using
+                Next
+                doc.Save(filePath)
+            End Using
         End Sub
 
     End Module

@@ -14,7 +14,7 @@ Namespace GrapeCity.ActiveReports.Extensibility.Printing
         Public Property PrinterName As String = ""
 
         ''' <summary>The folder the stand-in printer writes to.</summary>
-        Public Shared Function OutputFolder() As String
+        Friend Shared Function OutputFolder() As String
             Dim strDir As String = Environment.GetEnvironmentVariable("H1280QFA_PRINT_DIR")
             If String.IsNullOrEmpty(strDir) Then
                 strDir = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PRINT")

@@ -14,7 +14,7 @@ Namespace GrapeCity.ActiveReports
         Private ReadOnly mDocument As New Global.GrapeCity.ActiveReports.Document.SectionDocument
 
         ''' <summary>Detail rows on one page.</summary>
-        Public Property LinesPerPage As Integer = 40
+        Private Const LinesPerPage As Integer = 40
 
         Public Sub New()
             mDocument.Name = Me.GetType().Name
@@ -128,10 +128,10 @@ Namespace GrapeCity.ActiveReports.Document
         Private ReadOnly mPages As New Global.GrapeCity.ActiveReports.Document.Section.PagesCollection
         Private mPrinter As Global.GrapeCity.ActiveReports.Extensibility.Printing.Printer
 
-        Public Property Name As String = "Document"
+        Friend Property Name As String = "Document"
 
         ''' <summary>Raised when Run has laid out new pages (the viewer redraws).</summary>
-        Public Event PagesChanged As EventHandler
+        Friend Event PagesChanged As EventHandler
 
         Public ReadOnly Property Pages As Global.GrapeCity.ActiveReports.Document.Section.PagesCollection
             Get
@@ -158,7 +158,7 @@ Namespace GrapeCity.ActiveReports.Document
         End Sub
 
         ''' <summary>All pages as text, pages parted by a form feed.</summary>
-        Public Function ToText() As String
+        Friend Function ToText() As String
             Dim sb As New System.Text.StringBuilder
             For i As Integer = 0 To mPages.Count - 1
                 If i > 0 Then sb.Append(vbFormFeed)

@@ -55,7 +55,7 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
             End Get
         End Property
 
-        ''' <summary>The text the viewer shows.</summary>
+        ''' <summary>The text the viewer shows (read only: setting it changes nothing).</summary>
         Public Overrides Property Text As String
             Get
                 Return mText.Text
@@ -133,8 +133,6 @@ Namespace GrapeCity.Viewer.Common.Model
 
     Public Enum ViewType
         SinglePage
-        Continuous
-        MultiPage
     End Enum
 
 End Namespace
