@@ -10,7 +10,7 @@ Namespace Global.cntFkeyPanel
     Public Class cntFkeyPanel
         Inherits System.Windows.Forms.UserControl
 
-        Public Const PC_KEY_MAX As Integer = 24
+        Private Const PC_KEY_MAX As Integer = 24
         Private Const PC_PAGE_KEYS As Integer = 12
 
         ''' <summary>A key was clicked or cntFkey_Down_Chk passed an enabled key (1 to 24).</summary>
