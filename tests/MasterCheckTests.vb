@@ -89,6 +89,7 @@ Public Class MasterCheckTests
         Try
             Assert.Equal("7", frm.CntHP.mcntHP_NAME(PC_HP_HEAD_COMP_DATA_3))
             Assert.Equal("山田", frm.CntHP.mcntHP_NAME(PC_HP_HEAD_COMP_DATA_4))
+            Assert.Equal(3, gintIni担当Level)
         Finally
             frm.Close()
         End Try
@@ -188,8 +189,10 @@ Public Class MasterCheckTests
             ReadCsv(frm, Csv(Row("1001", 28, "105", 29, "108")))
             Assert.Equal("1", frm.OkCountLabel.Text)
 
-            WhenMessage(New List(Of String))
+            Dim shown As New List(Of String)
+            WhenMessage(shown)
             PressKey(frm, Keys.F12)
+            Assert.Equal({"実行処理を終了しました。"}, shown)
 
             ' 105 + 10.5 → 116; 108 - 108 * 10 / 110 (9.8 → 10) → 98
             Assert.Equal(116D, CDec(Sql("SELECT UKINS FROM SYOHN WHERE KAISYA = 1 AND TENPO = 1 AND CD = 1001")))

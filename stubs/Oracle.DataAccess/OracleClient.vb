@@ -73,6 +73,11 @@ Namespace Oracle.DataAccess.Client
             mcnnPg.Close()
         End Sub
 
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then mcnnPg.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Overrides Sub ChangeDatabase(databaseName As String)
             mcnnPg.ChangeDatabase(databaseName)
         End Sub
