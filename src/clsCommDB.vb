@@ -138,6 +138,33 @@ Namespace Global.clsCommDB
             End Try
         End Sub
 
+        ''' <summary>
+        ''' Fills dtbTable with the rows of a master query of company intKaisya (bind :KAISYA): each
+        ''' column of the table from the selected column of the same name. True when the query ran.
+        ''' </summary>
+        Public Function pfcSQL_DataTable_Fill(ByVal cnn As OracleConnection, ByVal strSQL As String, ByVal intKaisya As Integer,
+                                              ByVal dtbTable As DataTable, ByVal strPGMID As String) As Boolean
+            Try
+                Using cmd As New OracleCommand(strSQL, cnn)
+                    cmd.Parameters.Add("KAISYA", intKaisya)
+                    Using drd As OracleDataReader = cmd.ExecuteReader()
+                        dtbTable.Clear()
+                        Do While drd.Read()
+                            Dim drw As DataRow = dtbTable.NewRow()
+                            For Each col As DataColumn In dtbTable.Columns
+                                drw(col) = drd(col.ColumnName)
+                            Next
+                            dtbTable.Rows.Add(drw)
+                        Loop
+                    End Using
+                End Using
+                Return True
+            Catch ex As Exception
+                psbログ出力ERR(strPGMID, strSQL, ex)
+                Return False
+            End Try
+        End Function
+
         ''' <summary>Loads message intFrom into mstrMsg_1 (the messages intFrom to intTo, joined).</summary>
         Public Function FncGET_MSG(ByVal intFrom As Integer, ByVal intTo As Integer) As Boolean
             Dim strSQL As String = "SELECT MSG FROM MSG WHERE NO BETWEEN :NO_FROM AND :NO_TO ORDER BY NO"

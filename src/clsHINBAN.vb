@@ -17,28 +17,7 @@ Namespace Global.clsHINBAN
         ''' </summary>
         Public Function fncSQL_DataTable_Index_Get(ByVal dtbTable As DataTable) As Boolean
 
-            Dim strSQL As String = "SELECT MAKER, HINBAN FROM HINBAN WHERE KAISYA = :KAISYA ORDER BY MAKER, HINBAN"
-            Dim drw As DataRow
-
-            Try
-                Using cmd As New OracleCommand(strSQL, mcnnMate)
-                    cmd.Parameters.Add(New OracleParameter("KAISYA", mintKAISYA))
-                    Using drd As OracleDataReader = cmd.ExecuteReader()
-                        dtbTable.Clear()
-                        Do While drd.Read()
-                            drw = dtbTable.NewRow()
-                            For Each col As DataColumn In dtbTable.Columns
-                                drw(col) = drd(col.ColumnName)
-                            Next
-                            dtbTable.Rows.Add(drw)
-                        Loop
-                    End Using
-                End Using
-                Return True
-            Catch ex As Exception
-                mobjcommDB.psbログ出力ERR("clsHINBAN", strSQL, ex)
-                Return False
-            End Try
+            Return mobjcommDB.pfcSQL_DataTable_Fill(mcnnMate, "SELECT MAKER, HINBAN FROM HINBAN WHERE KAISYA = :KAISYA ORDER BY MAKER, HINBAN", mintKAISYA, dtbTable, "clsHINBAN")
 
         End Function
 

@@ -29,30 +29,9 @@ Namespace Global.clsSNAME
         ''' </summary>
         Public Function fncSQL_DataTable_Index_Get(ByVal dtbTable As DataTable) As Boolean
 
-            Dim strSQL As String = "SELECT MAIN, SUB, NM FROM SNAME WHERE KAISYA = :KAISYA ORDER BY MAIN, SUB"
-            Dim drw As DataRow
-
             If dtbTable.Columns.Contains("NM") = False Then dtbTable.Columns.Add("NM", GetType(String))
 
-            Try
-                Using cmd As New OracleCommand(strSQL, mcnnMate)
-                    cmd.Parameters.Add(New OracleParameter("KAISYA", mintKaisya))
-                    Using drd As OracleDataReader = cmd.ExecuteReader()
-                        dtbTable.Clear()
-                        Do While drd.Read()
-                            drw = dtbTable.NewRow()
-                            For Each col As DataColumn In dtbTable.Columns
-                                drw(col) = drd(col.ColumnName)
-                            Next
-                            dtbTable.Rows.Add(drw)
-                        Loop
-                    End Using
-                End Using
-                Return True
-            Catch ex As Exception
-                mobjcommDB.psbログ出力ERR("clsSNAME", strSQL, ex)
-                Return False
-            End Try
+            Return mobjcommDB.pfcSQL_DataTable_Fill(mcnnMate, "SELECT MAIN, SUB, NM FROM SNAME WHERE KAISYA = :KAISYA ORDER BY MAIN, SUB", mintKaisya, dtbTable, "clsSNAME")
 
         End Function
 
