@@ -459,10 +459,7 @@ Namespace Global.clsSYOHN配列
         Public Function FncTanakan_Delete() As Boolean
             Dim strSQL As String = "DELETE FROM TANAKAN WHERE KAISYA = :KAISYA AND TENPO = :TENPO AND TNMTNO = :TNMTNO"
             Try
-                Using cmd As OracleCommand = FncCommand(strSQL)
-                    cmd.Parameters.Add(New OracleParameter("KAISYA", gintKAISYA))
-                    cmd.Parameters.Add(New OracleParameter("TENPO", gintTENPO))
-                    cmd.Parameters.Add(New OracleParameter("TNMTNO", gintTNMTNO))
+                Using cmd As OracleCommand = FncWorkCommand(strSQL)
                     cmd.ExecuteNonQuery()
                 End Using
                 Return True
@@ -500,10 +497,7 @@ Namespace Global.clsSYOHN配列
                 " WHERE T.KAISYA = :KAISYA AND T.TENPO = :TENPO AND T.TNMTNO = :TNMTNO" &
                 " AND T.TTENPO = S.TENPO AND T.TJAN = S.CD)"
             Try
-                Using cmd As OracleCommand = FncCommand(strSQL)
-                    cmd.Parameters.Add(New OracleParameter("KAISYA", gintKAISYA))
-                    cmd.Parameters.Add(New OracleParameter("TENPO", gintTENPO))
-                    cmd.Parameters.Add(New OracleParameter("TNMTNO", gintTNMTNO))
+                Using cmd As OracleCommand = FncWorkCommand(strSQL)
                     Using drd As OracleDataReader = cmd.ExecuteReader()
                         dtb.Load(drd, LoadOption.OverwriteChanges)
                     End Using
@@ -614,6 +608,15 @@ Namespace Global.clsSYOHN配列
         Private Function FncCommand(ByVal strSQL As String) As OracleCommand
             Dim cmd As New OracleCommand(strSQL, mcnnMate)
             cmd.Transaction = mtrnOracle
+            Return cmd
+        End Function
+
+        ''' <summary>A command of the work rows: binds KAISYA, TENPO and TNMTNO from gint*.</summary>
+        Private Function FncWorkCommand(ByVal strSQL As String) As OracleCommand
+            Dim cmd As OracleCommand = FncCommand(strSQL)
+            cmd.Parameters.Add(New OracleParameter("KAISYA", gintKAISYA))
+            cmd.Parameters.Add(New OracleParameter("TENPO", gintTENPO))
+            cmd.Parameters.Add(New OracleParameter("TNMTNO", gintTNMTNO))
             Return cmd
         End Function
 
