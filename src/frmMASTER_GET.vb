@@ -57,7 +57,7 @@ Namespace Global.frmMASTER_GET
             mlvwList.Dock = DockStyle.Fill
             Dim pnlButton As New Panel
             pnlButton.Dock = DockStyle.Bottom
-            pnlButton.Height = 44
+            pnlButton.Size = New Size(Me.ClientSize.Width, 44)
             mbtnOK.Name = "btnOK"
             mbtnOK.Text = "決定"
             mbtnOK.SetBounds(200, 7, 90, 30)
