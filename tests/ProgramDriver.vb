@@ -2,6 +2,17 @@ Imports System.Reflection
 Imports Oracle.DataAccess.Client
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: EndDialogs>
+
+''' <summary>Ends each test's dialogs (ProgramDriver.EndTest).</summary>
+Public Class EndDialogsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(methodUnderTest As MethodInfo)
+        EndTest()
+    End Sub
+
+End Class
 
 ''' <summary>
 ''' Starts the program as its start does (fresh database, settings file and module state, then
@@ -25,12 +36,39 @@ Public Module ProgramDriver
     ''' <summary>The test run's own database, so that runs side by side do not meet.</summary>
     Public ReadOnly Database As String = "h1280qfa_" & Process.GetCurrentProcess().Id
 
+    ''' <summary>How long a modal dialog may stand with no answer waiting for it.</summary>
+    Private Const UnansweredSeconds As Integer = 30
+
+    ''' <summary>An answer registered with WhenOpen.</summary>
+    Private Class Answer
+        Public Match As Func(Of Form, Boolean)
+    End Class
+
+    ''' <summary>The answers not given yet, in the order they were registered.</summary>
+    Private ReadOnly Waiting As New List(Of Answer)
+
+    ''' <summary>The forms an answer has acted on, while they stay on the screen.</summary>
+    Private ReadOnly Acted As New HashSet(Of Form)
+
+    ''' <summary>When each modal dialog that no waiting answer accepts was first seen so.</summary>
+    Private ReadOnly Unanswered As New Dictionary(Of Form, Date)
+
+    ''' <summary>The texts of the dialogs closed for want of an answer in the running test.</summary>
+    Private ReadOnly Closed As New List(Of String)
+
+    ''' <summary>Looks every second for a dialog that no answer waits for.</summary>
+    Private Watchdog As Timer
+
     ''' <summary>
     ''' A new database from the schema, the shipped settings file, no item definition, the module's
     ''' globals as at a new start; then <paramref name="setup"/> (data, settings, definition) and
     ''' ProductEntryForm shown.
     ''' </summary>
     Public Function StartProgram(Optional setup As Action = Nothing) As ProductEntryForm
+        If Watchdog IsNot Nothing Then Watchdog.Dispose()
+        Watchdog = New Timer With {.Interval = 1000}
+        AddHandler Watchdog.Tick, AddressOf CloseUnanswered
+        Watchdog.Start()
         Using p As Process = Process.Start(New ProcessStartInfo("bash", """" & Root & "/src/DB/create.sh"" " & Database) With {.UseShellExecute = False})
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New InvalidOperationException("create.sh failed")
@@ -59,21 +97,73 @@ Public Module ProgramDriver
     ''' <summary>
     ''' Acts on the next open form that <paramref name="match"/> accepts, once it shows: the check
     ''' runs on the UI thread, inside the modal loop of whatever dialog the program opens meanwhile.
+    ''' A form goes to the first waiting answer that accepts it, in the order they were registered,
+    ''' and to no other while it stays on the screen.
     ''' </summary>
     Public Sub WhenOpen(match As Func(Of Form, Boolean), act As Action(Of Form))
+        Dim answer As New Answer With {.Match = match}
+        Waiting.Add(answer)
         Dim tmr As New Timer With {.Interval = 100}
         AddHandler tmr.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Visible AndAlso match(f) Then
+                If Not Waiting.Contains(answer) Then
+                    ' The test it waited in has ended.
+                    tmr.Stop()
+                    tmr.Dispose()
+                    Return
+                End If
+                For Each f As Form In Unacted()
+                    If Waiting.FirstOrDefault(Function(a) a.Match(f)) Is answer Then
                         tmr.Stop()
                         tmr.Dispose()
+                        Waiting.Remove(answer)
+                        Acted.Add(f)
                         act(f)
                         Exit For
                     End If
                 Next
             End Sub
         tmr.Start()
+    End Sub
+
+    ''' <summary>The forms on the screen that no answer has acted on.</summary>
+    Private Function Unacted() As List(Of Form)
+        Acted.RemoveWhere(Function(f) Not f.Visible)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso Not Acted.Contains(f)).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Closes a modal dialog that has stood on the screen for UnansweredSeconds with no waiting
+    ''' answer that accepts it, and keeps its text for the end of the test, which then fails.
+    ''' </summary>
+    Private Sub CloseUnanswered(sender As Object, e As EventArgs)
+        Dim open As List(Of Form) = Unacted().Where(Function(f) f.Modal AndAlso Not Waiting.Any(Function(a) a.Match(f))).ToList()
+        For Each f As Form In Unanswered.Keys.Except(open).ToList()
+            Unanswered.Remove(f)
+        Next
+        For Each f As Form In open
+            If Not Unanswered.ContainsKey(f) Then
+                Unanswered(f) = Now
+            ElseIf Now > Unanswered(f).AddSeconds(UnansweredSeconds) Then
+                Unanswered.Remove(f)
+                Closed.Add(If(TryCast(Field(f, "msgbox_text"), String), f.Text))
+                f.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Ends a test's dialogs: the answers it left waiting are dropped, and the test fails when a
+    ''' dialog had to be closed for want of an answer.
+    ''' </summary>
+    Friend Sub EndTest()
+        Waiting.Clear()
+        Acted.Clear()
+        Unanswered.Clear()
+        If Closed.Count = 0 Then Return
+        Dim texts As String = String.Join(" / ", Closed)
+        Closed.Clear()
+        Throw New Xunit.Sdk.XunitException("No answer waited for the dialog: " & texts)
     End Sub
 
     ''' <summary>Acts on the next program form of type T.</summary>
