@@ -68,7 +68,7 @@ Partial Public Class FrmH1280QFA_変更
 
         ElseIf e.KeyCode = Keys.Up Then
             ' Up wraps from row 2 or lower to row 74, and Down wraps from row 74 back to row 2.
-            If CInt(Me.ActiveControl.Tag) >= 2 Then
+            If CInt(Me.ActiveControl.Tag) > 2 Then
                 gtxtC(CInt(Me.ActiveControl.Tag) - 1).Focus()
 
             Else

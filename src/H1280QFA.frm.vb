@@ -720,7 +720,7 @@ Partial Public Class ProductEntryForm
             FncSQL_Read_Exec_Table = False
         End Try
 
-        mdrdMate.Close()
+        If mdrdMate IsNot Nothing Then mdrdMate.Close()
 
 
     End Function

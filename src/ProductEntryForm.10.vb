@@ -321,10 +321,11 @@ Partial Public Class ProductEntryForm
 
                         With gudtSYOHN(intX)
                             If .mintERR = 0 Then
-                                intTenpo = 0
+                                ' Each pass checks the product in store 0 and buffers the chosen
+                                ' store intX2 (store 0 when the CSV gives the store and none is
+                                ' chosen), whose records are rebuilt from store 0.
+                                intTenpo = If(gudt項目Data(2).intFlag = 1, 0, gintTenpo(intX2))
                                 lngCD = .mlngCD
-                                ' Every pass of this loop checks and buffers store 0. intX2 is
-                                ' used only for the progress display.
                                 If FncSyhon_Check(0, lngCD) = True Then
                                     .mblnTaisyou = True
                                     intJ = intJ + 1

@@ -179,7 +179,7 @@ Partial Public Class ProductEntryForm
         FncCSV検索処理 = True
 
         If gudt項目Data(3).intSyohnAuto = 1 Then
-            FncCSV検索処理_Go()
+            FncCSV検索処理 = FncCSV検索処理_Go()
             Exit Function
         End If
         If gudt項目Data(3).intColam > 0 Then
@@ -351,81 +351,84 @@ Partial Public Class ProductEntryForm
         Dim intR As Integer
 
         sr = New System.IO.StreamReader(strFile, System.Text.Encoding.Default)
+        Try
 
-        FncCSV読込処理 = True
-        gintOK_Co = 0
-        gintNG_Co = 0
+            FncCSV読込処理 = True
+            gintOK_Co = 0
+            gintNG_Co = 0
 
-        intRecordCount = 0
-        intR = 0
+            intRecordCount = 0
+            intR = 0
 
-        ReDim gudtSYOHN(0)
-        ' Indexes 1 to the data-row count are used, and index 0 stays empty. Every later loop
-        ' starts at 1.
-        ReDim gudtSYOHN(gstrCSV_File_Co)
+            ReDim gudtSYOHN(0)
+            ' Indexes 1 to the data-row count are used, and index 0 stays empty. Every later loop
+            ' starts at 1.
+            ReDim gudtSYOHN(gstrCSV_File_Co)
 
-        ' The label must hold the row count as digits, or CInt throws before reading starts.
-        CntFP.mcntFPintPbar(0) = CInt(Trim(lblRead_Co.Text))
-        CntFP.mcntFPintPbar(1) = 0
-        CntFP.cntsubFP_Disp(6)
-
-        While sr.Peek() <> -1
-
-            strWork = sr.ReadLine()
-            strSYUBETU = Split(strWork, ",")
-            intRecordCount = intRecordCount + 1
-
-            If intRecordCount = 1 Then
-                If gint1LineFlag > 0 Or gint2LineFlag > 0 Then
-                Else
-                    intR = intR + 1
-
-                    If FncCSV_Data_処理(strWork, intR) = False Then
-                        FncCSV読込処理 = False
-                        Exit While
-                    End If
-
-                End If
-            End If
-
-            If intRecordCount = 2 Then
-                If gint1LineFlag > 0 And gint2LineFlag > 0 Then
-                Else
-                    intR = intR + 1
-
-                    If FncCSV_Data_処理(strWork, intR) = False Then
-                        FncCSV読込処理 = False
-                        Exit While
-                    End If
-
-                End If
-            End If
-
-            If intRecordCount > 2 Then
-                intR = intR + 1
-
-                If FncCSV_Data_処理(strWork, intR) = False Then
-                    FncCSV読込処理 = False
-                    Exit While
-                End If
-
-            End If
-
-            ' The counters are repainted every 100 file lines, header lines included, to limit
-            ' redraws.
-            If intRecordCount Mod 100 = 0 Then
-                OkCountLabel.Text = Format(gintOK_Co, "#,##0")
-                NgCountLabel.Text = Format(gintNG_Co, "#,##0")
-                OkCountLabel.Refresh()
-                NgCountLabel.Refresh()
-            End If
-
-            CntFP.mcntFPintPbar(1) = intR
+            ' The label must hold the row count as digits, or CInt throws before reading starts.
+            CntFP.mcntFPintPbar(0) = CInt(Trim(lblRead_Co.Text))
+            CntFP.mcntFPintPbar(1) = 0
             CntFP.cntsubFP_Disp(6)
 
-        End While
+            While sr.Peek() <> -1
 
-        sr.Close()
+                strWork = sr.ReadLine()
+                strSYUBETU = Split(strWork, ",")
+                intRecordCount = intRecordCount + 1
+
+                If intRecordCount = 1 Then
+                    If gint1LineFlag > 0 Or gint2LineFlag > 0 Then
+                    Else
+                        intR = intR + 1
+
+                        If FncCSV_Data_処理(strWork, intR) = False Then
+                            FncCSV読込処理 = False
+                            Exit While
+                        End If
+
+                    End If
+                End If
+
+                If intRecordCount = 2 Then
+                    If gint1LineFlag > 0 And gint2LineFlag > 0 Then
+                    Else
+                        intR = intR + 1
+
+                        If FncCSV_Data_処理(strWork, intR) = False Then
+                            FncCSV読込処理 = False
+                            Exit While
+                        End If
+
+                    End If
+                End If
+
+                If intRecordCount > 2 Then
+                    intR = intR + 1
+
+                    If FncCSV_Data_処理(strWork, intR) = False Then
+                        FncCSV読込処理 = False
+                        Exit While
+                    End If
+
+                End If
+
+                ' The counters are repainted every 100 file lines, header lines included, to limit
+                ' redraws.
+                If intRecordCount Mod 100 = 0 Then
+                    OkCountLabel.Text = Format(gintOK_Co, "#,##0")
+                    NgCountLabel.Text = Format(gintNG_Co, "#,##0")
+                    OkCountLabel.Refresh()
+                    NgCountLabel.Refresh()
+                End If
+
+                CntFP.mcntFPintPbar(1) = intR
+                CntFP.cntsubFP_Disp(6)
+
+            End While
+
+        Finally
+            sr.Close()
+        End Try
 
     End Function
     Private Function FncCSV_Data_処理(strData As String, intLine As Integer) As Boolean

@@ -646,7 +646,7 @@ Partial Public Class ProductEntryForm
 
                 Case 107
                     '発注ロット
-                    .mdecHALOT = CInt(Trim(strData))
+                    .mdecHALOT = CDec(Trim(strData))
 
                 Case 108
                     .mintHATDATE = CInt(Trim(strData))

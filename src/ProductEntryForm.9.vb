@@ -241,9 +241,11 @@ Partial Public Class ProductEntryForm
                     For intline = 1 To intMAX
                         With gudtSYOHN(intline)
                             If .mintERR = 0 Then
-                                i店舗 = 0
-                                ' The same store-0 check is repeated for every store, and
-                                ' mblnTaisyou is not set in this pass.
+                                ' The same store-0 check is repeated for every store, the row is
+                                ' buffered for the chosen store (store 0 when the CSV gives the
+                                ' store and none is chosen), and mblnTaisyou is not set in this
+                                ' pass.
+                                i店舗 = If(gudt項目Data(2).intFlag = 1, 0, gintTenpo(i店舗No))
                                 If FncSyhon_Check(0, .mlngCD) = False Then
                                     j件数 = j件数 + 1
                                     If gintAutoTaxInOut_In = 1 Then

@@ -167,6 +167,12 @@ Public Class MasterCheckTests
             Assert.Equal("2", frm.OkCountLabel.Text)
             Assert.Equal(2000000000060L, gudtSYOHN(1).mlngCD)
             Assert.Equal(2000000000077L, gudtSYOHN(2).mlngCD)
+
+            ' A cancelled choice of file leaves nothing to read.
+            PressKey(frm, Keys.F3)
+            WhenFileDialog(Nothing)
+            PressKey(frm, Keys.F11)
+            Assert.False(frm.CntFP.mcntFPintF_FUNC(PC_FP_F10))
         Finally
             frm.Close()
         End Try

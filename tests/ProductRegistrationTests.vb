@@ -59,6 +59,19 @@ Public Class ProductRegistrationTests
         Return CStr(Sql("SELECT STRING_AGG(CONCAT_WS('/', " & cols & "), ';' ORDER BY " & order & ") FROM " & where))
     End Function
 
+    ''' <summary>Clicks the store label and ticks the first two stores in the store selection.</summary>
+    Private Shared Sub ChooseTwoStores(frm As ProductEntryForm)
+        WhenShown(Of Frm店舗選択.mFrm店舗選択)(
+            Sub(dlg)
+                Dim clb As CheckedListBox = DirectCast(dlg.Controls.Find("clbTenpo", True)(0), CheckedListBox)
+                clb.SetItemChecked(0, True)
+                clb.SetItemChecked(1, True)
+                DirectCast(dlg.Controls.Find("btnOK", True)(0), Button).PerformClick()
+            End Sub)
+        frm.lblTenpo.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm.lblTenpo, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     Private Shared Sub Existing(tenpo As Integer, cd As Long)
         Sql("INSERT INTO SYOHN (KAISYA, TENPO, CD, NM, KANA, BUMON, SIIRE, UKIN, DKIN, SETDATE) VALUES (1, " & tenpo & ", " & cd & ", '旧名', 'ｷｭｳﾒｲ', 5, 7, 100, 60, 20200101)")
     End Sub
@@ -93,20 +106,33 @@ Public Class ProductRegistrationTests
                 WriteDefinition(("Xml商品", 1), ("Xml漢字", 2))
             End Sub)
         Try
-            WhenShown(Of Frm店舗選択.mFrm店舗選択)(
-                Sub(dlg)
-                    Dim clb As CheckedListBox = DirectCast(dlg.Controls.Find("clbTenpo", True)(0), CheckedListBox)
-                    clb.SetItemChecked(0, True)
-                    clb.SetItemChecked(1, True)
-                    DirectCast(dlg.Controls.Find("btnOK", True)(0), Button).PerformClick()
-                End Sub)
-            frm.lblTenpo.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm.lblTenpo, {EventArgs.Empty})
-            Application.DoEvents()
+            ChooseTwoStores(frm)
 
             Dim shown As String() = Register(frm, Csv("1001,名Ａ", "1002,名Ｂ"), True, True)
             Assert.Equal({"実行処理を終了しました。", "2", "3", "1"}, shown.Take(4))
             Assert.Equal("1/1001/名Ａ;1/1002/名Ｂ;2/1001/名Ａ;2/1002/名Ｂ", Row("SYOHN", "TENPO, CD, NM"))
             Assert.Equal(4L, Sql("SELECT COUNT(*) FROM SSYOHN"))
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FixedStore_TwoChosenStores_KeepProductsInStore0_AndWriteEachStoresRecords()
+        Dim frm As ProductEntryForm = StartProgram(
+            Sub()
+                Sql("INSERT INTO SNAME (KAISYA, MAIN, SUB, VALUE1) VALUES (1, 999, 40, 1)")
+                Sql("INSERT INTO TENPO (KAISYA, CD, NM) VALUES (1, 2, '二号店')")
+                Existing(0, 1001)
+                WriteDefinition(("Xml商品", 1), ("Xml漢字", 2))
+            End Sub)
+        Try
+            ChooseTwoStores(frm)
+
+            Dim shown As String() = Register(frm, Csv("1001,名Ａ", "1002,名Ｂ"), True, True)
+            Assert.Equal({"実行処理を終了しました。", "2", "1", "1"}, shown.Take(4))
+            Assert.Equal("0/1001/名Ａ;0/1002/名Ｂ", Row("SYOHN", "TENPO, CD, NM"))
+            Assert.Equal("1/1001/名Ａ;1/1002/名Ｂ;2/1001/名Ａ;2/1002/名Ｂ", Row("SSYOHN", "TENPO, CD, NM"))
         Finally
             frm.Close()
         End Try

@@ -70,9 +70,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub DatabaseError_IsLogged()
-        Dim frm As ProductEntryForm = StartProgram(Sub() Sql("DROP TABLE TAXMF"))
+        ' BUMON is the first table the start reads itself, so no reader stands yet when it fails.
+        Dim frm As ProductEntryForm = StartProgram(Sub() Sql("DROP TABLE BUMON; DROP TABLE TAXMF"))
         frm.Close()
         Dim log As String = IO.File.ReadAllText(Application.StartupPath & "/LOG/" & Format(Now, "yyyyMMdd") & ".log", Text.Encoding.GetEncoding("Shift_JIS"))
+        Assert.Matches("ERR,H1280QFA, SELECT .* FROM BUMON", log)
         Assert.Matches("ERR,H1280QFA, SELECT .* FROM TAXMF", log)
     End Sub
 
