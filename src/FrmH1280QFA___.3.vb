@@ -63,9 +63,7 @@ Partial Public Class FrmH1280QFA_変更
         strData = Split(hXml画面定義.Xmlレポ, ",")
         Call sub各項目定義変換処理(strData, 11)
         strData = Split(hXml画面定義.Xml品番, ",")
-        ' This slot comes from C_F確定 rather than a literal, so changing that constant moves where
-        ' 品番 is stored.
-        Call sub各項目定義変換処理(strData, C_F確定)
+        Call sub各項目定義変換処理(strData, 12)
         strData = Split(hXml画面定義.Xmlカラー, ",")
         Call sub各項目定義変換処理(strData, 13)
         strData = Split(hXml画面定義.Xmlサイズ, ",")

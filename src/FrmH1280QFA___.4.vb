@@ -108,7 +108,7 @@ Partial Public Class FrmH1280QFA_変更
             .mstrHeaderNm10 = strData(10)
 
             .mstrHeaderNm11 = strData(11)
-            .mstrHeaderNm12 = strData(C_F確定)
+            .mstrHeaderNm12 = strData(12)
             .mstrHeaderNm13 = strData(13)
             .mstrHeaderNm14 = strData(14)
             .mstrHeaderNm15 = strData(15)

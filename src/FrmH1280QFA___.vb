@@ -35,11 +35,7 @@ Partial Public Class FrmH1280QFA_変更
         glblM(9) = MeasureLabel09
         glblM(10) = MeasureLabel10
         glblM(11) = MeasureLabel11
-        ' Slot 12 is reached through C_F確定 rather than a literal, and the same is done in all four
-        ' lists. Whatever number the constant holds, MeasureLabel12, TCheckBox12, CodeTextBox12
-        ' and MCheckBox12 must keep sharing it, so a lookup by C_F確定 finds every control of that
-        ' setting.
-        glblM(C_F確定) = MeasureLabel12
+        glblM(12) = MeasureLabel12
         glblM(13) = MeasureLabel13
         glblM(14) = MeasureLabel14
         glblM(15) = MeasureLabel15
@@ -159,8 +155,7 @@ Partial Public Class FrmH1280QFA_変更
         gChkT(9) = TCheckBox09
         gChkT(10) = TCheckBox10
         gChkT(11) = TCheckBox11
-        ' Same C_F確定 slot as MeasureLabel12 in the label list.
-        gChkT(C_F確定) = TCheckBox12
+        gChkT(12) = TCheckBox12
         gChkT(13) = TCheckBox13
         gChkT(14) = TCheckBox14
         gChkT(15) = TCheckBox15
@@ -277,8 +272,7 @@ Partial Public Class FrmH1280QFA_変更
         gtxtC(9) = CodeTextBox09
         gtxtC(10) = CodeTextBox10
         gtxtC(11) = CodeTextBox11
-        ' Same C_F確定 slot as the label and check box lists.
-        gtxtC(C_F確定) = CodeTextBox12
+        gtxtC(12) = CodeTextBox12
         gtxtC(13) = CodeTextBox13
         gtxtC(14) = CodeTextBox14
         gtxtC(15) = CodeTextBox15
@@ -395,8 +389,7 @@ Partial Public Class FrmH1280QFA_変更
         gchkM(9) = MCheckBox09
         gchkM(10) = MCheckBox10
         gchkM(11) = MCheckBox11
-        ' Same C_F確定 slot as in the other three lists.
-        gchkM(C_F確定) = MCheckBox12
+        gchkM(12) = MCheckBox12
         gchkM(13) = MCheckBox13
         gchkM(14) = MCheckBox14
         gchkM(15) = MCheckBox15

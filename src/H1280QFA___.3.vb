@@ -58,8 +58,7 @@ Partial Public Class FrmH1280QFA_変更
         SubXML_1line_Item(hXml画面定義.Xmlメーカー, 9)
         SubXML_1line_Item(hXml画面定義.Xmlクラス, 10)
         SubXML_1line_Item(hXml画面定義.Xmlレポ, 11)
-        ' C_F確定 is 12, so this call keeps the run of indexes unbroken.
-        SubXML_1line_Item(hXml画面定義.Xml品番, C_F確定)
+        SubXML_1line_Item(hXml画面定義.Xml品番, 12)
         SubXML_1line_Item(hXml画面定義.Xmlカラー, 13)
         SubXML_1line_Item(hXml画面定義.Xmlサイズ, 14)
         SubXML_1line_Item(hXml画面定義.Xml税売上, 15)

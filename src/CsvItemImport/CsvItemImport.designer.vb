@@ -762,7 +762,7 @@ Partial Class FrmH1280QFA_変更
         Me.MeasureCheckBox03.Location = New System.Drawing.Point(146, 208)
         Me.MeasureCheckBox03.Name = "ChkM03"
         Me.MeasureCheckBox03.Size = New System.Drawing.Size(15, 14)
-        Me.MeasureCheckBox03.TabIndex = C_F確定
+        Me.MeasureCheckBox03.TabIndex = 12
         Me.MeasureCheckBox03.Tag = "0"
         Me.MeasureCheckBox03.UseVisualStyleBackColor = True
         '
