@@ -8,208 +8,208 @@ Partial Class FrmH1280QFA_変更
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
         '
-        'MCheckBox38
+        'ChkM38
         '
-        Me.MCheckBox38.UseVisualStyleBackColor = True
-        Me.MCheckBox38.Visible = False
+        Me.ChkM38.UseVisualStyleBackColor = True
+        Me.ChkM38.Visible = False
         '
-        'TCheckBox38
+        'ChkT38
         '
-        Me.TCheckBox38.AutoSize = True
-        Me.TCheckBox38.Location = New System.Drawing.Point(286, 494)
-        Me.TCheckBox38.Name = "ChkT38"
-        Me.TCheckBox38.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox38.TabIndex = 115
-        Me.TCheckBox38.Tag = "0"
-        Me.TCheckBox38.UseVisualStyleBackColor = True
+        Me.ChkT38.AutoSize = True
+        Me.ChkT38.Location = New System.Drawing.Point(286, 494)
+        Me.ChkT38.Name = "ChkT38"
+        Me.ChkT38.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT38.TabIndex = 115
+        Me.ChkT38.Tag = "0"
+        Me.ChkT38.UseVisualStyleBackColor = True
         '
-        'MCheckBox37
+        'ChkM37
         '
-        Me.MCheckBox37.AutoSize = True
-        Me.MCheckBox37.Location = New System.Drawing.Point(342, 474)
-        Me.MCheckBox37.Name = "ChkM37"
-        Me.MCheckBox37.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox37.TabIndex = 114
-        Me.MCheckBox37.Tag = "0"
-        Me.MCheckBox37.UseVisualStyleBackColor = True
-        Me.MCheckBox37.Visible = False
+        Me.ChkM37.AutoSize = True
+        Me.ChkM37.Location = New System.Drawing.Point(342, 474)
+        Me.ChkM37.Name = "ChkM37"
+        Me.ChkM37.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM37.TabIndex = 114
+        Me.ChkM37.Tag = "0"
+        Me.ChkM37.UseVisualStyleBackColor = True
+        Me.ChkM37.Visible = False
         '
-        'TCheckBox37
+        'ChkT37
         '
-        Me.TCheckBox37.AutoSize = True
-        Me.TCheckBox37.Location = New System.Drawing.Point(286, 474)
-        Me.TCheckBox37.Name = "ChkT37"
-        Me.TCheckBox37.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox37.TabIndex = 112
-        Me.TCheckBox37.Tag = "0"
-        Me.TCheckBox37.UseVisualStyleBackColor = True
+        Me.ChkT37.AutoSize = True
+        Me.ChkT37.Location = New System.Drawing.Point(286, 474)
+        Me.ChkT37.Name = "ChkT37"
+        Me.ChkT37.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT37.TabIndex = 112
+        Me.ChkT37.Tag = "0"
+        Me.ChkT37.UseVisualStyleBackColor = True
         '
-        'MCheckBox36
+        'ChkM36
         '
-        Me.MCheckBox36.AutoSize = True
-        Me.MCheckBox36.Location = New System.Drawing.Point(342, 454)
-        Me.MCheckBox36.Name = "ChkM36"
-        Me.MCheckBox36.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox36.TabIndex = 111
-        Me.MCheckBox36.Tag = "0"
-        Me.MCheckBox36.UseVisualStyleBackColor = True
-        Me.MCheckBox36.Visible = False
+        Me.ChkM36.AutoSize = True
+        Me.ChkM36.Location = New System.Drawing.Point(342, 454)
+        Me.ChkM36.Name = "ChkM36"
+        Me.ChkM36.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM36.TabIndex = 111
+        Me.ChkM36.Tag = "0"
+        Me.ChkM36.UseVisualStyleBackColor = True
+        Me.ChkM36.Visible = False
         '
-        'TCheckBox36
+        'ChkT36
         '
-        Me.TCheckBox36.AutoSize = True
-        Me.TCheckBox36.Location = New System.Drawing.Point(286, 454)
-        Me.TCheckBox36.Name = "ChkT36"
-        Me.TCheckBox36.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox36.TabIndex = 109
-        Me.TCheckBox36.Tag = "0"
-        Me.TCheckBox36.UseVisualStyleBackColor = True
+        Me.ChkT36.AutoSize = True
+        Me.ChkT36.Location = New System.Drawing.Point(286, 454)
+        Me.ChkT36.Name = "ChkT36"
+        Me.ChkT36.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT36.TabIndex = 109
+        Me.ChkT36.Tag = "0"
+        Me.ChkT36.UseVisualStyleBackColor = True
         '
-        'MCheckBox35
+        'ChkM35
         '
-        Me.MCheckBox35.AutoSize = True
-        Me.MCheckBox35.Location = New System.Drawing.Point(342, 434)
-        Me.MCheckBox35.Name = "ChkM35"
-        Me.MCheckBox35.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox35.TabIndex = 108
-        Me.MCheckBox35.Tag = "0"
-        Me.MCheckBox35.UseVisualStyleBackColor = True
-        Me.MCheckBox35.Visible = False
+        Me.ChkM35.AutoSize = True
+        Me.ChkM35.Location = New System.Drawing.Point(342, 434)
+        Me.ChkM35.Name = "ChkM35"
+        Me.ChkM35.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM35.TabIndex = 108
+        Me.ChkM35.Tag = "0"
+        Me.ChkM35.UseVisualStyleBackColor = True
+        Me.ChkM35.Visible = False
         '
-        'TCheckBox35
+        'ChkT35
         '
-        Me.TCheckBox35.AutoSize = True
-        Me.TCheckBox35.Location = New System.Drawing.Point(286, 434)
-        Me.TCheckBox35.Name = "ChkT35"
-        Me.TCheckBox35.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox35.TabIndex = 106
-        Me.TCheckBox35.Tag = "0"
-        Me.TCheckBox35.UseVisualStyleBackColor = True
+        Me.ChkT35.AutoSize = True
+        Me.ChkT35.Location = New System.Drawing.Point(286, 434)
+        Me.ChkT35.Name = "ChkT35"
+        Me.ChkT35.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT35.TabIndex = 106
+        Me.ChkT35.Tag = "0"
+        Me.ChkT35.UseVisualStyleBackColor = True
         '
-        'MCheckBox34
+        'ChkM34
         '
-        Me.MCheckBox34.AutoSize = True
-        Me.MCheckBox34.Location = New System.Drawing.Point(342, 414)
-        Me.MCheckBox34.Name = "ChkM34"
-        Me.MCheckBox34.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox34.TabIndex = 105
-        Me.MCheckBox34.Tag = "0"
-        Me.MCheckBox34.UseVisualStyleBackColor = True
-        Me.MCheckBox34.Visible = False
+        Me.ChkM34.AutoSize = True
+        Me.ChkM34.Location = New System.Drawing.Point(342, 414)
+        Me.ChkM34.Name = "ChkM34"
+        Me.ChkM34.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM34.TabIndex = 105
+        Me.ChkM34.Tag = "0"
+        Me.ChkM34.UseVisualStyleBackColor = True
+        Me.ChkM34.Visible = False
         '
-        'TCheckBox34
+        'ChkT34
         '
-        Me.TCheckBox34.AutoSize = True
-        Me.TCheckBox34.Location = New System.Drawing.Point(286, 414)
-        Me.TCheckBox34.Name = "ChkT34"
-        Me.TCheckBox34.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox34.TabIndex = 103
-        Me.TCheckBox34.Tag = "0"
-        Me.TCheckBox34.UseVisualStyleBackColor = True
+        Me.ChkT34.AutoSize = True
+        Me.ChkT34.Location = New System.Drawing.Point(286, 414)
+        Me.ChkT34.Name = "ChkT34"
+        Me.ChkT34.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT34.TabIndex = 103
+        Me.ChkT34.Tag = "0"
+        Me.ChkT34.UseVisualStyleBackColor = True
         '
-        'MCheckBox33
+        'ChkM33
         '
-        Me.MCheckBox33.AutoSize = True
-        Me.MCheckBox33.Location = New System.Drawing.Point(342, 394)
-        Me.MCheckBox33.Name = "ChkM33"
-        Me.MCheckBox33.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox33.TabIndex = 102
-        Me.MCheckBox33.Tag = "0"
-        Me.MCheckBox33.UseVisualStyleBackColor = True
-        Me.MCheckBox33.Visible = False
+        Me.ChkM33.AutoSize = True
+        Me.ChkM33.Location = New System.Drawing.Point(342, 394)
+        Me.ChkM33.Name = "ChkM33"
+        Me.ChkM33.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM33.TabIndex = 102
+        Me.ChkM33.Tag = "0"
+        Me.ChkM33.UseVisualStyleBackColor = True
+        Me.ChkM33.Visible = False
         '
-        'TCheckBox33
+        'ChkT33
         '
-        Me.TCheckBox33.AutoSize = True
-        Me.TCheckBox33.Location = New System.Drawing.Point(286, 394)
-        Me.TCheckBox33.Name = "ChkT33"
-        Me.TCheckBox33.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox33.TabIndex = 100
-        Me.TCheckBox33.Tag = "0"
-        Me.TCheckBox33.UseVisualStyleBackColor = True
+        Me.ChkT33.AutoSize = True
+        Me.ChkT33.Location = New System.Drawing.Point(286, 394)
+        Me.ChkT33.Name = "ChkT33"
+        Me.ChkT33.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT33.TabIndex = 100
+        Me.ChkT33.Tag = "0"
+        Me.ChkT33.UseVisualStyleBackColor = True
         '
-        'MCheckBox32
+        'ChkM32
         '
-        Me.MCheckBox32.AutoSize = True
-        Me.MCheckBox32.Location = New System.Drawing.Point(342, 368)
-        Me.MCheckBox32.Name = "ChkM32"
-        Me.MCheckBox32.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox32.TabIndex = 99
-        Me.MCheckBox32.Tag = "0"
-        Me.MCheckBox32.UseVisualStyleBackColor = True
+        Me.ChkM32.AutoSize = True
+        Me.ChkM32.Location = New System.Drawing.Point(342, 368)
+        Me.ChkM32.Name = "ChkM32"
+        Me.ChkM32.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM32.TabIndex = 99
+        Me.ChkM32.Tag = "0"
+        Me.ChkM32.UseVisualStyleBackColor = True
         '
-        'TCheckBox32
+        'ChkT32
         '
-        Me.TCheckBox32.AutoSize = True
-        Me.TCheckBox32.Location = New System.Drawing.Point(286, 368)
-        Me.TCheckBox32.Name = "ChkT32"
-        Me.TCheckBox32.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox32.TabIndex = 97
-        Me.TCheckBox32.Tag = "0"
-        Me.TCheckBox32.UseVisualStyleBackColor = True
+        Me.ChkT32.AutoSize = True
+        Me.ChkT32.Location = New System.Drawing.Point(286, 368)
+        Me.ChkT32.Name = "ChkT32"
+        Me.ChkT32.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT32.TabIndex = 97
+        Me.ChkT32.Tag = "0"
+        Me.ChkT32.UseVisualStyleBackColor = True
         '
-        'MCheckBox31
+        'ChkM31
         '
-        Me.MCheckBox31.AutoSize = True
-        Me.MCheckBox31.Location = New System.Drawing.Point(342, 348)
-        Me.MCheckBox31.Name = "ChkM31"
-        Me.MCheckBox31.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox31.TabIndex = 96
-        Me.MCheckBox31.Tag = "0"
-        Me.MCheckBox31.UseVisualStyleBackColor = True
-        Me.MCheckBox31.Visible = False
+        Me.ChkM31.AutoSize = True
+        Me.ChkM31.Location = New System.Drawing.Point(342, 348)
+        Me.ChkM31.Name = "ChkM31"
+        Me.ChkM31.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM31.TabIndex = 96
+        Me.ChkM31.Tag = "0"
+        Me.ChkM31.UseVisualStyleBackColor = True
+        Me.ChkM31.Visible = False
         '
-        'TCheckBox31
+        'ChkT31
         '
-        Me.TCheckBox31.AutoSize = True
-        Me.TCheckBox31.Location = New System.Drawing.Point(286, 348)
-        Me.TCheckBox31.Name = "ChkT31"
-        Me.TCheckBox31.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox31.TabIndex = 94
-        Me.TCheckBox31.Tag = "0"
-        Me.TCheckBox31.UseVisualStyleBackColor = True
+        Me.ChkT31.AutoSize = True
+        Me.ChkT31.Location = New System.Drawing.Point(286, 348)
+        Me.ChkT31.Name = "ChkT31"
+        Me.ChkT31.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT31.TabIndex = 94
+        Me.ChkT31.Tag = "0"
+        Me.ChkT31.UseVisualStyleBackColor = True
         '
-        'MCheckBox30
+        'ChkM30
         '
-        Me.MCheckBox30.AutoSize = True
-        Me.MCheckBox30.Location = New System.Drawing.Point(342, 328)
-        Me.MCheckBox30.Name = "ChkM30"
-        Me.MCheckBox30.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox30.TabIndex = 93
-        Me.MCheckBox30.Tag = "0"
-        Me.MCheckBox30.UseVisualStyleBackColor = True
-        Me.MCheckBox30.Visible = False
+        Me.ChkM30.AutoSize = True
+        Me.ChkM30.Location = New System.Drawing.Point(342, 328)
+        Me.ChkM30.Name = "ChkM30"
+        Me.ChkM30.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM30.TabIndex = 93
+        Me.ChkM30.Tag = "0"
+        Me.ChkM30.UseVisualStyleBackColor = True
+        Me.ChkM30.Visible = False
         '
-        'TCheckBox30
+        'ChkT30
         '
-        Me.TCheckBox30.AutoSize = True
-        Me.TCheckBox30.Location = New System.Drawing.Point(286, 328)
-        Me.TCheckBox30.Name = "ChkT30"
-        Me.TCheckBox30.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox30.TabIndex = 91
-        Me.TCheckBox30.Tag = "0"
-        Me.TCheckBox30.UseVisualStyleBackColor = True
+        Me.ChkT30.AutoSize = True
+        Me.ChkT30.Location = New System.Drawing.Point(286, 328)
+        Me.ChkT30.Name = "ChkT30"
+        Me.ChkT30.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT30.TabIndex = 91
+        Me.ChkT30.Tag = "0"
+        Me.ChkT30.UseVisualStyleBackColor = True
         '
-        'MCheckBox29
+        'ChkM29
         '
-        Me.MCheckBox29.AutoSize = True
-        Me.MCheckBox29.Location = New System.Drawing.Point(342, 308)
-        Me.MCheckBox29.Name = "ChkM29"
-        Me.MCheckBox29.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox29.TabIndex = 90
-        Me.MCheckBox29.Tag = "0"
-        Me.MCheckBox29.UseVisualStyleBackColor = True
-        Me.MCheckBox29.Visible = False
+        Me.ChkM29.AutoSize = True
+        Me.ChkM29.Location = New System.Drawing.Point(342, 308)
+        Me.ChkM29.Name = "ChkM29"
+        Me.ChkM29.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM29.TabIndex = 90
+        Me.ChkM29.Tag = "0"
+        Me.ChkM29.UseVisualStyleBackColor = True
+        Me.ChkM29.Visible = False
         '
-        'TCheckBox29
+        'ChkT29
         '
-        Me.TCheckBox29.AutoSize = True
-        Me.TCheckBox29.Location = New System.Drawing.Point(286, 308)
-        Me.TCheckBox29.Name = "ChkT29"
-        Me.TCheckBox29.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox29.TabIndex = 88
-        Me.TCheckBox29.Tag = "0"
-        Me.TCheckBox29.UseVisualStyleBackColor = True
+        Me.ChkT29.AutoSize = True
+        Me.ChkT29.Location = New System.Drawing.Point(286, 308)
+        Me.ChkT29.Name = "ChkT29"
+        Me.ChkT29.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT29.TabIndex = 88
+        Me.ChkT29.Tag = "0"
+        Me.ChkT29.UseVisualStyleBackColor = True
         '
         'CheckBox28
         '
@@ -222,921 +222,921 @@ Partial Class FrmH1280QFA_変更
         Me.CheckBox28.UseVisualStyleBackColor = True
         Me.CheckBox28.Visible = False
         '
-        'TCheckBox28
-        '
-        Me.TCheckBox28.AutoSize = True
-        Me.TCheckBox28.Location = New System.Drawing.Point(286, 288)
-        Me.TCheckBox28.Name = "ChkT28"
-        Me.TCheckBox28.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox28.TabIndex = 85
-        Me.TCheckBox28.Tag = "0"
-        Me.TCheckBox28.UseVisualStyleBackColor = True
-        '
-        'MCheckBox27
-        '
-        Me.MCheckBox27.AutoSize = True
-        Me.MCheckBox27.Location = New System.Drawing.Point(342, 268)
-        Me.MCheckBox27.Name = "ChkM27"
-        Me.MCheckBox27.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox27.TabIndex = 84
-        Me.MCheckBox27.Tag = "0"
-        Me.MCheckBox27.UseVisualStyleBackColor = True
-        '
-        'TCheckBox27
-        '
-        Me.TCheckBox27.AutoSize = True
-        Me.TCheckBox27.Location = New System.Drawing.Point(286, 268)
-        Me.TCheckBox27.Name = "ChkT27"
-        Me.TCheckBox27.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox27.TabIndex = 82
-        Me.TCheckBox27.Tag = "0"
-        Me.TCheckBox27.UseVisualStyleBackColor = True
-        '
-        'MCheckBox26
-        '
-        Me.MCheckBox26.AutoSize = True
-        Me.MCheckBox26.Location = New System.Drawing.Point(342, 248)
-        Me.MCheckBox26.Name = "ChkM26"
-        Me.MCheckBox26.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox26.TabIndex = 81
-        Me.MCheckBox26.Tag = "0"
-        Me.MCheckBox26.UseVisualStyleBackColor = True
-        Me.MCheckBox26.Visible = False
-        '
-        'TCheckBox26
-        '
-        Me.TCheckBox26.AutoSize = True
-        Me.TCheckBox26.Location = New System.Drawing.Point(286, 248)
-        Me.TCheckBox26.Name = "ChkT26"
-        Me.TCheckBox26.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox26.TabIndex = 79
-        Me.TCheckBox26.Tag = "0"
-        Me.TCheckBox26.UseVisualStyleBackColor = True
-        '
-        'MCheckBox25
-        '
-        Me.MCheckBox25.AutoSize = True
-        Me.MCheckBox25.Location = New System.Drawing.Point(342, 228)
-        Me.MCheckBox25.Name = "ChkM25"
-        Me.MCheckBox25.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox25.TabIndex = 78
-        Me.MCheckBox25.Tag = "0"
-        Me.MCheckBox25.UseVisualStyleBackColor = True
-        '
-        'TCheckBox25
-        '
-        Me.TCheckBox25.AutoSize = True
-        Me.TCheckBox25.Location = New System.Drawing.Point(286, 228)
-        Me.TCheckBox25.Name = "ChkT25"
-        Me.TCheckBox25.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox25.TabIndex = 76
-        Me.TCheckBox25.Tag = "0"
-        Me.TCheckBox25.UseVisualStyleBackColor = True
-        '
-        'MCheckBox24
-        '
-        Me.MCheckBox24.AutoSize = True
-        Me.MCheckBox24.Location = New System.Drawing.Point(342, 208)
-        Me.MCheckBox24.Name = "ChkM24"
-        Me.MCheckBox24.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox24.TabIndex = 75
-        Me.MCheckBox24.Tag = "0"
-        Me.MCheckBox24.UseVisualStyleBackColor = True
-        '
-        'TCheckBox24
-        '
-        Me.TCheckBox24.AutoSize = True
-        Me.TCheckBox24.Location = New System.Drawing.Point(286, 208)
-        Me.TCheckBox24.Name = "ChkT24"
-        Me.TCheckBox24.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox24.TabIndex = 73
-        Me.TCheckBox24.Tag = "0"
-        Me.TCheckBox24.UseVisualStyleBackColor = True
-        '
-        'MCheckBox23
-        '
-        Me.MCheckBox23.AutoSize = True
-        Me.MCheckBox23.Location = New System.Drawing.Point(342, 188)
-        Me.MCheckBox23.Name = "ChkM23"
-        Me.MCheckBox23.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox23.TabIndex = 72
-        Me.MCheckBox23.Tag = "0"
-        Me.MCheckBox23.UseVisualStyleBackColor = True
-        Me.MCheckBox23.Visible = False
-        '
-        'TCheckBox23
-        '
-        Me.TCheckBox23.AutoSize = True
-        Me.TCheckBox23.Location = New System.Drawing.Point(286, 188)
-        Me.TCheckBox23.Name = "ChkT23"
-        Me.TCheckBox23.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox23.TabIndex = 70
-        Me.TCheckBox23.Tag = "0"
-        Me.TCheckBox23.UseVisualStyleBackColor = True
-        '
-        'MCheckBox22
-        '
-        Me.MCheckBox22.AutoSize = True
-        Me.MCheckBox22.Location = New System.Drawing.Point(146, 614)
-        Me.MCheckBox22.Name = "ChkM22"
-        Me.MCheckBox22.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox22.TabIndex = 69
-        Me.MCheckBox22.Tag = "0"
-        Me.MCheckBox22.UseVisualStyleBackColor = True
-        Me.MCheckBox22.Visible = False
-        '
-        'TCheckBox22
-        '
-        Me.TCheckBox22.AutoSize = True
-        Me.TCheckBox22.Location = New System.Drawing.Point(88, 614)
-        Me.TCheckBox22.Name = "ChkT22"
-        Me.TCheckBox22.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox22.TabIndex = 67
-        Me.TCheckBox22.Tag = "0"
-        Me.TCheckBox22.UseVisualStyleBackColor = True
-        '
-        'MCheckBox60
-        '
-        Me.MCheckBox60.AutoSize = True
-        Me.MCheckBox60.Location = New System.Drawing.Point(544, 494)
-        Me.MCheckBox60.Name = "ChkM60"
-        Me.MCheckBox60.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox60.TabIndex = 183
-        Me.MCheckBox60.Tag = "0"
-        Me.MCheckBox60.UseVisualStyleBackColor = True
-        Me.MCheckBox60.Visible = False
-        '
-        'TCheckBox60
-        '
-        Me.TCheckBox60.AutoSize = True
-        Me.TCheckBox60.Location = New System.Drawing.Point(488, 494)
-        Me.TCheckBox60.Name = "ChkT60"
-        Me.TCheckBox60.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox60.TabIndex = 181
-        Me.TCheckBox60.Tag = "0"
-        Me.TCheckBox60.UseVisualStyleBackColor = True
-        '
-        'MCheckBox59
-        '
-        Me.MCheckBox59.AutoSize = True
-        Me.MCheckBox59.Location = New System.Drawing.Point(544, 474)
-        Me.MCheckBox59.Name = "ChkM59"
-        Me.MCheckBox59.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox59.TabIndex = 180
-        Me.MCheckBox59.Tag = "0"
-        Me.MCheckBox59.UseVisualStyleBackColor = True
-        '
-        'TCheckBox59
-        '
-        Me.TCheckBox59.AutoSize = True
-        Me.TCheckBox59.Location = New System.Drawing.Point(488, 474)
-        Me.TCheckBox59.Name = "ChkT59"
-        Me.TCheckBox59.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox59.TabIndex = 178
-        Me.TCheckBox59.Tag = "0"
-        Me.TCheckBox59.UseVisualStyleBackColor = True
-        '
-        'MCheckBox58
-        '
-        Me.MCheckBox58.AutoSize = True
-        Me.MCheckBox58.Location = New System.Drawing.Point(544, 454)
-        Me.MCheckBox58.Name = "ChkM58"
-        Me.MCheckBox58.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox58.TabIndex = 177
-        Me.MCheckBox58.Tag = "0"
-        Me.MCheckBox58.UseVisualStyleBackColor = True
-        '
-        'TCheckBox58
-        '
-        Me.TCheckBox58.AutoSize = True
-        Me.TCheckBox58.Location = New System.Drawing.Point(488, 454)
-        Me.TCheckBox58.Name = "ChkT58"
-        Me.TCheckBox58.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox58.TabIndex = 175
-        Me.TCheckBox58.Tag = "0"
-        Me.TCheckBox58.UseVisualStyleBackColor = True
-        '
-        'MCheckBox57
-        '
-        Me.MCheckBox57.AutoSize = True
-        Me.MCheckBox57.Location = New System.Drawing.Point(544, 434)
-        Me.MCheckBox57.Name = "ChkM57"
-        Me.MCheckBox57.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox57.TabIndex = 174
-        Me.MCheckBox57.Tag = "0"
-        Me.MCheckBox57.UseVisualStyleBackColor = True
-        '
-        'TCheckBox57
-        '
-        Me.TCheckBox57.AutoSize = True
-        Me.TCheckBox57.Location = New System.Drawing.Point(488, 434)
-        Me.TCheckBox57.Name = "ChkT57"
-        Me.TCheckBox57.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox57.TabIndex = 172
-        Me.TCheckBox57.Tag = "0"
-        Me.TCheckBox57.UseVisualStyleBackColor = True
-        '
-        'MCheckBox56
-        '
-        Me.MCheckBox56.AutoSize = True
-        Me.MCheckBox56.Location = New System.Drawing.Point(544, 414)
-        Me.MCheckBox56.Name = "ChkM56"
-        Me.MCheckBox56.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox56.TabIndex = 171
-        Me.MCheckBox56.Tag = "0"
-        Me.MCheckBox56.UseVisualStyleBackColor = True
-        '
-        'TCheckBox56
-        '
-        Me.TCheckBox56.AutoSize = True
-        Me.TCheckBox56.Location = New System.Drawing.Point(488, 414)
-        Me.TCheckBox56.Name = "ChkT56"
-        Me.TCheckBox56.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox56.TabIndex = 169
-        Me.TCheckBox56.Tag = "0"
-        Me.TCheckBox56.UseVisualStyleBackColor = True
-        '
-        'MCheckBox55
-        '
-        Me.MCheckBox55.AutoSize = True
-        Me.MCheckBox55.Location = New System.Drawing.Point(544, 394)
-        Me.MCheckBox55.Name = "ChkM55"
-        Me.MCheckBox55.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox55.TabIndex = 168
-        Me.MCheckBox55.Tag = "0"
-        Me.MCheckBox55.UseVisualStyleBackColor = True
-        '
-        'TCheckBox55
-        '
-        Me.TCheckBox55.AutoSize = True
-        Me.TCheckBox55.Location = New System.Drawing.Point(488, 394)
-        Me.TCheckBox55.Name = "ChkT55"
-        Me.TCheckBox55.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox55.TabIndex = 166
-        Me.TCheckBox55.Tag = "0"
-        Me.TCheckBox55.UseVisualStyleBackColor = True
-        '
-        'MCheckBox54
-        '
-        Me.MCheckBox54.AutoSize = True
-        Me.MCheckBox54.Location = New System.Drawing.Point(544, 368)
-        Me.MCheckBox54.Name = "ChkM54"
-        Me.MCheckBox54.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox54.TabIndex = 165
-        Me.MCheckBox54.Tag = "0"
-        Me.MCheckBox54.UseVisualStyleBackColor = True
-        '
-        'TCheckBox54
-        '
-        Me.TCheckBox54.AutoSize = True
-        Me.TCheckBox54.Location = New System.Drawing.Point(488, 366)
-        Me.TCheckBox54.Name = "ChkT54"
-        Me.TCheckBox54.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox54.TabIndex = 163
-        Me.TCheckBox54.Tag = "0"
-        Me.TCheckBox54.UseVisualStyleBackColor = True
-        '
-        'MCheckBox53
-        '
-        Me.MCheckBox53.AutoSize = True
-        Me.MCheckBox53.Location = New System.Drawing.Point(544, 348)
-        Me.MCheckBox53.Name = "ChkM53"
-        Me.MCheckBox53.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox53.TabIndex = 162
-        Me.MCheckBox53.Tag = "0"
-        Me.MCheckBox53.UseVisualStyleBackColor = True
-        Me.MCheckBox53.Visible = False
-        '
-        'TCheckBox53
-        '
-        Me.TCheckBox53.AutoSize = True
-        Me.TCheckBox53.Location = New System.Drawing.Point(488, 348)
-        Me.TCheckBox53.Name = "ChkT53"
-        Me.TCheckBox53.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox53.TabIndex = 160
-        Me.TCheckBox53.Tag = "0"
-        Me.TCheckBox53.UseVisualStyleBackColor = True
-        '
-        'MCheckBox52
-        '
-        Me.MCheckBox52.AutoSize = True
-        Me.MCheckBox52.Location = New System.Drawing.Point(544, 328)
-        Me.MCheckBox52.Name = "ChkM52"
-        Me.MCheckBox52.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox52.TabIndex = 159
-        Me.MCheckBox52.Tag = "0"
-        Me.MCheckBox52.UseVisualStyleBackColor = True
-        Me.MCheckBox52.Visible = False
-        '
-        'TCheckBox52
-        '
-        Me.TCheckBox52.AutoSize = True
-        Me.TCheckBox52.Location = New System.Drawing.Point(488, 328)
-        Me.TCheckBox52.Name = "ChkT52"
-        Me.TCheckBox52.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox52.TabIndex = 157
-        Me.TCheckBox52.Tag = "0"
-        Me.TCheckBox52.UseVisualStyleBackColor = True
-        '
-        'MCheckBox51
-        '
-        Me.MCheckBox51.AutoSize = True
-        Me.MCheckBox51.Location = New System.Drawing.Point(544, 308)
-        Me.MCheckBox51.Name = "ChkM51"
-        Me.MCheckBox51.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox51.TabIndex = 156
-        Me.MCheckBox51.Tag = "0"
-        Me.MCheckBox51.UseVisualStyleBackColor = True
-        Me.MCheckBox51.Visible = False
-        '
-        'TCheckBox51
-        '
-        Me.TCheckBox51.AutoSize = True
-        Me.TCheckBox51.Location = New System.Drawing.Point(488, 308)
-        Me.TCheckBox51.Name = "ChkT51"
-        Me.TCheckBox51.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox51.TabIndex = 154
-        Me.TCheckBox51.Tag = "0"
-        Me.TCheckBox51.UseVisualStyleBackColor = True
-        '
-        'MCheckBox50
-        '
-        Me.MCheckBox50.AutoSize = True
-        Me.MCheckBox50.Location = New System.Drawing.Point(544, 288)
-        Me.MCheckBox50.Name = "ChkM50"
-        Me.MCheckBox50.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox50.TabIndex = 153
-        Me.MCheckBox50.Tag = "0"
-        Me.MCheckBox50.UseVisualStyleBackColor = True
-        Me.MCheckBox50.Visible = False
-        '
-        'TCheckBox50
-        '
-        Me.TCheckBox50.AutoSize = True
-        Me.TCheckBox50.Location = New System.Drawing.Point(488, 288)
-        Me.TCheckBox50.Name = "ChkT50"
-        Me.TCheckBox50.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox50.TabIndex = 151
-        Me.TCheckBox50.Tag = "0"
-        Me.TCheckBox50.UseVisualStyleBackColor = True
-        '
-        'MCheckBox49
-        '
-        Me.MCheckBox49.AutoSize = True
-        Me.MCheckBox49.Location = New System.Drawing.Point(544, 268)
-        Me.MCheckBox49.Name = "ChkM49"
-        Me.MCheckBox49.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox49.TabIndex = 150
-        Me.MCheckBox49.Tag = "0"
-        Me.MCheckBox49.UseVisualStyleBackColor = True
-        Me.MCheckBox49.Visible = False
-        '
-        'TCheckBox49
-        '
-        Me.TCheckBox49.AutoSize = True
-        Me.TCheckBox49.Location = New System.Drawing.Point(488, 268)
-        Me.TCheckBox49.Name = "ChkT49"
-        Me.TCheckBox49.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox49.TabIndex = 148
-        Me.TCheckBox49.Tag = "0"
-        Me.TCheckBox49.UseVisualStyleBackColor = True
-        '
-        'MCheckBox48
-        '
-        Me.MCheckBox48.AutoSize = True
-        Me.MCheckBox48.Location = New System.Drawing.Point(544, 248)
-        Me.MCheckBox48.Name = "ChkM48"
-        Me.MCheckBox48.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox48.TabIndex = 147
-        Me.MCheckBox48.Tag = "0"
-        Me.MCheckBox48.UseVisualStyleBackColor = True
-        Me.MCheckBox48.Visible = False
-        '
-        'TCheckBox48
-        '
-        Me.TCheckBox48.AutoSize = True
-        Me.TCheckBox48.Location = New System.Drawing.Point(488, 248)
-        Me.TCheckBox48.Name = "ChkT48"
-        Me.TCheckBox48.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox48.TabIndex = 145
-        Me.TCheckBox48.Tag = "0"
-        Me.TCheckBox48.UseVisualStyleBackColor = True
-        '
-        'MCheckBox47
-        '
-        Me.MCheckBox47.AutoSize = True
-        Me.MCheckBox47.Location = New System.Drawing.Point(544, 228)
-        Me.MCheckBox47.Name = "ChkM47"
-        Me.MCheckBox47.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox47.TabIndex = 144
-        Me.MCheckBox47.Tag = "0"
-        Me.MCheckBox47.UseVisualStyleBackColor = True
-        Me.MCheckBox47.Visible = False
-        '
-        'TCheckBox47
-        '
-        Me.TCheckBox47.AutoSize = True
-        Me.TCheckBox47.Location = New System.Drawing.Point(488, 228)
-        Me.TCheckBox47.Name = "ChkT47"
-        Me.TCheckBox47.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox47.TabIndex = 142
-        Me.TCheckBox47.Tag = "0"
-        Me.TCheckBox47.UseVisualStyleBackColor = True
-        '
-        'MCheckBox46
-        '
-        Me.MCheckBox46.AutoSize = True
-        Me.MCheckBox46.Location = New System.Drawing.Point(544, 208)
-        Me.MCheckBox46.Name = "ChkM46"
-        Me.MCheckBox46.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox46.TabIndex = 141
-        Me.MCheckBox46.Tag = "0"
-        Me.MCheckBox46.UseVisualStyleBackColor = True
-        '
-        'TCheckBox46
-        '
-        Me.TCheckBox46.AutoSize = True
-        Me.TCheckBox46.Location = New System.Drawing.Point(488, 208)
-        Me.TCheckBox46.Name = "ChkT46"
-        Me.TCheckBox46.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox46.TabIndex = 139
-        Me.TCheckBox46.Tag = "0"
-        Me.TCheckBox46.UseVisualStyleBackColor = True
-        '
-        'MCheckBox45
-        '
-        Me.MCheckBox45.AutoSize = True
-        Me.MCheckBox45.Location = New System.Drawing.Point(544, 188)
-        Me.MCheckBox45.Name = "ChkM45"
-        Me.MCheckBox45.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox45.TabIndex = 138
-        Me.MCheckBox45.Tag = "0"
-        Me.MCheckBox45.UseVisualStyleBackColor = True
-        Me.MCheckBox45.Visible = False
-        '
-        'TCheckBox45
-        '
-        Me.TCheckBox45.AutoSize = True
-        Me.TCheckBox45.Location = New System.Drawing.Point(488, 188)
-        Me.TCheckBox45.Name = "ChkT45"
-        Me.TCheckBox45.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox45.TabIndex = 136
-        Me.TCheckBox45.Tag = "0"
-        Me.TCheckBox45.UseVisualStyleBackColor = True
-        '
-        'MCheckBox44
-        '
-        Me.MCheckBox44.AutoSize = True
-        Me.MCheckBox44.Location = New System.Drawing.Point(342, 614)
-        Me.MCheckBox44.Name = "ChkM44"
-        Me.MCheckBox44.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox44.TabIndex = 135
-        Me.MCheckBox44.Tag = "0"
-        Me.MCheckBox44.UseVisualStyleBackColor = True
-        Me.MCheckBox44.Visible = False
-        '
-        'TCheckBox44
-        '
-        Me.TCheckBox44.AutoSize = True
-        Me.TCheckBox44.Location = New System.Drawing.Point(286, 614)
-        Me.TCheckBox44.Name = "ChkT44"
-        Me.TCheckBox44.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox44.TabIndex = 133
-        Me.TCheckBox44.Tag = "0"
-        Me.TCheckBox44.UseVisualStyleBackColor = True
-        '
-        'MCheckBox43
-        '
-        Me.MCheckBox43.AutoSize = True
-        Me.MCheckBox43.Location = New System.Drawing.Point(342, 594)
-        Me.MCheckBox43.Name = "ChkM43"
-        Me.MCheckBox43.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox43.TabIndex = 132
-        Me.MCheckBox43.Tag = "0"
-        Me.MCheckBox43.UseVisualStyleBackColor = True
-        Me.MCheckBox43.Visible = False
-        '
-        'TCheckBox43
-        '
-        Me.TCheckBox43.AutoSize = True
-        Me.TCheckBox43.Location = New System.Drawing.Point(286, 594)
-        Me.TCheckBox43.Name = "ChkT43"
-        Me.TCheckBox43.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox43.TabIndex = 130
-        Me.TCheckBox43.Tag = "0"
-        Me.TCheckBox43.UseVisualStyleBackColor = True
-        '
-        'MCheckBox42
-        '
-        Me.MCheckBox42.AutoSize = True
-        Me.MCheckBox42.Location = New System.Drawing.Point(342, 574)
-        Me.MCheckBox42.Name = "ChkM42"
-        Me.MCheckBox42.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox42.TabIndex = 129
-        Me.MCheckBox42.Tag = "0"
-        Me.MCheckBox42.UseVisualStyleBackColor = True
-        Me.MCheckBox42.Visible = False
-        '
-        'TCheckBox42
-        '
-        Me.TCheckBox42.AutoSize = True
-        Me.TCheckBox42.Location = New System.Drawing.Point(286, 574)
-        Me.TCheckBox42.Name = "ChkT42"
-        Me.TCheckBox42.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox42.TabIndex = 127
-        Me.TCheckBox42.Tag = "0"
-        Me.TCheckBox42.UseVisualStyleBackColor = True
-        '
-        'MCheckBox80
-        '
-        Me.MCheckBox80.AutoSize = True
-        Me.MCheckBox80.Location = New System.Drawing.Point(748, 454)
-        Me.MCheckBox80.Name = "ChkM80"
-        Me.MCheckBox80.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox80.TabIndex = 244
-        Me.MCheckBox80.Tag = "0"
-        Me.MCheckBox80.UseVisualStyleBackColor = True
-        Me.MCheckBox80.Visible = False
-        '
-        'TCheckBox80
-        '
-        Me.TCheckBox80.AutoSize = True
-        Me.TCheckBox80.Location = New System.Drawing.Point(692, 454)
-        Me.TCheckBox80.Name = "ChkT80"
-        Me.TCheckBox80.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox80.TabIndex = 242
-        Me.TCheckBox80.Tag = "0"
-        Me.TCheckBox80.UseVisualStyleBackColor = True
-        '
-        'MCheckBox79
-        '
-        Me.MCheckBox79.AutoSize = True
-        Me.MCheckBox79.Location = New System.Drawing.Point(748, 434)
-        Me.MCheckBox79.Name = "ChkM79"
-        Me.MCheckBox79.Size = New System.Drawing.Size(15, 14)
-        Me.MCheckBox79.TabIndex = 241
-        Me.MCheckBox79.Tag = "0"
-        Me.MCheckBox79.UseVisualStyleBackColor = True
-        Me.MCheckBox79.Visible = False
-        '
-        'TCheckBox79
-        '
-        Me.TCheckBox79.AutoSize = True
-        Me.TCheckBox79.Location = New System.Drawing.Point(692, 434)
-        Me.TCheckBox79.Name = "ChkT79"
-        Me.TCheckBox79.Size = New System.Drawing.Size(15, 14)
-        Me.TCheckBox79.TabIndex = 239
-        Me.TCheckBox79.Tag = "0"
-        Me.TCheckBox79.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM78
-        '
-        Me.CheckBoxM78.AutoSize = True
-        Me.CheckBoxM78.Location = New System.Drawing.Point(748, 414)
-        Me.CheckBoxM78.Name = "ChkM78"
-        Me.CheckBoxM78.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM78.TabIndex = 238
-        Me.CheckBoxM78.Tag = "0"
-        Me.CheckBoxM78.UseVisualStyleBackColor = True
-        Me.CheckBoxM78.Visible = False
-        '
-        'CheckBoxT78
-        '
-        Me.CheckBoxT78.AutoSize = True
-        Me.CheckBoxT78.Location = New System.Drawing.Point(692, 414)
-        Me.CheckBoxT78.Name = "ChkT78"
-        Me.CheckBoxT78.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT78.TabIndex = 236
-        Me.CheckBoxT78.Tag = "0"
-        Me.CheckBoxT78.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM77
-        '
-        Me.CheckBoxM77.AutoSize = True
-        Me.CheckBoxM77.Location = New System.Drawing.Point(748, 394)
-        Me.CheckBoxM77.Name = "ChkM77"
-        Me.CheckBoxM77.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM77.TabIndex = 235
-        Me.CheckBoxM77.Tag = "0"
-        Me.CheckBoxM77.UseVisualStyleBackColor = True
-        Me.CheckBoxM77.Visible = False
-        '
-        'CheckBoxT77
-        '
-        Me.CheckBoxT77.AutoSize = True
-        Me.CheckBoxT77.Location = New System.Drawing.Point(692, 394)
-        Me.CheckBoxT77.Name = "ChkT77"
-        Me.CheckBoxT77.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT77.TabIndex = 233
-        Me.CheckBoxT77.Tag = "0"
-        Me.CheckBoxT77.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM76
-        '
-        Me.CheckBoxM76.AutoSize = True
-        Me.CheckBoxM76.Location = New System.Drawing.Point(748, 368)
-        Me.CheckBoxM76.Name = "ChkM76"
-        Me.CheckBoxM76.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM76.TabIndex = 232
-        Me.CheckBoxM76.Tag = "0"
-        Me.CheckBoxM76.UseVisualStyleBackColor = True
-        Me.CheckBoxM76.Visible = False
-        '
-        'CheckBoxT76
-        '
-        Me.CheckBoxT76.AutoSize = True
-        Me.CheckBoxT76.Location = New System.Drawing.Point(692, 368)
-        Me.CheckBoxT76.Name = "ChkT76"
-        Me.CheckBoxT76.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT76.TabIndex = 230
-        Me.CheckBoxT76.Tag = "0"
-        Me.CheckBoxT76.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM75
-        '
-        Me.CheckBoxM75.AutoSize = True
-        Me.CheckBoxM75.Location = New System.Drawing.Point(748, 348)
-        Me.CheckBoxM75.Name = "ChkM75"
-        Me.CheckBoxM75.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM75.TabIndex = 229
-        Me.CheckBoxM75.Tag = "0"
-        Me.CheckBoxM75.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT75
-        '
-        Me.CheckBoxT75.AutoSize = True
-        Me.CheckBoxT75.Location = New System.Drawing.Point(692, 348)
-        Me.CheckBoxT75.Name = "ChkT75"
-        Me.CheckBoxT75.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT75.TabIndex = 227
-        Me.CheckBoxT75.Tag = "0"
-        Me.CheckBoxT75.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM74
-        '
-        Me.CheckBoxM74.AutoSize = True
-        Me.CheckBoxM74.Location = New System.Drawing.Point(748, 328)
-        Me.CheckBoxM74.Name = "ChkM74"
-        Me.CheckBoxM74.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM74.TabIndex = 226
-        Me.CheckBoxM74.Tag = "0"
-        Me.CheckBoxM74.UseVisualStyleBackColor = True
-        Me.CheckBoxM74.Visible = False
-        '
-        'CheckBoxT74
-        '
-        Me.CheckBoxT74.AutoSize = True
-        Me.CheckBoxT74.Location = New System.Drawing.Point(692, 328)
-        Me.CheckBoxT74.Name = "ChkT74"
-        Me.CheckBoxT74.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT74.TabIndex = 224
-        Me.CheckBoxT74.Tag = "0"
-        Me.CheckBoxT74.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM73
-        '
-        Me.CheckBoxM73.AutoSize = True
-        Me.CheckBoxM73.Location = New System.Drawing.Point(748, 308)
-        Me.CheckBoxM73.Name = "ChkM73"
-        Me.CheckBoxM73.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM73.TabIndex = 223
-        Me.CheckBoxM73.Tag = "0"
-        Me.CheckBoxM73.UseVisualStyleBackColor = True
-        Me.CheckBoxM73.Visible = False
-        '
-        'CheckBoxT73
-        '
-        Me.CheckBoxT73.AutoSize = True
-        Me.CheckBoxT73.Location = New System.Drawing.Point(692, 308)
-        Me.CheckBoxT73.Name = "ChkT73"
-        Me.CheckBoxT73.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT73.TabIndex = 221
-        Me.CheckBoxT73.Tag = "0"
-        Me.CheckBoxT73.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM72
-        '
-        Me.CheckBoxM72.AutoSize = True
-        Me.CheckBoxM72.Location = New System.Drawing.Point(748, 288)
-        Me.CheckBoxM72.Name = "ChkM72"
-        Me.CheckBoxM72.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM72.TabIndex = 220
-        Me.CheckBoxM72.Tag = "0"
-        Me.CheckBoxM72.UseVisualStyleBackColor = True
-        Me.CheckBoxM72.Visible = False
-        '
-        'CheckBoxT72
-        '
-        Me.CheckBoxT72.AutoSize = True
-        Me.CheckBoxT72.Location = New System.Drawing.Point(692, 288)
-        Me.CheckBoxT72.Name = "ChkT72"
-        Me.CheckBoxT72.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT72.TabIndex = 218
-        Me.CheckBoxT72.Tag = "0"
-        Me.CheckBoxT72.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM71
-        '
-        Me.CheckBoxM71.AutoSize = True
-        Me.CheckBoxM71.Location = New System.Drawing.Point(748, 268)
-        Me.CheckBoxM71.Name = "ChkM71"
-        Me.CheckBoxM71.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM71.TabIndex = 217
-        Me.CheckBoxM71.Tag = "0"
-        Me.CheckBoxM71.UseVisualStyleBackColor = True
-        Me.CheckBoxM71.Visible = False
-        '
-        'CheckBoxT71
-        '
-        Me.CheckBoxT71.AutoSize = True
-        Me.CheckBoxT71.Location = New System.Drawing.Point(692, 268)
-        Me.CheckBoxT71.Name = "ChkT71"
-        Me.CheckBoxT71.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT71.TabIndex = 215
-        Me.CheckBoxT71.Tag = "0"
-        Me.CheckBoxT71.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM70
-        '
-        Me.CheckBoxM70.AutoSize = True
-        Me.CheckBoxM70.Location = New System.Drawing.Point(748, 248)
-        Me.CheckBoxM70.Name = "ChkM70"
-        Me.CheckBoxM70.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM70.TabIndex = 214
-        Me.CheckBoxM70.Tag = "0"
-        Me.CheckBoxM70.UseVisualStyleBackColor = True
-        Me.CheckBoxM70.Visible = False
-        '
-        'CheckBoxT70
-        '
-        Me.CheckBoxT70.AutoSize = True
-        Me.CheckBoxT70.Location = New System.Drawing.Point(692, 248)
-        Me.CheckBoxT70.Name = "ChkT70"
-        Me.CheckBoxT70.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT70.TabIndex = 212
-        Me.CheckBoxT70.Tag = "0"
-        Me.CheckBoxT70.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM69
-        '
-        Me.CheckBoxM69.AutoSize = True
-        Me.CheckBoxM69.Location = New System.Drawing.Point(748, 228)
-        Me.CheckBoxM69.Name = "ChkM69"
-        Me.CheckBoxM69.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM69.TabIndex = 211
-        Me.CheckBoxM69.Tag = "0"
-        Me.CheckBoxM69.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT69
-        '
-        Me.CheckBoxT69.AutoSize = True
-        Me.CheckBoxT69.Location = New System.Drawing.Point(692, 228)
-        Me.CheckBoxT69.Name = "ChkT69"
-        Me.CheckBoxT69.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT69.TabIndex = 209
-        Me.CheckBoxT69.Tag = "0"
-        Me.CheckBoxT69.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM68
-        '
-        Me.CheckBoxM68.AutoSize = True
-        Me.CheckBoxM68.Location = New System.Drawing.Point(748, 208)
-        Me.CheckBoxM68.Name = "ChkM68"
-        Me.CheckBoxM68.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM68.TabIndex = 208
-        Me.CheckBoxM68.Tag = "0"
-        Me.CheckBoxM68.UseVisualStyleBackColor = True
-        Me.CheckBoxM68.Visible = False
-        '
-        'CheckBoxT68
-        '
-        Me.CheckBoxT68.AutoSize = True
-        Me.CheckBoxT68.Location = New System.Drawing.Point(692, 208)
-        Me.CheckBoxT68.Name = "ChkT68"
-        Me.CheckBoxT68.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT68.TabIndex = 206
-        Me.CheckBoxT68.Tag = "0"
-        Me.CheckBoxT68.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM67
-        '
-        Me.CheckBoxM67.AutoSize = True
-        Me.CheckBoxM67.Location = New System.Drawing.Point(748, 188)
-        Me.CheckBoxM67.Name = "ChkM67"
-        Me.CheckBoxM67.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM67.TabIndex = 205
-        Me.CheckBoxM67.Tag = "0"
-        Me.CheckBoxM67.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT67
-        '
-        Me.CheckBoxT67.AutoSize = True
-        Me.CheckBoxT67.Location = New System.Drawing.Point(692, 188)
-        Me.CheckBoxT67.Name = "ChkT67"
-        Me.CheckBoxT67.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT67.TabIndex = 203
-        Me.CheckBoxT67.Tag = "0"
-        Me.CheckBoxT67.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM66
-        '
-        Me.CheckBoxM66.AutoSize = True
-        Me.CheckBoxM66.Location = New System.Drawing.Point(544, 614)
-        Me.CheckBoxM66.Name = "ChkM66"
-        Me.CheckBoxM66.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM66.TabIndex = 202
-        Me.CheckBoxM66.Tag = "0"
-        Me.CheckBoxM66.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT66
-        '
-        Me.CheckBoxT66.AutoSize = True
-        Me.CheckBoxT66.Location = New System.Drawing.Point(488, 614)
-        Me.CheckBoxT66.Name = "ChkT66"
-        Me.CheckBoxT66.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT66.TabIndex = 200
-        Me.CheckBoxT66.Tag = "0"
-        Me.CheckBoxT66.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM65
-        '
-        Me.CheckBoxM65.AutoSize = True
-        Me.CheckBoxM65.Location = New System.Drawing.Point(544, 594)
-        Me.CheckBoxM65.Name = "ChkM65"
-        Me.CheckBoxM65.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM65.TabIndex = 199
-        Me.CheckBoxM65.Tag = "0"
-        Me.CheckBoxM65.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT65
-        '
-        Me.CheckBoxT65.AutoSize = True
-        Me.CheckBoxT65.Location = New System.Drawing.Point(488, 594)
-        Me.CheckBoxT65.Name = "ChkT65"
-        Me.CheckBoxT65.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT65.TabIndex = 197
-        Me.CheckBoxT65.Tag = "0"
-        Me.CheckBoxT65.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM64
-        '
-        Me.CheckBoxM64.AutoSize = True
-        Me.CheckBoxM64.Location = New System.Drawing.Point(544, 574)
-        Me.CheckBoxM64.Name = "ChkM64"
-        Me.CheckBoxM64.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM64.TabIndex = 196
-        Me.CheckBoxM64.Tag = "0"
-        Me.CheckBoxM64.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT64
-        '
-        Me.CheckBoxT64.AutoSize = True
-        Me.CheckBoxT64.Location = New System.Drawing.Point(488, 574)
-        Me.CheckBoxT64.Name = "ChkT64"
-        Me.CheckBoxT64.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT64.TabIndex = 194
-        Me.CheckBoxT64.Tag = "0"
-        Me.CheckBoxT64.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM63
-        '
-        Me.CheckBoxM63.AutoSize = True
-        Me.CheckBoxM63.Location = New System.Drawing.Point(544, 553)
-        Me.CheckBoxM63.Name = "ChkM63"
-        Me.CheckBoxM63.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM63.TabIndex = 193
-        Me.CheckBoxM63.Tag = "0"
-        Me.CheckBoxM63.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT63
-        '
-        Me.CheckBoxT63.AutoSize = True
-        Me.CheckBoxT63.Location = New System.Drawing.Point(488, 553)
-        Me.CheckBoxT63.Name = "ChkT63"
-        Me.CheckBoxT63.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT63.TabIndex = 191
-        Me.CheckBoxT63.Tag = "0"
-        Me.CheckBoxT63.UseVisualStyleBackColor = True
-        '
-        'CheckBoxM62
-        '
-        Me.CheckBoxM62.AutoSize = True
-        Me.CheckBoxM62.Location = New System.Drawing.Point(544, 534)
-        Me.CheckBoxM62.Name = "ChkM62"
-        Me.CheckBoxM62.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxM62.TabIndex = 190
-        Me.CheckBoxM62.Tag = "0"
-        Me.CheckBoxM62.UseVisualStyleBackColor = True
-        '
-        'CheckBoxT62
-        '
-        Me.CheckBoxT62.AutoSize = True
-        Me.CheckBoxT62.Location = New System.Drawing.Point(488, 534)
-        Me.CheckBoxT62.Name = "ChkT62"
-        Me.CheckBoxT62.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBoxT62.TabIndex = 188
-        Me.CheckBoxT62.Tag = "0"
-        Me.CheckBoxT62.UseVisualStyleBackColor = True
+        'ChkT28
+        '
+        Me.ChkT28.AutoSize = True
+        Me.ChkT28.Location = New System.Drawing.Point(286, 288)
+        Me.ChkT28.Name = "ChkT28"
+        Me.ChkT28.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT28.TabIndex = 85
+        Me.ChkT28.Tag = "0"
+        Me.ChkT28.UseVisualStyleBackColor = True
+        '
+        'ChkM27
+        '
+        Me.ChkM27.AutoSize = True
+        Me.ChkM27.Location = New System.Drawing.Point(342, 268)
+        Me.ChkM27.Name = "ChkM27"
+        Me.ChkM27.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM27.TabIndex = 84
+        Me.ChkM27.Tag = "0"
+        Me.ChkM27.UseVisualStyleBackColor = True
+        '
+        'ChkT27
+        '
+        Me.ChkT27.AutoSize = True
+        Me.ChkT27.Location = New System.Drawing.Point(286, 268)
+        Me.ChkT27.Name = "ChkT27"
+        Me.ChkT27.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT27.TabIndex = 82
+        Me.ChkT27.Tag = "0"
+        Me.ChkT27.UseVisualStyleBackColor = True
+        '
+        'ChkM26
+        '
+        Me.ChkM26.AutoSize = True
+        Me.ChkM26.Location = New System.Drawing.Point(342, 248)
+        Me.ChkM26.Name = "ChkM26"
+        Me.ChkM26.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM26.TabIndex = 81
+        Me.ChkM26.Tag = "0"
+        Me.ChkM26.UseVisualStyleBackColor = True
+        Me.ChkM26.Visible = False
+        '
+        'ChkT26
+        '
+        Me.ChkT26.AutoSize = True
+        Me.ChkT26.Location = New System.Drawing.Point(286, 248)
+        Me.ChkT26.Name = "ChkT26"
+        Me.ChkT26.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT26.TabIndex = 79
+        Me.ChkT26.Tag = "0"
+        Me.ChkT26.UseVisualStyleBackColor = True
+        '
+        'ChkM25
+        '
+        Me.ChkM25.AutoSize = True
+        Me.ChkM25.Location = New System.Drawing.Point(342, 228)
+        Me.ChkM25.Name = "ChkM25"
+        Me.ChkM25.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM25.TabIndex = 78
+        Me.ChkM25.Tag = "0"
+        Me.ChkM25.UseVisualStyleBackColor = True
+        '
+        'ChkT25
+        '
+        Me.ChkT25.AutoSize = True
+        Me.ChkT25.Location = New System.Drawing.Point(286, 228)
+        Me.ChkT25.Name = "ChkT25"
+        Me.ChkT25.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT25.TabIndex = 76
+        Me.ChkT25.Tag = "0"
+        Me.ChkT25.UseVisualStyleBackColor = True
+        '
+        'ChkM24
+        '
+        Me.ChkM24.AutoSize = True
+        Me.ChkM24.Location = New System.Drawing.Point(342, 208)
+        Me.ChkM24.Name = "ChkM24"
+        Me.ChkM24.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM24.TabIndex = 75
+        Me.ChkM24.Tag = "0"
+        Me.ChkM24.UseVisualStyleBackColor = True
+        '
+        'ChkT24
+        '
+        Me.ChkT24.AutoSize = True
+        Me.ChkT24.Location = New System.Drawing.Point(286, 208)
+        Me.ChkT24.Name = "ChkT24"
+        Me.ChkT24.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT24.TabIndex = 73
+        Me.ChkT24.Tag = "0"
+        Me.ChkT24.UseVisualStyleBackColor = True
+        '
+        'ChkM23
+        '
+        Me.ChkM23.AutoSize = True
+        Me.ChkM23.Location = New System.Drawing.Point(342, 188)
+        Me.ChkM23.Name = "ChkM23"
+        Me.ChkM23.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM23.TabIndex = 72
+        Me.ChkM23.Tag = "0"
+        Me.ChkM23.UseVisualStyleBackColor = True
+        Me.ChkM23.Visible = False
+        '
+        'ChkT23
+        '
+        Me.ChkT23.AutoSize = True
+        Me.ChkT23.Location = New System.Drawing.Point(286, 188)
+        Me.ChkT23.Name = "ChkT23"
+        Me.ChkT23.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT23.TabIndex = 70
+        Me.ChkT23.Tag = "0"
+        Me.ChkT23.UseVisualStyleBackColor = True
+        '
+        'ChkM22
+        '
+        Me.ChkM22.AutoSize = True
+        Me.ChkM22.Location = New System.Drawing.Point(146, 614)
+        Me.ChkM22.Name = "ChkM22"
+        Me.ChkM22.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM22.TabIndex = 69
+        Me.ChkM22.Tag = "0"
+        Me.ChkM22.UseVisualStyleBackColor = True
+        Me.ChkM22.Visible = False
+        '
+        'ChkT22
+        '
+        Me.ChkT22.AutoSize = True
+        Me.ChkT22.Location = New System.Drawing.Point(88, 614)
+        Me.ChkT22.Name = "ChkT22"
+        Me.ChkT22.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT22.TabIndex = 67
+        Me.ChkT22.Tag = "0"
+        Me.ChkT22.UseVisualStyleBackColor = True
+        '
+        'ChkM60
+        '
+        Me.ChkM60.AutoSize = True
+        Me.ChkM60.Location = New System.Drawing.Point(544, 494)
+        Me.ChkM60.Name = "ChkM60"
+        Me.ChkM60.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM60.TabIndex = 183
+        Me.ChkM60.Tag = "0"
+        Me.ChkM60.UseVisualStyleBackColor = True
+        Me.ChkM60.Visible = False
+        '
+        'ChkT60
+        '
+        Me.ChkT60.AutoSize = True
+        Me.ChkT60.Location = New System.Drawing.Point(488, 494)
+        Me.ChkT60.Name = "ChkT60"
+        Me.ChkT60.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT60.TabIndex = 181
+        Me.ChkT60.Tag = "0"
+        Me.ChkT60.UseVisualStyleBackColor = True
+        '
+        'ChkM59
+        '
+        Me.ChkM59.AutoSize = True
+        Me.ChkM59.Location = New System.Drawing.Point(544, 474)
+        Me.ChkM59.Name = "ChkM59"
+        Me.ChkM59.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM59.TabIndex = 180
+        Me.ChkM59.Tag = "0"
+        Me.ChkM59.UseVisualStyleBackColor = True
+        '
+        'ChkT59
+        '
+        Me.ChkT59.AutoSize = True
+        Me.ChkT59.Location = New System.Drawing.Point(488, 474)
+        Me.ChkT59.Name = "ChkT59"
+        Me.ChkT59.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT59.TabIndex = 178
+        Me.ChkT59.Tag = "0"
+        Me.ChkT59.UseVisualStyleBackColor = True
+        '
+        'ChkM58
+        '
+        Me.ChkM58.AutoSize = True
+        Me.ChkM58.Location = New System.Drawing.Point(544, 454)
+        Me.ChkM58.Name = "ChkM58"
+        Me.ChkM58.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM58.TabIndex = 177
+        Me.ChkM58.Tag = "0"
+        Me.ChkM58.UseVisualStyleBackColor = True
+        '
+        'ChkT58
+        '
+        Me.ChkT58.AutoSize = True
+        Me.ChkT58.Location = New System.Drawing.Point(488, 454)
+        Me.ChkT58.Name = "ChkT58"
+        Me.ChkT58.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT58.TabIndex = 175
+        Me.ChkT58.Tag = "0"
+        Me.ChkT58.UseVisualStyleBackColor = True
+        '
+        'ChkM57
+        '
+        Me.ChkM57.AutoSize = True
+        Me.ChkM57.Location = New System.Drawing.Point(544, 434)
+        Me.ChkM57.Name = "ChkM57"
+        Me.ChkM57.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM57.TabIndex = 174
+        Me.ChkM57.Tag = "0"
+        Me.ChkM57.UseVisualStyleBackColor = True
+        '
+        'ChkT57
+        '
+        Me.ChkT57.AutoSize = True
+        Me.ChkT57.Location = New System.Drawing.Point(488, 434)
+        Me.ChkT57.Name = "ChkT57"
+        Me.ChkT57.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT57.TabIndex = 172
+        Me.ChkT57.Tag = "0"
+        Me.ChkT57.UseVisualStyleBackColor = True
+        '
+        'ChkM56
+        '
+        Me.ChkM56.AutoSize = True
+        Me.ChkM56.Location = New System.Drawing.Point(544, 414)
+        Me.ChkM56.Name = "ChkM56"
+        Me.ChkM56.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM56.TabIndex = 171
+        Me.ChkM56.Tag = "0"
+        Me.ChkM56.UseVisualStyleBackColor = True
+        '
+        'ChkT56
+        '
+        Me.ChkT56.AutoSize = True
+        Me.ChkT56.Location = New System.Drawing.Point(488, 414)
+        Me.ChkT56.Name = "ChkT56"
+        Me.ChkT56.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT56.TabIndex = 169
+        Me.ChkT56.Tag = "0"
+        Me.ChkT56.UseVisualStyleBackColor = True
+        '
+        'ChkM55
+        '
+        Me.ChkM55.AutoSize = True
+        Me.ChkM55.Location = New System.Drawing.Point(544, 394)
+        Me.ChkM55.Name = "ChkM55"
+        Me.ChkM55.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM55.TabIndex = 168
+        Me.ChkM55.Tag = "0"
+        Me.ChkM55.UseVisualStyleBackColor = True
+        '
+        'ChkT55
+        '
+        Me.ChkT55.AutoSize = True
+        Me.ChkT55.Location = New System.Drawing.Point(488, 394)
+        Me.ChkT55.Name = "ChkT55"
+        Me.ChkT55.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT55.TabIndex = 166
+        Me.ChkT55.Tag = "0"
+        Me.ChkT55.UseVisualStyleBackColor = True
+        '
+        'ChkM54
+        '
+        Me.ChkM54.AutoSize = True
+        Me.ChkM54.Location = New System.Drawing.Point(544, 368)
+        Me.ChkM54.Name = "ChkM54"
+        Me.ChkM54.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM54.TabIndex = 165
+        Me.ChkM54.Tag = "0"
+        Me.ChkM54.UseVisualStyleBackColor = True
+        '
+        'ChkT54
+        '
+        Me.ChkT54.AutoSize = True
+        Me.ChkT54.Location = New System.Drawing.Point(488, 366)
+        Me.ChkT54.Name = "ChkT54"
+        Me.ChkT54.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT54.TabIndex = 163
+        Me.ChkT54.Tag = "0"
+        Me.ChkT54.UseVisualStyleBackColor = True
+        '
+        'ChkM53
+        '
+        Me.ChkM53.AutoSize = True
+        Me.ChkM53.Location = New System.Drawing.Point(544, 348)
+        Me.ChkM53.Name = "ChkM53"
+        Me.ChkM53.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM53.TabIndex = 162
+        Me.ChkM53.Tag = "0"
+        Me.ChkM53.UseVisualStyleBackColor = True
+        Me.ChkM53.Visible = False
+        '
+        'ChkT53
+        '
+        Me.ChkT53.AutoSize = True
+        Me.ChkT53.Location = New System.Drawing.Point(488, 348)
+        Me.ChkT53.Name = "ChkT53"
+        Me.ChkT53.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT53.TabIndex = 160
+        Me.ChkT53.Tag = "0"
+        Me.ChkT53.UseVisualStyleBackColor = True
+        '
+        'ChkM52
+        '
+        Me.ChkM52.AutoSize = True
+        Me.ChkM52.Location = New System.Drawing.Point(544, 328)
+        Me.ChkM52.Name = "ChkM52"
+        Me.ChkM52.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM52.TabIndex = 159
+        Me.ChkM52.Tag = "0"
+        Me.ChkM52.UseVisualStyleBackColor = True
+        Me.ChkM52.Visible = False
+        '
+        'ChkT52
+        '
+        Me.ChkT52.AutoSize = True
+        Me.ChkT52.Location = New System.Drawing.Point(488, 328)
+        Me.ChkT52.Name = "ChkT52"
+        Me.ChkT52.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT52.TabIndex = 157
+        Me.ChkT52.Tag = "0"
+        Me.ChkT52.UseVisualStyleBackColor = True
+        '
+        'ChkM51
+        '
+        Me.ChkM51.AutoSize = True
+        Me.ChkM51.Location = New System.Drawing.Point(544, 308)
+        Me.ChkM51.Name = "ChkM51"
+        Me.ChkM51.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM51.TabIndex = 156
+        Me.ChkM51.Tag = "0"
+        Me.ChkM51.UseVisualStyleBackColor = True
+        Me.ChkM51.Visible = False
+        '
+        'ChkT51
+        '
+        Me.ChkT51.AutoSize = True
+        Me.ChkT51.Location = New System.Drawing.Point(488, 308)
+        Me.ChkT51.Name = "ChkT51"
+        Me.ChkT51.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT51.TabIndex = 154
+        Me.ChkT51.Tag = "0"
+        Me.ChkT51.UseVisualStyleBackColor = True
+        '
+        'ChkM50
+        '
+        Me.ChkM50.AutoSize = True
+        Me.ChkM50.Location = New System.Drawing.Point(544, 288)
+        Me.ChkM50.Name = "ChkM50"
+        Me.ChkM50.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM50.TabIndex = 153
+        Me.ChkM50.Tag = "0"
+        Me.ChkM50.UseVisualStyleBackColor = True
+        Me.ChkM50.Visible = False
+        '
+        'ChkT50
+        '
+        Me.ChkT50.AutoSize = True
+        Me.ChkT50.Location = New System.Drawing.Point(488, 288)
+        Me.ChkT50.Name = "ChkT50"
+        Me.ChkT50.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT50.TabIndex = 151
+        Me.ChkT50.Tag = "0"
+        Me.ChkT50.UseVisualStyleBackColor = True
+        '
+        'ChkM49
+        '
+        Me.ChkM49.AutoSize = True
+        Me.ChkM49.Location = New System.Drawing.Point(544, 268)
+        Me.ChkM49.Name = "ChkM49"
+        Me.ChkM49.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM49.TabIndex = 150
+        Me.ChkM49.Tag = "0"
+        Me.ChkM49.UseVisualStyleBackColor = True
+        Me.ChkM49.Visible = False
+        '
+        'ChkT49
+        '
+        Me.ChkT49.AutoSize = True
+        Me.ChkT49.Location = New System.Drawing.Point(488, 268)
+        Me.ChkT49.Name = "ChkT49"
+        Me.ChkT49.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT49.TabIndex = 148
+        Me.ChkT49.Tag = "0"
+        Me.ChkT49.UseVisualStyleBackColor = True
+        '
+        'ChkM48
+        '
+        Me.ChkM48.AutoSize = True
+        Me.ChkM48.Location = New System.Drawing.Point(544, 248)
+        Me.ChkM48.Name = "ChkM48"
+        Me.ChkM48.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM48.TabIndex = 147
+        Me.ChkM48.Tag = "0"
+        Me.ChkM48.UseVisualStyleBackColor = True
+        Me.ChkM48.Visible = False
+        '
+        'ChkT48
+        '
+        Me.ChkT48.AutoSize = True
+        Me.ChkT48.Location = New System.Drawing.Point(488, 248)
+        Me.ChkT48.Name = "ChkT48"
+        Me.ChkT48.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT48.TabIndex = 145
+        Me.ChkT48.Tag = "0"
+        Me.ChkT48.UseVisualStyleBackColor = True
+        '
+        'ChkM47
+        '
+        Me.ChkM47.AutoSize = True
+        Me.ChkM47.Location = New System.Drawing.Point(544, 228)
+        Me.ChkM47.Name = "ChkM47"
+        Me.ChkM47.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM47.TabIndex = 144
+        Me.ChkM47.Tag = "0"
+        Me.ChkM47.UseVisualStyleBackColor = True
+        Me.ChkM47.Visible = False
+        '
+        'ChkT47
+        '
+        Me.ChkT47.AutoSize = True
+        Me.ChkT47.Location = New System.Drawing.Point(488, 228)
+        Me.ChkT47.Name = "ChkT47"
+        Me.ChkT47.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT47.TabIndex = 142
+        Me.ChkT47.Tag = "0"
+        Me.ChkT47.UseVisualStyleBackColor = True
+        '
+        'ChkM46
+        '
+        Me.ChkM46.AutoSize = True
+        Me.ChkM46.Location = New System.Drawing.Point(544, 208)
+        Me.ChkM46.Name = "ChkM46"
+        Me.ChkM46.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM46.TabIndex = 141
+        Me.ChkM46.Tag = "0"
+        Me.ChkM46.UseVisualStyleBackColor = True
+        '
+        'ChkT46
+        '
+        Me.ChkT46.AutoSize = True
+        Me.ChkT46.Location = New System.Drawing.Point(488, 208)
+        Me.ChkT46.Name = "ChkT46"
+        Me.ChkT46.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT46.TabIndex = 139
+        Me.ChkT46.Tag = "0"
+        Me.ChkT46.UseVisualStyleBackColor = True
+        '
+        'ChkM45
+        '
+        Me.ChkM45.AutoSize = True
+        Me.ChkM45.Location = New System.Drawing.Point(544, 188)
+        Me.ChkM45.Name = "ChkM45"
+        Me.ChkM45.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM45.TabIndex = 138
+        Me.ChkM45.Tag = "0"
+        Me.ChkM45.UseVisualStyleBackColor = True
+        Me.ChkM45.Visible = False
+        '
+        'ChkT45
+        '
+        Me.ChkT45.AutoSize = True
+        Me.ChkT45.Location = New System.Drawing.Point(488, 188)
+        Me.ChkT45.Name = "ChkT45"
+        Me.ChkT45.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT45.TabIndex = 136
+        Me.ChkT45.Tag = "0"
+        Me.ChkT45.UseVisualStyleBackColor = True
+        '
+        'ChkM44
+        '
+        Me.ChkM44.AutoSize = True
+        Me.ChkM44.Location = New System.Drawing.Point(342, 614)
+        Me.ChkM44.Name = "ChkM44"
+        Me.ChkM44.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM44.TabIndex = 135
+        Me.ChkM44.Tag = "0"
+        Me.ChkM44.UseVisualStyleBackColor = True
+        Me.ChkM44.Visible = False
+        '
+        'ChkT44
+        '
+        Me.ChkT44.AutoSize = True
+        Me.ChkT44.Location = New System.Drawing.Point(286, 614)
+        Me.ChkT44.Name = "ChkT44"
+        Me.ChkT44.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT44.TabIndex = 133
+        Me.ChkT44.Tag = "0"
+        Me.ChkT44.UseVisualStyleBackColor = True
+        '
+        'ChkM43
+        '
+        Me.ChkM43.AutoSize = True
+        Me.ChkM43.Location = New System.Drawing.Point(342, 594)
+        Me.ChkM43.Name = "ChkM43"
+        Me.ChkM43.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM43.TabIndex = 132
+        Me.ChkM43.Tag = "0"
+        Me.ChkM43.UseVisualStyleBackColor = True
+        Me.ChkM43.Visible = False
+        '
+        'ChkT43
+        '
+        Me.ChkT43.AutoSize = True
+        Me.ChkT43.Location = New System.Drawing.Point(286, 594)
+        Me.ChkT43.Name = "ChkT43"
+        Me.ChkT43.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT43.TabIndex = 130
+        Me.ChkT43.Tag = "0"
+        Me.ChkT43.UseVisualStyleBackColor = True
+        '
+        'ChkM42
+        '
+        Me.ChkM42.AutoSize = True
+        Me.ChkM42.Location = New System.Drawing.Point(342, 574)
+        Me.ChkM42.Name = "ChkM42"
+        Me.ChkM42.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM42.TabIndex = 129
+        Me.ChkM42.Tag = "0"
+        Me.ChkM42.UseVisualStyleBackColor = True
+        Me.ChkM42.Visible = False
+        '
+        'ChkT42
+        '
+        Me.ChkT42.AutoSize = True
+        Me.ChkT42.Location = New System.Drawing.Point(286, 574)
+        Me.ChkT42.Name = "ChkT42"
+        Me.ChkT42.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT42.TabIndex = 127
+        Me.ChkT42.Tag = "0"
+        Me.ChkT42.UseVisualStyleBackColor = True
+        '
+        'ChkM80
+        '
+        Me.ChkM80.AutoSize = True
+        Me.ChkM80.Location = New System.Drawing.Point(748, 454)
+        Me.ChkM80.Name = "ChkM80"
+        Me.ChkM80.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM80.TabIndex = 244
+        Me.ChkM80.Tag = "0"
+        Me.ChkM80.UseVisualStyleBackColor = True
+        Me.ChkM80.Visible = False
+        '
+        'ChkT80
+        '
+        Me.ChkT80.AutoSize = True
+        Me.ChkT80.Location = New System.Drawing.Point(692, 454)
+        Me.ChkT80.Name = "ChkT80"
+        Me.ChkT80.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT80.TabIndex = 242
+        Me.ChkT80.Tag = "0"
+        Me.ChkT80.UseVisualStyleBackColor = True
+        '
+        'ChkM79
+        '
+        Me.ChkM79.AutoSize = True
+        Me.ChkM79.Location = New System.Drawing.Point(748, 434)
+        Me.ChkM79.Name = "ChkM79"
+        Me.ChkM79.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM79.TabIndex = 241
+        Me.ChkM79.Tag = "0"
+        Me.ChkM79.UseVisualStyleBackColor = True
+        Me.ChkM79.Visible = False
+        '
+        'ChkT79
+        '
+        Me.ChkT79.AutoSize = True
+        Me.ChkT79.Location = New System.Drawing.Point(692, 434)
+        Me.ChkT79.Name = "ChkT79"
+        Me.ChkT79.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT79.TabIndex = 239
+        Me.ChkT79.Tag = "0"
+        Me.ChkT79.UseVisualStyleBackColor = True
+        '
+        'ChkM78
+        '
+        Me.ChkM78.AutoSize = True
+        Me.ChkM78.Location = New System.Drawing.Point(748, 414)
+        Me.ChkM78.Name = "ChkM78"
+        Me.ChkM78.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM78.TabIndex = 238
+        Me.ChkM78.Tag = "0"
+        Me.ChkM78.UseVisualStyleBackColor = True
+        Me.ChkM78.Visible = False
+        '
+        'ChkT78
+        '
+        Me.ChkT78.AutoSize = True
+        Me.ChkT78.Location = New System.Drawing.Point(692, 414)
+        Me.ChkT78.Name = "ChkT78"
+        Me.ChkT78.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT78.TabIndex = 236
+        Me.ChkT78.Tag = "0"
+        Me.ChkT78.UseVisualStyleBackColor = True
+        '
+        'ChkM77
+        '
+        Me.ChkM77.AutoSize = True
+        Me.ChkM77.Location = New System.Drawing.Point(748, 394)
+        Me.ChkM77.Name = "ChkM77"
+        Me.ChkM77.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM77.TabIndex = 235
+        Me.ChkM77.Tag = "0"
+        Me.ChkM77.UseVisualStyleBackColor = True
+        Me.ChkM77.Visible = False
+        '
+        'ChkT77
+        '
+        Me.ChkT77.AutoSize = True
+        Me.ChkT77.Location = New System.Drawing.Point(692, 394)
+        Me.ChkT77.Name = "ChkT77"
+        Me.ChkT77.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT77.TabIndex = 233
+        Me.ChkT77.Tag = "0"
+        Me.ChkT77.UseVisualStyleBackColor = True
+        '
+        'ChkM76
+        '
+        Me.ChkM76.AutoSize = True
+        Me.ChkM76.Location = New System.Drawing.Point(748, 368)
+        Me.ChkM76.Name = "ChkM76"
+        Me.ChkM76.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM76.TabIndex = 232
+        Me.ChkM76.Tag = "0"
+        Me.ChkM76.UseVisualStyleBackColor = True
+        Me.ChkM76.Visible = False
+        '
+        'ChkT76
+        '
+        Me.ChkT76.AutoSize = True
+        Me.ChkT76.Location = New System.Drawing.Point(692, 368)
+        Me.ChkT76.Name = "ChkT76"
+        Me.ChkT76.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT76.TabIndex = 230
+        Me.ChkT76.Tag = "0"
+        Me.ChkT76.UseVisualStyleBackColor = True
+        '
+        'ChkM75
+        '
+        Me.ChkM75.AutoSize = True
+        Me.ChkM75.Location = New System.Drawing.Point(748, 348)
+        Me.ChkM75.Name = "ChkM75"
+        Me.ChkM75.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM75.TabIndex = 229
+        Me.ChkM75.Tag = "0"
+        Me.ChkM75.UseVisualStyleBackColor = True
+        '
+        'ChkT75
+        '
+        Me.ChkT75.AutoSize = True
+        Me.ChkT75.Location = New System.Drawing.Point(692, 348)
+        Me.ChkT75.Name = "ChkT75"
+        Me.ChkT75.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT75.TabIndex = 227
+        Me.ChkT75.Tag = "0"
+        Me.ChkT75.UseVisualStyleBackColor = True
+        '
+        'ChkM74
+        '
+        Me.ChkM74.AutoSize = True
+        Me.ChkM74.Location = New System.Drawing.Point(748, 328)
+        Me.ChkM74.Name = "ChkM74"
+        Me.ChkM74.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM74.TabIndex = 226
+        Me.ChkM74.Tag = "0"
+        Me.ChkM74.UseVisualStyleBackColor = True
+        Me.ChkM74.Visible = False
+        '
+        'ChkT74
+        '
+        Me.ChkT74.AutoSize = True
+        Me.ChkT74.Location = New System.Drawing.Point(692, 328)
+        Me.ChkT74.Name = "ChkT74"
+        Me.ChkT74.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT74.TabIndex = 224
+        Me.ChkT74.Tag = "0"
+        Me.ChkT74.UseVisualStyleBackColor = True
+        '
+        'ChkM73
+        '
+        Me.ChkM73.AutoSize = True
+        Me.ChkM73.Location = New System.Drawing.Point(748, 308)
+        Me.ChkM73.Name = "ChkM73"
+        Me.ChkM73.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM73.TabIndex = 223
+        Me.ChkM73.Tag = "0"
+        Me.ChkM73.UseVisualStyleBackColor = True
+        Me.ChkM73.Visible = False
+        '
+        'ChkT73
+        '
+        Me.ChkT73.AutoSize = True
+        Me.ChkT73.Location = New System.Drawing.Point(692, 308)
+        Me.ChkT73.Name = "ChkT73"
+        Me.ChkT73.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT73.TabIndex = 221
+        Me.ChkT73.Tag = "0"
+        Me.ChkT73.UseVisualStyleBackColor = True
+        '
+        'ChkM72
+        '
+        Me.ChkM72.AutoSize = True
+        Me.ChkM72.Location = New System.Drawing.Point(748, 288)
+        Me.ChkM72.Name = "ChkM72"
+        Me.ChkM72.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM72.TabIndex = 220
+        Me.ChkM72.Tag = "0"
+        Me.ChkM72.UseVisualStyleBackColor = True
+        Me.ChkM72.Visible = False
+        '
+        'ChkT72
+        '
+        Me.ChkT72.AutoSize = True
+        Me.ChkT72.Location = New System.Drawing.Point(692, 288)
+        Me.ChkT72.Name = "ChkT72"
+        Me.ChkT72.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT72.TabIndex = 218
+        Me.ChkT72.Tag = "0"
+        Me.ChkT72.UseVisualStyleBackColor = True
+        '
+        'ChkM71
+        '
+        Me.ChkM71.AutoSize = True
+        Me.ChkM71.Location = New System.Drawing.Point(748, 268)
+        Me.ChkM71.Name = "ChkM71"
+        Me.ChkM71.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM71.TabIndex = 217
+        Me.ChkM71.Tag = "0"
+        Me.ChkM71.UseVisualStyleBackColor = True
+        Me.ChkM71.Visible = False
+        '
+        'ChkT71
+        '
+        Me.ChkT71.AutoSize = True
+        Me.ChkT71.Location = New System.Drawing.Point(692, 268)
+        Me.ChkT71.Name = "ChkT71"
+        Me.ChkT71.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT71.TabIndex = 215
+        Me.ChkT71.Tag = "0"
+        Me.ChkT71.UseVisualStyleBackColor = True
+        '
+        'ChkM70
+        '
+        Me.ChkM70.AutoSize = True
+        Me.ChkM70.Location = New System.Drawing.Point(748, 248)
+        Me.ChkM70.Name = "ChkM70"
+        Me.ChkM70.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM70.TabIndex = 214
+        Me.ChkM70.Tag = "0"
+        Me.ChkM70.UseVisualStyleBackColor = True
+        Me.ChkM70.Visible = False
+        '
+        'ChkT70
+        '
+        Me.ChkT70.AutoSize = True
+        Me.ChkT70.Location = New System.Drawing.Point(692, 248)
+        Me.ChkT70.Name = "ChkT70"
+        Me.ChkT70.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT70.TabIndex = 212
+        Me.ChkT70.Tag = "0"
+        Me.ChkT70.UseVisualStyleBackColor = True
+        '
+        'ChkM69
+        '
+        Me.ChkM69.AutoSize = True
+        Me.ChkM69.Location = New System.Drawing.Point(748, 228)
+        Me.ChkM69.Name = "ChkM69"
+        Me.ChkM69.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM69.TabIndex = 211
+        Me.ChkM69.Tag = "0"
+        Me.ChkM69.UseVisualStyleBackColor = True
+        '
+        'ChkT69
+        '
+        Me.ChkT69.AutoSize = True
+        Me.ChkT69.Location = New System.Drawing.Point(692, 228)
+        Me.ChkT69.Name = "ChkT69"
+        Me.ChkT69.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT69.TabIndex = 209
+        Me.ChkT69.Tag = "0"
+        Me.ChkT69.UseVisualStyleBackColor = True
+        '
+        'ChkM68
+        '
+        Me.ChkM68.AutoSize = True
+        Me.ChkM68.Location = New System.Drawing.Point(748, 208)
+        Me.ChkM68.Name = "ChkM68"
+        Me.ChkM68.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM68.TabIndex = 208
+        Me.ChkM68.Tag = "0"
+        Me.ChkM68.UseVisualStyleBackColor = True
+        Me.ChkM68.Visible = False
+        '
+        'ChkT68
+        '
+        Me.ChkT68.AutoSize = True
+        Me.ChkT68.Location = New System.Drawing.Point(692, 208)
+        Me.ChkT68.Name = "ChkT68"
+        Me.ChkT68.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT68.TabIndex = 206
+        Me.ChkT68.Tag = "0"
+        Me.ChkT68.UseVisualStyleBackColor = True
+        '
+        'ChkM67
+        '
+        Me.ChkM67.AutoSize = True
+        Me.ChkM67.Location = New System.Drawing.Point(748, 188)
+        Me.ChkM67.Name = "ChkM67"
+        Me.ChkM67.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM67.TabIndex = 205
+        Me.ChkM67.Tag = "0"
+        Me.ChkM67.UseVisualStyleBackColor = True
+        '
+        'ChkT67
+        '
+        Me.ChkT67.AutoSize = True
+        Me.ChkT67.Location = New System.Drawing.Point(692, 188)
+        Me.ChkT67.Name = "ChkT67"
+        Me.ChkT67.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT67.TabIndex = 203
+        Me.ChkT67.Tag = "0"
+        Me.ChkT67.UseVisualStyleBackColor = True
+        '
+        'ChkM66
+        '
+        Me.ChkM66.AutoSize = True
+        Me.ChkM66.Location = New System.Drawing.Point(544, 614)
+        Me.ChkM66.Name = "ChkM66"
+        Me.ChkM66.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM66.TabIndex = 202
+        Me.ChkM66.Tag = "0"
+        Me.ChkM66.UseVisualStyleBackColor = True
+        '
+        'ChkT66
+        '
+        Me.ChkT66.AutoSize = True
+        Me.ChkT66.Location = New System.Drawing.Point(488, 614)
+        Me.ChkT66.Name = "ChkT66"
+        Me.ChkT66.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT66.TabIndex = 200
+        Me.ChkT66.Tag = "0"
+        Me.ChkT66.UseVisualStyleBackColor = True
+        '
+        'ChkM65
+        '
+        Me.ChkM65.AutoSize = True
+        Me.ChkM65.Location = New System.Drawing.Point(544, 594)
+        Me.ChkM65.Name = "ChkM65"
+        Me.ChkM65.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM65.TabIndex = 199
+        Me.ChkM65.Tag = "0"
+        Me.ChkM65.UseVisualStyleBackColor = True
+        '
+        'ChkT65
+        '
+        Me.ChkT65.AutoSize = True
+        Me.ChkT65.Location = New System.Drawing.Point(488, 594)
+        Me.ChkT65.Name = "ChkT65"
+        Me.ChkT65.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT65.TabIndex = 197
+        Me.ChkT65.Tag = "0"
+        Me.ChkT65.UseVisualStyleBackColor = True
+        '
+        'ChkM64
+        '
+        Me.ChkM64.AutoSize = True
+        Me.ChkM64.Location = New System.Drawing.Point(544, 574)
+        Me.ChkM64.Name = "ChkM64"
+        Me.ChkM64.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM64.TabIndex = 196
+        Me.ChkM64.Tag = "0"
+        Me.ChkM64.UseVisualStyleBackColor = True
+        '
+        'ChkT64
+        '
+        Me.ChkT64.AutoSize = True
+        Me.ChkT64.Location = New System.Drawing.Point(488, 574)
+        Me.ChkT64.Name = "ChkT64"
+        Me.ChkT64.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT64.TabIndex = 194
+        Me.ChkT64.Tag = "0"
+        Me.ChkT64.UseVisualStyleBackColor = True
+        '
+        'ChkM63
+        '
+        Me.ChkM63.AutoSize = True
+        Me.ChkM63.Location = New System.Drawing.Point(544, 553)
+        Me.ChkM63.Name = "ChkM63"
+        Me.ChkM63.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM63.TabIndex = 193
+        Me.ChkM63.Tag = "0"
+        Me.ChkM63.UseVisualStyleBackColor = True
+        '
+        'ChkT63
+        '
+        Me.ChkT63.AutoSize = True
+        Me.ChkT63.Location = New System.Drawing.Point(488, 553)
+        Me.ChkT63.Name = "ChkT63"
+        Me.ChkT63.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT63.TabIndex = 191
+        Me.ChkT63.Tag = "0"
+        Me.ChkT63.UseVisualStyleBackColor = True
+        '
+        'ChkM62
+        '
+        Me.ChkM62.AutoSize = True
+        Me.ChkM62.Location = New System.Drawing.Point(544, 534)
+        Me.ChkM62.Name = "ChkM62"
+        Me.ChkM62.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM62.TabIndex = 190
+        Me.ChkM62.Tag = "0"
+        Me.ChkM62.UseVisualStyleBackColor = True
+        '
+        'ChkT62
+        '
+        Me.ChkT62.AutoSize = True
+        Me.ChkT62.Location = New System.Drawing.Point(488, 534)
+        Me.ChkT62.Name = "ChkT62"
+        Me.ChkT62.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT62.TabIndex = 188
+        Me.ChkT62.Tag = "0"
+        Me.ChkT62.UseVisualStyleBackColor = True
         '
         'ChkHeder
         '
@@ -1220,67 +1220,67 @@ Partial Class FrmH1280QFA_変更
         Me.txtSyubetu_Nm.TabIndex = 2
         Me.txtSyubetu_Nm.Tag = "0"
         '
-        'CodeTextBox21
+        'TxtC21
         '
-        Me.CodeTextBox21.Location = New System.Drawing.Point(106, 589)
-        Me.CodeTextBox21.Name = "TxtC21"
-        Me.CodeTextBox21.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox21.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox21.NnsDefault = ""
-        Me.CodeTextBox21.NnsErrValue = False
-        Me.CodeTextBox21.NnsExitCheck = True
-        Me.CodeTextBox21.NnsFormat = ""
-        Me.CodeTextBox21.NnsMaxByte = CType(3, Short)
-        Me.CodeTextBox21.NnsMaxValue = CType(999, Decimal)
-        Me.CodeTextBox21.NnsMinValue = CType(0, Decimal)
-        Me.CodeTextBox21.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
-        Me.CodeTextBox21.NnsMsg = ""
-        Me.CodeTextBox21.NnsNextFocus = True
-        Me.CodeTextBox21.NnsOnlyChar = ""
-        Me.CodeTextBox21.NnsSelAll = True
-        Me.CodeTextBox21.Nnsﾏｲﾅｽ = False
-        Me.CodeTextBox21.Size = New System.Drawing.Size(36, 19)
-        Me.CodeTextBox21.TabIndex = 65
-        Me.CodeTextBox21.Tag = "0"
-        Me.CodeTextBox21.Text = "123"
-        Me.CodeTextBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TxtC21.Location = New System.Drawing.Point(106, 589)
+        Me.TxtC21.Name = "TxtC21"
+        Me.TxtC21.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC21.NnsDecimal = CType(0, Short)
+        Me.TxtC21.NnsDefault = ""
+        Me.TxtC21.NnsErrValue = False
+        Me.TxtC21.NnsExitCheck = True
+        Me.TxtC21.NnsFormat = ""
+        Me.TxtC21.NnsMaxByte = CType(3, Short)
+        Me.TxtC21.NnsMaxValue = CType(999, Decimal)
+        Me.TxtC21.NnsMinValue = CType(0, Decimal)
+        Me.TxtC21.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
+        Me.TxtC21.NnsMsg = ""
+        Me.TxtC21.NnsNextFocus = True
+        Me.TxtC21.NnsOnlyChar = ""
+        Me.TxtC21.NnsSelAll = True
+        Me.TxtC21.Nnsﾏｲﾅｽ = False
+        Me.TxtC21.Size = New System.Drawing.Size(36, 19)
+        Me.TxtC21.TabIndex = 65
+        Me.TxtC21.Tag = "0"
+        Me.TxtC21.Text = "123"
+        Me.TxtC21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CodeTextBox22
+        'TxtC22
         '
-        Me.CodeTextBox22.Location = New System.Drawing.Point(106, 609)
-        Me.CodeTextBox22.Name = "TxtC22"
-        Me.CodeTextBox22.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox22.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox22.NnsDefault = ""
-        Me.CodeTextBox22.NnsErrValue = False
-        Me.CodeTextBox22.NnsExitCheck = True
-        Me.CodeTextBox22.NnsFormat = ""
-        Me.CodeTextBox22.NnsMaxByte = CType(3, Short)
-        Me.CodeTextBox22.NnsMaxValue = CType(999, Decimal)
-        Me.CodeTextBox22.NnsMinValue = CType(0, Decimal)
-        Me.CodeTextBox22.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
-        Me.CodeTextBox22.NnsMsg = ""
-        Me.CodeTextBox22.NnsNextFocus = True
-        Me.CodeTextBox22.NnsOnlyChar = ""
-        Me.CodeTextBox22.NnsSelAll = True
-        Me.CodeTextBox22.Nnsﾏｲﾅｽ = False
-        Me.CodeTextBox22.Size = New System.Drawing.Size(36, 19)
-        Me.CodeTextBox22.TabIndex = 68
-        Me.CodeTextBox22.Tag = "0"
-        Me.CodeTextBox22.Text = "123"
-        Me.CodeTextBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TxtC22.Location = New System.Drawing.Point(106, 609)
+        Me.TxtC22.Name = "TxtC22"
+        Me.TxtC22.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC22.NnsDecimal = CType(0, Short)
+        Me.TxtC22.NnsDefault = ""
+        Me.TxtC22.NnsErrValue = False
+        Me.TxtC22.NnsExitCheck = True
+        Me.TxtC22.NnsFormat = ""
+        Me.TxtC22.NnsMaxByte = CType(3, Short)
+        Me.TxtC22.NnsMaxValue = CType(999, Decimal)
+        Me.TxtC22.NnsMinValue = CType(0, Decimal)
+        Me.TxtC22.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
+        Me.TxtC22.NnsMsg = ""
+        Me.TxtC22.NnsNextFocus = True
+        Me.TxtC22.NnsOnlyChar = ""
+        Me.TxtC22.NnsSelAll = True
+        Me.TxtC22.Nnsﾏｲﾅｽ = False
+        Me.TxtC22.Size = New System.Drawing.Size(36, 19)
+        Me.TxtC22.TabIndex = 68
+        Me.TxtC22.Tag = "0"
+        Me.TxtC22.Text = "123"
+        Me.TxtC22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CodeTextBox24
+        'TxtC24
         '
-        Me.CodeTextBox24.Location = New System.Drawing.Point(302, 203)
-        Me.CodeTextBox24.Name = "TxtC24"
-        Me.CodeTextBox24.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox24.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox24.NnsDefault = ""
-        Me.CodeTextBox24.NnsErrValue = False
-        Me.CodeTextBox24.NnsExitCheck = True
-        Me.CodeTextBox24.NnsFormat = ""
-        Me.CodeTextBox24.NnsMaxByte = CType(3, Short)
+        Me.TxtC24.Location = New System.Drawing.Point(302, 203)
+        Me.TxtC24.Name = "TxtC24"
+        Me.TxtC24.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC24.NnsDecimal = CType(0, Short)
+        Me.TxtC24.NnsDefault = ""
+        Me.TxtC24.NnsErrValue = False
+        Me.TxtC24.NnsExitCheck = True
+        Me.TxtC24.NnsFormat = ""
+        Me.TxtC24.NnsMaxByte = CType(3, Short)
     End Sub
 
 End Class

@@ -283,7 +283,7 @@ Partial Public Class FrmH1280QFA_変更
             If intLNo = 3 Then
                 If gudt項目Data(intLNo).intSyohnAuto Then
                     ' Changing Checked here raises ChkSyohnAuto_CheckedChanged, which also sets
-                    ' CodeTextBox03 to "0" and unchecks MeasureCheckBox03.
+                    ' TxtC03 to "0" and unchecks ChkM03.
                     chkSyohnAuto.Checked = True
                     lblSyohnAuto.ForeColor = Color.Red
 
@@ -363,8 +363,8 @@ Partial Public Class FrmH1280QFA_変更
     Private Sub ChkSyohnAuto_CheckedChanged(sender As Object, e As EventArgs) Handles chkSyohnAuto.CheckedChanged
         If chkSyohnAuto.Checked = True Then
             lblSyohnAuto.ForeColor = Color.Red
-            CodeTextBox03.Text = "0"
-            MeasureCheckBox03.Checked = False
+            TxtC03.Text = "0"
+            ChkM03.Checked = False
 
         Else
             lblSyohnAuto.ForeColor = Color.Gray

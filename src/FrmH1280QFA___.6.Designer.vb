@@ -1,36 +1,36 @@
 Partial Class FrmH1280QFA_変更
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents TagCheckBox101 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel103 As System.Windows.Forms.Label
-    Friend WithEvents MarkLabel102 As System.Windows.Forms.Label
-    Friend WithEvents MarkLabel101 As System.Windows.Forms.Label
-    Friend WithEvents CodeTextBox104 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox104 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox104 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel104 As System.Windows.Forms.Label
+    Friend WithEvents ChkT101 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM103 As System.Windows.Forms.Label
+    Friend WithEvents lblM102 As System.Windows.Forms.Label
+    Friend WithEvents lblM101 As System.Windows.Forms.Label
+    Friend WithEvents TxtC104 As NnsTextBox.NnsTextBox
+    Friend WithEvents ChkM104 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT104 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM104 As System.Windows.Forms.Label
     Friend WithEvents txtC105 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox105 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox105 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel105 As System.Windows.Forms.Label
+    Friend WithEvents ChkM105 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT105 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM105 As System.Windows.Forms.Label
     Friend WithEvents txtC106 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox106 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox106 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel106 As System.Windows.Forms.Label
-    Friend WithEvents CodeTextBox107 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox107 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox107 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel107 As System.Windows.Forms.Label
-    Friend WithEvents CodeTextBox108 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox108 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox108 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel108 As System.Windows.Forms.Label
+    Friend WithEvents ChkM106 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT106 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM106 As System.Windows.Forms.Label
+    Friend WithEvents TxtC107 As NnsTextBox.NnsTextBox
+    Friend WithEvents ChkM107 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT107 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM107 As System.Windows.Forms.Label
+    Friend WithEvents TxtC108 As NnsTextBox.NnsTextBox
+    Friend WithEvents ChkM108 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT108 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM108 As System.Windows.Forms.Label
     Friend WithEvents txtC109 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox109 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox109 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel109 As System.Windows.Forms.Label
+    Friend WithEvents ChkM109 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT109 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM109 As System.Windows.Forms.Label
     Friend WithEvents txtC110 As NnsTextBox.NnsTextBox
-    Friend WithEvents MarkCheckBox110 As System.Windows.Forms.CheckBox
-    Friend WithEvents TagCheckBox110 As System.Windows.Forms.CheckBox
-    Friend WithEvents MarkLabel110 As System.Windows.Forms.Label
+    Friend WithEvents ChkM110 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkT110 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblM110 As System.Windows.Forms.Label
 End Class

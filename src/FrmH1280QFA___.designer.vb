@@ -6,335 +6,335 @@ Partial Class FrmH1280QFA_変更
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.HeaderLabel1 = New System.Windows.Forms.Label()
+        Me.lblH1 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.MeasureLabel02 = New System.Windows.Forms.Label()
-        Me.MeasureLabel01 = New System.Windows.Forms.Label()
-        Me.MeasureLabel04 = New System.Windows.Forms.Label()
-        Me.MeasureLabel03 = New System.Windows.Forms.Label()
-        Me.MeasureLabel08 = New System.Windows.Forms.Label()
-        Me.MeasureLabel07 = New System.Windows.Forms.Label()
-        Me.MeasureLabel06 = New System.Windows.Forms.Label()
-        Me.MeasureLabel05 = New System.Windows.Forms.Label()
-        Me.MeasureLabel16 = New System.Windows.Forms.Label()
-        Me.MeasureLabel15 = New System.Windows.Forms.Label()
-        Me.MeasureLabel14 = New System.Windows.Forms.Label()
-        Me.MeasureLabel13 = New System.Windows.Forms.Label()
-        Me.MeasureLabel12 = New System.Windows.Forms.Label()
-        Me.MeasureLabel11 = New System.Windows.Forms.Label()
-        Me.MeasureLabel10 = New System.Windows.Forms.Label()
-        Me.MeasureLabel09 = New System.Windows.Forms.Label()
-        Me.MeasureLabel20 = New System.Windows.Forms.Label()
-        Me.MeasureLabel19 = New System.Windows.Forms.Label()
-        Me.MeasureLabel18 = New System.Windows.Forms.Label()
-        Me.MeasureLabel17 = New System.Windows.Forms.Label()
-        Me.TestCheckBox01 = New System.Windows.Forms.CheckBox()
-        Me.MeasureCheckBox01 = New System.Windows.Forms.CheckBox()
+        Me.lblM02 = New System.Windows.Forms.Label()
+        Me.lblM01 = New System.Windows.Forms.Label()
+        Me.lblM04 = New System.Windows.Forms.Label()
+        Me.lblM03 = New System.Windows.Forms.Label()
+        Me.lblM08 = New System.Windows.Forms.Label()
+        Me.lblM07 = New System.Windows.Forms.Label()
+        Me.lblM06 = New System.Windows.Forms.Label()
+        Me.lblM05 = New System.Windows.Forms.Label()
+        Me.lblM16 = New System.Windows.Forms.Label()
+        Me.lblM15 = New System.Windows.Forms.Label()
+        Me.lblM14 = New System.Windows.Forms.Label()
+        Me.lblM13 = New System.Windows.Forms.Label()
+        Me.lblM12 = New System.Windows.Forms.Label()
+        Me.lblM11 = New System.Windows.Forms.Label()
+        Me.lblM10 = New System.Windows.Forms.Label()
+        Me.lblM09 = New System.Windows.Forms.Label()
+        Me.lblM20 = New System.Windows.Forms.Label()
+        Me.lblM19 = New System.Windows.Forms.Label()
+        Me.lblM18 = New System.Windows.Forms.Label()
+        Me.lblM17 = New System.Windows.Forms.Label()
+        Me.ChkT01 = New System.Windows.Forms.CheckBox()
+        Me.ChkM01 = New System.Windows.Forms.CheckBox()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
-        Me.MeasureCheckBox21 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox21 = New System.Windows.Forms.CheckBox()
-        Me.MeasureLabel21 = New System.Windows.Forms.Label()
+        Me.ChkM21 = New System.Windows.Forms.CheckBox()
+        Me.ChkT21 = New System.Windows.Forms.CheckBox()
+        Me.lblM21 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
-        Me.MeasureCheckBox61 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox61 = New System.Windows.Forms.CheckBox()
-        Me.MeasureLabel61 = New System.Windows.Forms.Label()
+        Me.ChkM61 = New System.Windows.Forms.CheckBox()
+        Me.ChkT61 = New System.Windows.Forms.CheckBox()
+        Me.lblM61 = New System.Windows.Forms.Label()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.Label35 = New System.Windows.Forms.Label()
         Me.Label36 = New System.Windows.Forms.Label()
-        Me.MeasureCheckBox41 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox41 = New System.Windows.Forms.CheckBox()
-        Me.MeasureLabel41 = New System.Windows.Forms.Label()
-        Me.MeasureLabel40 = New System.Windows.Forms.Label()
-        Me.MeasureLabel39 = New System.Windows.Forms.Label()
-        Me.MeasureLabel38 = New System.Windows.Forms.Label()
-        Me.MeasureLabel37 = New System.Windows.Forms.Label()
-        Me.MeasureLabel36 = New System.Windows.Forms.Label()
-        Me.MeasureLabel35 = New System.Windows.Forms.Label()
-        Me.MeasureLabel34 = New System.Windows.Forms.Label()
-        Me.MeasureLabel33 = New System.Windows.Forms.Label()
-        Me.MeasureLabel32 = New System.Windows.Forms.Label()
-        Me.MeasureLabel31 = New System.Windows.Forms.Label()
-        Me.MeasureLabel30 = New System.Windows.Forms.Label()
-        Me.MeasureLabel29 = New System.Windows.Forms.Label()
-        Me.MeasureLabel28 = New System.Windows.Forms.Label()
-        Me.MeasureLabel27 = New System.Windows.Forms.Label()
-        Me.MeasureLabel26 = New System.Windows.Forms.Label()
-        Me.MeasureLabel25 = New System.Windows.Forms.Label()
-        Me.MeasureLabel24 = New System.Windows.Forms.Label()
-        Me.MeasureLabel23 = New System.Windows.Forms.Label()
-        Me.MeasureLabel22 = New System.Windows.Forms.Label()
-        Me.MeasureLabel60 = New System.Windows.Forms.Label()
-        Me.MeasureLabel59 = New System.Windows.Forms.Label()
-        Me.MeasureLabel58 = New System.Windows.Forms.Label()
-        Me.MeasureLabel57 = New System.Windows.Forms.Label()
-        Me.MeasureLabel56 = New System.Windows.Forms.Label()
-        Me.MeasureLabel55 = New System.Windows.Forms.Label()
-        Me.MeasureLabel54 = New System.Windows.Forms.Label()
-        Me.MeasureLabel53 = New System.Windows.Forms.Label()
-        Me.MeasureLabel52 = New System.Windows.Forms.Label()
-        Me.MeasureLabel51 = New System.Windows.Forms.Label()
-        Me.MeasureLabel50 = New System.Windows.Forms.Label()
-        Me.MeasureLabel49 = New System.Windows.Forms.Label()
-        Me.MeasureLabel48 = New System.Windows.Forms.Label()
-        Me.MeasureLabel47 = New System.Windows.Forms.Label()
-        Me.MeasureLabel46 = New System.Windows.Forms.Label()
-        Me.MeasureLabel45 = New System.Windows.Forms.Label()
-        Me.MeasureLabel44 = New System.Windows.Forms.Label()
-        Me.MeasureLabel43 = New System.Windows.Forms.Label()
-        Me.MeasureLabel42 = New System.Windows.Forms.Label()
-        Me.MeasureLabel80 = New System.Windows.Forms.Label()
-        Me.MeasureLabel79 = New System.Windows.Forms.Label()
-        Me.MeasureLabel78 = New System.Windows.Forms.Label()
-        Me.MeasureLabel77 = New System.Windows.Forms.Label()
-        Me.MeasureLabel76 = New System.Windows.Forms.Label()
-        Me.MeasureLabel75 = New System.Windows.Forms.Label()
-        Me.MeasureLabel74 = New System.Windows.Forms.Label()
-        Me.MeasureLabel73 = New System.Windows.Forms.Label()
-        Me.MeasureLabel72 = New System.Windows.Forms.Label()
-        Me.MeasureLabel71 = New System.Windows.Forms.Label()
-        Me.MeasureLabel70 = New System.Windows.Forms.Label()
-        Me.MeasureLabel69 = New System.Windows.Forms.Label()
-        Me.MeasureLabel68 = New System.Windows.Forms.Label()
-        Me.MeasureLabel67 = New System.Windows.Forms.Label()
-        Me.MeasureLabel66 = New System.Windows.Forms.Label()
-        Me.MeasureLabel65 = New System.Windows.Forms.Label()
-        Me.MeasureLabel64 = New System.Windows.Forms.Label()
-        Me.MeasureLabel63 = New System.Windows.Forms.Label()
-        Me.MeasureLabel62 = New System.Windows.Forms.Label()
-        Me.MeasureCheckBox02 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox02 = New System.Windows.Forms.CheckBox()
-        Me.MeasureCheckBox04 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox04 = New System.Windows.Forms.CheckBox()
-        Me.MeasureCheckBox03 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox03 = New System.Windows.Forms.CheckBox()
-        Me.MeasureCheckBox08 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox08 = New System.Windows.Forms.CheckBox()
-        Me.MeasureCheckBox07 = New System.Windows.Forms.CheckBox()
-        Me.TestCheckBox07 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox06 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox06 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox05 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox05 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox16 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox16 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox15 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox15 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox14 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox14 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox13 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox13 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox12 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox12 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox11 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox11 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox10 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox10 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox09 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox09 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox20 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox20 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox19 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox19 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox18 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox18 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox17 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox17 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox40 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox40 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox39 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox39 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox38 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox38 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox37 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox37 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox36 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox36 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox35 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox35 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox34 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox34 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox33 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox33 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox32 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox32 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox31 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox31 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox30 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox30 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox29 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox29 = New System.Windows.Forms.CheckBox()
+        Me.ChkM41 = New System.Windows.Forms.CheckBox()
+        Me.ChkT41 = New System.Windows.Forms.CheckBox()
+        Me.lblM41 = New System.Windows.Forms.Label()
+        Me.lblM40 = New System.Windows.Forms.Label()
+        Me.lblM39 = New System.Windows.Forms.Label()
+        Me.lblM38 = New System.Windows.Forms.Label()
+        Me.lblM37 = New System.Windows.Forms.Label()
+        Me.lblM36 = New System.Windows.Forms.Label()
+        Me.lblM35 = New System.Windows.Forms.Label()
+        Me.lblM34 = New System.Windows.Forms.Label()
+        Me.lblM33 = New System.Windows.Forms.Label()
+        Me.lblM32 = New System.Windows.Forms.Label()
+        Me.lblM31 = New System.Windows.Forms.Label()
+        Me.lblM30 = New System.Windows.Forms.Label()
+        Me.lblM29 = New System.Windows.Forms.Label()
+        Me.lblM28 = New System.Windows.Forms.Label()
+        Me.lblM27 = New System.Windows.Forms.Label()
+        Me.lblM26 = New System.Windows.Forms.Label()
+        Me.lblM25 = New System.Windows.Forms.Label()
+        Me.lblM24 = New System.Windows.Forms.Label()
+        Me.lblM23 = New System.Windows.Forms.Label()
+        Me.lblM22 = New System.Windows.Forms.Label()
+        Me.lblM60 = New System.Windows.Forms.Label()
+        Me.lblM59 = New System.Windows.Forms.Label()
+        Me.lblM58 = New System.Windows.Forms.Label()
+        Me.lblM57 = New System.Windows.Forms.Label()
+        Me.lblM56 = New System.Windows.Forms.Label()
+        Me.lblM55 = New System.Windows.Forms.Label()
+        Me.lblM54 = New System.Windows.Forms.Label()
+        Me.lblM53 = New System.Windows.Forms.Label()
+        Me.lblM52 = New System.Windows.Forms.Label()
+        Me.lblM51 = New System.Windows.Forms.Label()
+        Me.lblM50 = New System.Windows.Forms.Label()
+        Me.lblM49 = New System.Windows.Forms.Label()
+        Me.lblM48 = New System.Windows.Forms.Label()
+        Me.lblM47 = New System.Windows.Forms.Label()
+        Me.lblM46 = New System.Windows.Forms.Label()
+        Me.lblM45 = New System.Windows.Forms.Label()
+        Me.lblM44 = New System.Windows.Forms.Label()
+        Me.lblM43 = New System.Windows.Forms.Label()
+        Me.lblM42 = New System.Windows.Forms.Label()
+        Me.lblM80 = New System.Windows.Forms.Label()
+        Me.lblM79 = New System.Windows.Forms.Label()
+        Me.lblM78 = New System.Windows.Forms.Label()
+        Me.lblM77 = New System.Windows.Forms.Label()
+        Me.lblM76 = New System.Windows.Forms.Label()
+        Me.lblM75 = New System.Windows.Forms.Label()
+        Me.lblM74 = New System.Windows.Forms.Label()
+        Me.lblM73 = New System.Windows.Forms.Label()
+        Me.lblM72 = New System.Windows.Forms.Label()
+        Me.lblM71 = New System.Windows.Forms.Label()
+        Me.lblM70 = New System.Windows.Forms.Label()
+        Me.lblM69 = New System.Windows.Forms.Label()
+        Me.lblM68 = New System.Windows.Forms.Label()
+        Me.lblM67 = New System.Windows.Forms.Label()
+        Me.lblM66 = New System.Windows.Forms.Label()
+        Me.lblM65 = New System.Windows.Forms.Label()
+        Me.lblM64 = New System.Windows.Forms.Label()
+        Me.lblM63 = New System.Windows.Forms.Label()
+        Me.lblM62 = New System.Windows.Forms.Label()
+        Me.ChkM02 = New System.Windows.Forms.CheckBox()
+        Me.ChkT02 = New System.Windows.Forms.CheckBox()
+        Me.ChkM04 = New System.Windows.Forms.CheckBox()
+        Me.ChkT04 = New System.Windows.Forms.CheckBox()
+        Me.ChkM03 = New System.Windows.Forms.CheckBox()
+        Me.ChkT03 = New System.Windows.Forms.CheckBox()
+        Me.ChkM08 = New System.Windows.Forms.CheckBox()
+        Me.ChkT08 = New System.Windows.Forms.CheckBox()
+        Me.ChkM07 = New System.Windows.Forms.CheckBox()
+        Me.ChkT07 = New System.Windows.Forms.CheckBox()
+        Me.ChkM06 = New System.Windows.Forms.CheckBox()
+        Me.ChkT06 = New System.Windows.Forms.CheckBox()
+        Me.ChkM05 = New System.Windows.Forms.CheckBox()
+        Me.ChkT05 = New System.Windows.Forms.CheckBox()
+        Me.ChkM16 = New System.Windows.Forms.CheckBox()
+        Me.ChkT16 = New System.Windows.Forms.CheckBox()
+        Me.ChkM15 = New System.Windows.Forms.CheckBox()
+        Me.ChkT15 = New System.Windows.Forms.CheckBox()
+        Me.ChkM14 = New System.Windows.Forms.CheckBox()
+        Me.ChkT14 = New System.Windows.Forms.CheckBox()
+        Me.ChkM13 = New System.Windows.Forms.CheckBox()
+        Me.ChkT13 = New System.Windows.Forms.CheckBox()
+        Me.ChkM12 = New System.Windows.Forms.CheckBox()
+        Me.ChkT12 = New System.Windows.Forms.CheckBox()
+        Me.ChkM11 = New System.Windows.Forms.CheckBox()
+        Me.ChkT11 = New System.Windows.Forms.CheckBox()
+        Me.ChkM10 = New System.Windows.Forms.CheckBox()
+        Me.ChkT10 = New System.Windows.Forms.CheckBox()
+        Me.ChkM09 = New System.Windows.Forms.CheckBox()
+        Me.ChkT09 = New System.Windows.Forms.CheckBox()
+        Me.ChkM20 = New System.Windows.Forms.CheckBox()
+        Me.ChkT20 = New System.Windows.Forms.CheckBox()
+        Me.ChkM19 = New System.Windows.Forms.CheckBox()
+        Me.ChkT19 = New System.Windows.Forms.CheckBox()
+        Me.ChkM18 = New System.Windows.Forms.CheckBox()
+        Me.ChkT18 = New System.Windows.Forms.CheckBox()
+        Me.ChkM17 = New System.Windows.Forms.CheckBox()
+        Me.ChkT17 = New System.Windows.Forms.CheckBox()
+        Me.ChkM40 = New System.Windows.Forms.CheckBox()
+        Me.ChkT40 = New System.Windows.Forms.CheckBox()
+        Me.ChkM39 = New System.Windows.Forms.CheckBox()
+        Me.ChkT39 = New System.Windows.Forms.CheckBox()
+        Me.ChkM38 = New System.Windows.Forms.CheckBox()
+        Me.ChkT38 = New System.Windows.Forms.CheckBox()
+        Me.ChkM37 = New System.Windows.Forms.CheckBox()
+        Me.ChkT37 = New System.Windows.Forms.CheckBox()
+        Me.ChkM36 = New System.Windows.Forms.CheckBox()
+        Me.ChkT36 = New System.Windows.Forms.CheckBox()
+        Me.ChkM35 = New System.Windows.Forms.CheckBox()
+        Me.ChkT35 = New System.Windows.Forms.CheckBox()
+        Me.ChkM34 = New System.Windows.Forms.CheckBox()
+        Me.ChkT34 = New System.Windows.Forms.CheckBox()
+        Me.ChkM33 = New System.Windows.Forms.CheckBox()
+        Me.ChkT33 = New System.Windows.Forms.CheckBox()
+        Me.ChkM32 = New System.Windows.Forms.CheckBox()
+        Me.ChkT32 = New System.Windows.Forms.CheckBox()
+        Me.ChkM31 = New System.Windows.Forms.CheckBox()
+        Me.ChkT31 = New System.Windows.Forms.CheckBox()
+        Me.ChkM30 = New System.Windows.Forms.CheckBox()
+        Me.ChkT30 = New System.Windows.Forms.CheckBox()
+        Me.ChkM29 = New System.Windows.Forms.CheckBox()
+        Me.ChkT29 = New System.Windows.Forms.CheckBox()
         Me.CheckBox28 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox28 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox27 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox27 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox26 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox26 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox25 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox25 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox24 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox24 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox23 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox23 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox22 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox22 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox60 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox60 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox59 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox59 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox58 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox58 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox57 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox57 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox56 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox56 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox55 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox55 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox54 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox54 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox53 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox53 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox52 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox52 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox51 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox51 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox50 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox50 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox49 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox49 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox48 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox48 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox47 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox47 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox46 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox46 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox45 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox45 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox44 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox44 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox43 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox43 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox42 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox42 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox80 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox80 = New System.Windows.Forms.CheckBox()
-        Me.MCheckBox79 = New System.Windows.Forms.CheckBox()
-        Me.TCheckBox79 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM78 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT78 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM77 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT77 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM76 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT76 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM75 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT75 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM74 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT74 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM73 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT73 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM72 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT72 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM71 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT71 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM70 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT70 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM69 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT69 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM68 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT68 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM67 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT67 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM66 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT66 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM65 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT65 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM64 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT64 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM63 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT63 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxM62 = New System.Windows.Forms.CheckBox()
-        Me.CheckBoxT62 = New System.Windows.Forms.CheckBox()
+        Me.ChkT28 = New System.Windows.Forms.CheckBox()
+        Me.ChkM27 = New System.Windows.Forms.CheckBox()
+        Me.ChkT27 = New System.Windows.Forms.CheckBox()
+        Me.ChkM26 = New System.Windows.Forms.CheckBox()
+        Me.ChkT26 = New System.Windows.Forms.CheckBox()
+        Me.ChkM25 = New System.Windows.Forms.CheckBox()
+        Me.ChkT25 = New System.Windows.Forms.CheckBox()
+        Me.ChkM24 = New System.Windows.Forms.CheckBox()
+        Me.ChkT24 = New System.Windows.Forms.CheckBox()
+        Me.ChkM23 = New System.Windows.Forms.CheckBox()
+        Me.ChkT23 = New System.Windows.Forms.CheckBox()
+        Me.ChkM22 = New System.Windows.Forms.CheckBox()
+        Me.ChkT22 = New System.Windows.Forms.CheckBox()
+        Me.ChkM60 = New System.Windows.Forms.CheckBox()
+        Me.ChkT60 = New System.Windows.Forms.CheckBox()
+        Me.ChkM59 = New System.Windows.Forms.CheckBox()
+        Me.ChkT59 = New System.Windows.Forms.CheckBox()
+        Me.ChkM58 = New System.Windows.Forms.CheckBox()
+        Me.ChkT58 = New System.Windows.Forms.CheckBox()
+        Me.ChkM57 = New System.Windows.Forms.CheckBox()
+        Me.ChkT57 = New System.Windows.Forms.CheckBox()
+        Me.ChkM56 = New System.Windows.Forms.CheckBox()
+        Me.ChkT56 = New System.Windows.Forms.CheckBox()
+        Me.ChkM55 = New System.Windows.Forms.CheckBox()
+        Me.ChkT55 = New System.Windows.Forms.CheckBox()
+        Me.ChkM54 = New System.Windows.Forms.CheckBox()
+        Me.ChkT54 = New System.Windows.Forms.CheckBox()
+        Me.ChkM53 = New System.Windows.Forms.CheckBox()
+        Me.ChkT53 = New System.Windows.Forms.CheckBox()
+        Me.ChkM52 = New System.Windows.Forms.CheckBox()
+        Me.ChkT52 = New System.Windows.Forms.CheckBox()
+        Me.ChkM51 = New System.Windows.Forms.CheckBox()
+        Me.ChkT51 = New System.Windows.Forms.CheckBox()
+        Me.ChkM50 = New System.Windows.Forms.CheckBox()
+        Me.ChkT50 = New System.Windows.Forms.CheckBox()
+        Me.ChkM49 = New System.Windows.Forms.CheckBox()
+        Me.ChkT49 = New System.Windows.Forms.CheckBox()
+        Me.ChkM48 = New System.Windows.Forms.CheckBox()
+        Me.ChkT48 = New System.Windows.Forms.CheckBox()
+        Me.ChkM47 = New System.Windows.Forms.CheckBox()
+        Me.ChkT47 = New System.Windows.Forms.CheckBox()
+        Me.ChkM46 = New System.Windows.Forms.CheckBox()
+        Me.ChkT46 = New System.Windows.Forms.CheckBox()
+        Me.ChkM45 = New System.Windows.Forms.CheckBox()
+        Me.ChkT45 = New System.Windows.Forms.CheckBox()
+        Me.ChkM44 = New System.Windows.Forms.CheckBox()
+        Me.ChkT44 = New System.Windows.Forms.CheckBox()
+        Me.ChkM43 = New System.Windows.Forms.CheckBox()
+        Me.ChkT43 = New System.Windows.Forms.CheckBox()
+        Me.ChkM42 = New System.Windows.Forms.CheckBox()
+        Me.ChkT42 = New System.Windows.Forms.CheckBox()
+        Me.ChkM80 = New System.Windows.Forms.CheckBox()
+        Me.ChkT80 = New System.Windows.Forms.CheckBox()
+        Me.ChkM79 = New System.Windows.Forms.CheckBox()
+        Me.ChkT79 = New System.Windows.Forms.CheckBox()
+        Me.ChkM78 = New System.Windows.Forms.CheckBox()
+        Me.ChkT78 = New System.Windows.Forms.CheckBox()
+        Me.ChkM77 = New System.Windows.Forms.CheckBox()
+        Me.ChkT77 = New System.Windows.Forms.CheckBox()
+        Me.ChkM76 = New System.Windows.Forms.CheckBox()
+        Me.ChkT76 = New System.Windows.Forms.CheckBox()
+        Me.ChkM75 = New System.Windows.Forms.CheckBox()
+        Me.ChkT75 = New System.Windows.Forms.CheckBox()
+        Me.ChkM74 = New System.Windows.Forms.CheckBox()
+        Me.ChkT74 = New System.Windows.Forms.CheckBox()
+        Me.ChkM73 = New System.Windows.Forms.CheckBox()
+        Me.ChkT73 = New System.Windows.Forms.CheckBox()
+        Me.ChkM72 = New System.Windows.Forms.CheckBox()
+        Me.ChkT72 = New System.Windows.Forms.CheckBox()
+        Me.ChkM71 = New System.Windows.Forms.CheckBox()
+        Me.ChkT71 = New System.Windows.Forms.CheckBox()
+        Me.ChkM70 = New System.Windows.Forms.CheckBox()
+        Me.ChkT70 = New System.Windows.Forms.CheckBox()
+        Me.ChkM69 = New System.Windows.Forms.CheckBox()
+        Me.ChkT69 = New System.Windows.Forms.CheckBox()
+        Me.ChkM68 = New System.Windows.Forms.CheckBox()
+        Me.ChkT68 = New System.Windows.Forms.CheckBox()
+        Me.ChkM67 = New System.Windows.Forms.CheckBox()
+        Me.ChkT67 = New System.Windows.Forms.CheckBox()
+        Me.ChkM66 = New System.Windows.Forms.CheckBox()
+        Me.ChkT66 = New System.Windows.Forms.CheckBox()
+        Me.ChkM65 = New System.Windows.Forms.CheckBox()
+        Me.ChkT65 = New System.Windows.Forms.CheckBox()
+        Me.ChkM64 = New System.Windows.Forms.CheckBox()
+        Me.ChkT64 = New System.Windows.Forms.CheckBox()
+        Me.ChkM63 = New System.Windows.Forms.CheckBox()
+        Me.ChkT63 = New System.Windows.Forms.CheckBox()
+        Me.ChkM62 = New System.Windows.Forms.CheckBox()
+        Me.ChkT62 = New System.Windows.Forms.CheckBox()
         Me.ChkHeder = New System.Windows.Forms.CheckBox()
         Me.ChkSyobetu = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtName = New NnsTextBox.NnsTextBox()
         Me.txtSyubetu_Nm = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox21 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox22 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox24 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox23 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox28 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox27 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox26 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox25 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox30 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox29 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox40 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox39 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox38 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox37 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox36 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox35 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox34 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox33 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox32 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox31 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox60 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox59 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox58 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox57 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox56 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox55 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox54 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox53 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox52 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox51 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox50 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox49 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox48 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox47 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox46 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox45 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox44 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox43 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox42 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox41 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox20 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox19 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox18 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox17 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox16 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox15 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox14 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox13 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox12 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox11 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox10 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox09 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox08 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox07 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox06 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox05 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox04 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox03 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox02 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox01 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox80 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox79 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox78 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox77 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox76 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox75 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox74 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox73 = New NnsTextBox.NnsTextBox()
-        Me.CodeTextBox72 = New NnsTextBox.NnsTextBox()
+        Me.TxtC21 = New NnsTextBox.NnsTextBox()
+        Me.TxtC22 = New NnsTextBox.NnsTextBox()
+        Me.TxtC24 = New NnsTextBox.NnsTextBox()
+        Me.TxtC23 = New NnsTextBox.NnsTextBox()
+        Me.TxtC28 = New NnsTextBox.NnsTextBox()
+        Me.TxtC27 = New NnsTextBox.NnsTextBox()
+        Me.TxtC26 = New NnsTextBox.NnsTextBox()
+        Me.TxtC25 = New NnsTextBox.NnsTextBox()
+        Me.TxtC30 = New NnsTextBox.NnsTextBox()
+        Me.TxtC29 = New NnsTextBox.NnsTextBox()
+        Me.TxtC40 = New NnsTextBox.NnsTextBox()
+        Me.TxtC39 = New NnsTextBox.NnsTextBox()
+        Me.TxtC38 = New NnsTextBox.NnsTextBox()
+        Me.TxtC37 = New NnsTextBox.NnsTextBox()
+        Me.TxtC36 = New NnsTextBox.NnsTextBox()
+        Me.TxtC35 = New NnsTextBox.NnsTextBox()
+        Me.TxtC34 = New NnsTextBox.NnsTextBox()
+        Me.TxtC33 = New NnsTextBox.NnsTextBox()
+        Me.TxtC32 = New NnsTextBox.NnsTextBox()
+        Me.TxtC31 = New NnsTextBox.NnsTextBox()
+        Me.TxtC60 = New NnsTextBox.NnsTextBox()
+        Me.TxtC59 = New NnsTextBox.NnsTextBox()
+        Me.TxtC58 = New NnsTextBox.NnsTextBox()
+        Me.TxtC57 = New NnsTextBox.NnsTextBox()
+        Me.TxtC56 = New NnsTextBox.NnsTextBox()
+        Me.TxtC55 = New NnsTextBox.NnsTextBox()
+        Me.TxtC54 = New NnsTextBox.NnsTextBox()
+        Me.TxtC53 = New NnsTextBox.NnsTextBox()
+        Me.TxtC52 = New NnsTextBox.NnsTextBox()
+        Me.TxtC51 = New NnsTextBox.NnsTextBox()
+        Me.TxtC50 = New NnsTextBox.NnsTextBox()
+        Me.TxtC49 = New NnsTextBox.NnsTextBox()
+        Me.TxtC48 = New NnsTextBox.NnsTextBox()
+        Me.TxtC47 = New NnsTextBox.NnsTextBox()
+        Me.TxtC46 = New NnsTextBox.NnsTextBox()
+        Me.TxtC45 = New NnsTextBox.NnsTextBox()
+        Me.TxtC44 = New NnsTextBox.NnsTextBox()
+        Me.TxtC43 = New NnsTextBox.NnsTextBox()
+        Me.TxtC42 = New NnsTextBox.NnsTextBox()
+        Me.TxtC41 = New NnsTextBox.NnsTextBox()
+        Me.TxtC20 = New NnsTextBox.NnsTextBox()
+        Me.TxtC19 = New NnsTextBox.NnsTextBox()
+        Me.TxtC18 = New NnsTextBox.NnsTextBox()
+        Me.TxtC17 = New NnsTextBox.NnsTextBox()
+        Me.TxtC16 = New NnsTextBox.NnsTextBox()
+        Me.TxtC15 = New NnsTextBox.NnsTextBox()
+        Me.TxtC14 = New NnsTextBox.NnsTextBox()
+        Me.TxtC13 = New NnsTextBox.NnsTextBox()
+        Me.TxtC12 = New NnsTextBox.NnsTextBox()
+        Me.TxtC11 = New NnsTextBox.NnsTextBox()
+        Me.TxtC10 = New NnsTextBox.NnsTextBox()
+        Me.TxtC09 = New NnsTextBox.NnsTextBox()
+        Me.TxtC08 = New NnsTextBox.NnsTextBox()
+        Me.TxtC07 = New NnsTextBox.NnsTextBox()
+        Me.TxtC06 = New NnsTextBox.NnsTextBox()
+        Me.TxtC05 = New NnsTextBox.NnsTextBox()
+        Me.TxtC04 = New NnsTextBox.NnsTextBox()
+        Me.TxtC03 = New NnsTextBox.NnsTextBox()
+        Me.TxtC02 = New NnsTextBox.NnsTextBox()
+        Me.TxtC01 = New NnsTextBox.NnsTextBox()
+        Me.TxtC80 = New NnsTextBox.NnsTextBox()
+        Me.TxtC79 = New NnsTextBox.NnsTextBox()
+        Me.TxtC78 = New NnsTextBox.NnsTextBox()
+        Me.TxtC77 = New NnsTextBox.NnsTextBox()
+        Me.TxtC76 = New NnsTextBox.NnsTextBox()
+        Me.TxtC75 = New NnsTextBox.NnsTextBox()
+        Me.TxtC74 = New NnsTextBox.NnsTextBox()
+        Me.TxtC73 = New NnsTextBox.NnsTextBox()
+        Me.TxtC72 = New NnsTextBox.NnsTextBox()
         Me.TxtC71 = New NnsTextBox.NnsTextBox()
         Me.TxtC70 = New NnsTextBox.NnsTextBox()
         Me.TxtC69 = New NnsTextBox.NnsTextBox()
@@ -442,52 +442,52 @@ Partial Class FrmH1280QFA_変更
         Me.ChkM102 = New System.Windows.Forms.CheckBox()
         Me.ChkT102 = New System.Windows.Forms.CheckBox()
         Me.ChkM101 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox101 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel103 = New System.Windows.Forms.Label()
-        Me.MarkLabel102 = New System.Windows.Forms.Label()
-        Me.MarkLabel101 = New System.Windows.Forms.Label()
-        Me.CodeTextBox104 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox104 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox104 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel104 = New System.Windows.Forms.Label()
+        Me.ChkT101 = New System.Windows.Forms.CheckBox()
+        Me.lblM103 = New System.Windows.Forms.Label()
+        Me.lblM102 = New System.Windows.Forms.Label()
+        Me.lblM101 = New System.Windows.Forms.Label()
+        Me.TxtC104 = New NnsTextBox.NnsTextBox()
+        Me.ChkM104 = New System.Windows.Forms.CheckBox()
+        Me.ChkT104 = New System.Windows.Forms.CheckBox()
+        Me.lblM104 = New System.Windows.Forms.Label()
         Me.txtC105 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox105 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox105 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel105 = New System.Windows.Forms.Label()
+        Me.ChkM105 = New System.Windows.Forms.CheckBox()
+        Me.ChkT105 = New System.Windows.Forms.CheckBox()
+        Me.lblM105 = New System.Windows.Forms.Label()
         Me.txtC106 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox106 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox106 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel106 = New System.Windows.Forms.Label()
-        Me.CodeTextBox107 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox107 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox107 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel107 = New System.Windows.Forms.Label()
-        Me.CodeTextBox108 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox108 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox108 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel108 = New System.Windows.Forms.Label()
+        Me.ChkM106 = New System.Windows.Forms.CheckBox()
+        Me.ChkT106 = New System.Windows.Forms.CheckBox()
+        Me.lblM106 = New System.Windows.Forms.Label()
+        Me.TxtC107 = New NnsTextBox.NnsTextBox()
+        Me.ChkM107 = New System.Windows.Forms.CheckBox()
+        Me.ChkT107 = New System.Windows.Forms.CheckBox()
+        Me.lblM107 = New System.Windows.Forms.Label()
+        Me.TxtC108 = New NnsTextBox.NnsTextBox()
+        Me.ChkM108 = New System.Windows.Forms.CheckBox()
+        Me.ChkT108 = New System.Windows.Forms.CheckBox()
+        Me.lblM108 = New System.Windows.Forms.Label()
         Me.txtC109 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox109 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox109 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel109 = New System.Windows.Forms.Label()
+        Me.ChkM109 = New System.Windows.Forms.CheckBox()
+        Me.ChkT109 = New System.Windows.Forms.CheckBox()
+        Me.lblM109 = New System.Windows.Forms.Label()
         Me.txtC110 = New NnsTextBox.NnsTextBox()
-        Me.MarkCheckBox110 = New System.Windows.Forms.CheckBox()
-        Me.TagCheckBox110 = New System.Windows.Forms.CheckBox()
-        Me.MarkLabel110 = New System.Windows.Forms.Label()
+        Me.ChkM110 = New System.Windows.Forms.CheckBox()
+        Me.ChkT110 = New System.Windows.Forms.CheckBox()
+        Me.lblM110 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'HeaderLabel1
+        'lblH1
         '
-        Me.HeaderLabel1.AutoEllipsis = True
-        Me.HeaderLabel1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.HeaderLabel1.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.HeaderLabel1.Location = New System.Drawing.Point(4, 104)
-        Me.HeaderLabel1.Name = "lblH1"
-        Me.HeaderLabel1.Size = New System.Drawing.Size(88, 16)
-        Me.HeaderLabel1.TabIndex = 2
-        Me.HeaderLabel1.Tag = "0"
-        Me.HeaderLabel1.Text = "名称 :"
-        Me.HeaderLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblH1.AutoEllipsis = True
+        Me.lblH1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblH1.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblH1.Location = New System.Drawing.Point(4, 104)
+        Me.lblH1.Name = "lblH1"
+        Me.lblH1.Size = New System.Drawing.Size(88, 16)
+        Me.lblH1.TabIndex = 2
+        Me.lblH1.Tag = "0"
+        Me.lblH1.Text = "名称 :"
+        Me.lblH1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label1
         '
@@ -515,292 +515,292 @@ Partial Class FrmH1280QFA_変更
         Me.Label2.Text = "タイトル :"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel02
+        'lblM02
         '
-        Me.MeasureLabel02.AutoEllipsis = True
-        Me.MeasureLabel02.CausesValidation = False
-        Me.MeasureLabel02.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel02.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel02.Location = New System.Drawing.Point(-4, 186)
-        Me.MeasureLabel02.Name = "lblM02"
-        Me.MeasureLabel02.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel02.TabIndex = 6
-        Me.MeasureLabel02.Tag = "0"
-        Me.MeasureLabel02.Text = "名称 :"
-        Me.MeasureLabel02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM02.AutoEllipsis = True
+        Me.lblM02.CausesValidation = False
+        Me.lblM02.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM02.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM02.Location = New System.Drawing.Point(-4, 186)
+        Me.lblM02.Name = "lblM02"
+        Me.lblM02.Size = New System.Drawing.Size(88, 16)
+        Me.lblM02.TabIndex = 6
+        Me.lblM02.Tag = "0"
+        Me.lblM02.Text = "名称 :"
+        Me.lblM02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel01
+        'lblM01
         '
-        Me.MeasureLabel01.AutoEllipsis = True
-        Me.MeasureLabel01.CausesValidation = False
-        Me.MeasureLabel01.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel01.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel01.Location = New System.Drawing.Point(530, 133)
-        Me.MeasureLabel01.Name = "lblM01"
-        Me.MeasureLabel01.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel01.TabIndex = 5
-        Me.MeasureLabel01.Tag = "0"
-        Me.MeasureLabel01.Text = "名称 :"
-        Me.MeasureLabel01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MeasureLabel01.Visible = False
+        Me.lblM01.AutoEllipsis = True
+        Me.lblM01.CausesValidation = False
+        Me.lblM01.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM01.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM01.Location = New System.Drawing.Point(530, 133)
+        Me.lblM01.Name = "lblM01"
+        Me.lblM01.Size = New System.Drawing.Size(88, 16)
+        Me.lblM01.TabIndex = 5
+        Me.lblM01.Tag = "0"
+        Me.lblM01.Text = "名称 :"
+        Me.lblM01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM01.Visible = False
         '
-        'MeasureLabel04
+        'lblM04
         '
-        Me.MeasureLabel04.AutoEllipsis = True
-        Me.MeasureLabel04.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel04.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel04.Location = New System.Drawing.Point(-4, 246)
-        Me.MeasureLabel04.Name = "lblM04"
-        Me.MeasureLabel04.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel04.TabIndex = 8
-        Me.MeasureLabel04.Tag = "0"
-        Me.MeasureLabel04.Text = "名称 :"
-        Me.MeasureLabel04.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM04.AutoEllipsis = True
+        Me.lblM04.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM04.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM04.Location = New System.Drawing.Point(-4, 246)
+        Me.lblM04.Name = "lblM04"
+        Me.lblM04.Size = New System.Drawing.Size(88, 16)
+        Me.lblM04.TabIndex = 8
+        Me.lblM04.Tag = "0"
+        Me.lblM04.Text = "名称 :"
+        Me.lblM04.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel03
+        'lblM03
         '
-        Me.MeasureLabel03.AutoEllipsis = True
-        Me.MeasureLabel03.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel03.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel03.Location = New System.Drawing.Point(-4, 206)
-        Me.MeasureLabel03.Name = "lblM03"
-        Me.MeasureLabel03.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel03.TabIndex = 7
-        Me.MeasureLabel03.Tag = "0"
-        Me.MeasureLabel03.Text = "名称 :"
-        Me.MeasureLabel03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM03.AutoEllipsis = True
+        Me.lblM03.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM03.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM03.Location = New System.Drawing.Point(-4, 206)
+        Me.lblM03.Name = "lblM03"
+        Me.lblM03.Size = New System.Drawing.Size(88, 16)
+        Me.lblM03.TabIndex = 7
+        Me.lblM03.Tag = "0"
+        Me.lblM03.Text = "名称 :"
+        Me.lblM03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel08
+        'lblM08
         '
-        Me.MeasureLabel08.AutoEllipsis = True
-        Me.MeasureLabel08.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel08.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel08.Location = New System.Drawing.Point(-4, 326)
-        Me.MeasureLabel08.Name = "lblM08"
-        Me.MeasureLabel08.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel08.TabIndex = 12
-        Me.MeasureLabel08.Tag = "0"
-        Me.MeasureLabel08.Text = "名称 :"
-        Me.MeasureLabel08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM08.AutoEllipsis = True
+        Me.lblM08.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM08.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM08.Location = New System.Drawing.Point(-4, 326)
+        Me.lblM08.Name = "lblM08"
+        Me.lblM08.Size = New System.Drawing.Size(88, 16)
+        Me.lblM08.TabIndex = 12
+        Me.lblM08.Tag = "0"
+        Me.lblM08.Text = "名称 :"
+        Me.lblM08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel07
+        'lblM07
         '
-        Me.MeasureLabel07.AutoEllipsis = True
-        Me.MeasureLabel07.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel07.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel07.Location = New System.Drawing.Point(-4, 306)
-        Me.MeasureLabel07.Name = "lblM07"
-        Me.MeasureLabel07.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel07.TabIndex = 11
-        Me.MeasureLabel07.Tag = "0"
-        Me.MeasureLabel07.Text = "名称 :"
-        Me.MeasureLabel07.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM07.AutoEllipsis = True
+        Me.lblM07.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM07.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM07.Location = New System.Drawing.Point(-4, 306)
+        Me.lblM07.Name = "lblM07"
+        Me.lblM07.Size = New System.Drawing.Size(88, 16)
+        Me.lblM07.TabIndex = 11
+        Me.lblM07.Tag = "0"
+        Me.lblM07.Text = "名称 :"
+        Me.lblM07.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel06
+        'lblM06
         '
-        Me.MeasureLabel06.AutoEllipsis = True
-        Me.MeasureLabel06.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel06.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel06.Location = New System.Drawing.Point(-4, 286)
-        Me.MeasureLabel06.Name = "lblM06"
-        Me.MeasureLabel06.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel06.TabIndex = 10
-        Me.MeasureLabel06.Tag = "0"
-        Me.MeasureLabel06.Text = "名称 :"
-        Me.MeasureLabel06.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM06.AutoEllipsis = True
+        Me.lblM06.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM06.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM06.Location = New System.Drawing.Point(-4, 286)
+        Me.lblM06.Name = "lblM06"
+        Me.lblM06.Size = New System.Drawing.Size(88, 16)
+        Me.lblM06.TabIndex = 10
+        Me.lblM06.Tag = "0"
+        Me.lblM06.Text = "名称 :"
+        Me.lblM06.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel05
+        'lblM05
         '
-        Me.MeasureLabel05.AutoEllipsis = True
-        Me.MeasureLabel05.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel05.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel05.Location = New System.Drawing.Point(-4, 266)
-        Me.MeasureLabel05.Name = "lblM05"
-        Me.MeasureLabel05.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel05.TabIndex = 9
-        Me.MeasureLabel05.Tag = "0"
-        Me.MeasureLabel05.Text = "名称 :"
-        Me.MeasureLabel05.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM05.AutoEllipsis = True
+        Me.lblM05.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM05.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM05.Location = New System.Drawing.Point(-4, 266)
+        Me.lblM05.Name = "lblM05"
+        Me.lblM05.Size = New System.Drawing.Size(88, 16)
+        Me.lblM05.TabIndex = 9
+        Me.lblM05.Tag = "0"
+        Me.lblM05.Text = "名称 :"
+        Me.lblM05.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel16
+        'lblM16
         '
-        Me.MeasureLabel16.AutoEllipsis = True
-        Me.MeasureLabel16.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel16.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel16.Location = New System.Drawing.Point(-4, 492)
-        Me.MeasureLabel16.Name = "lblM16"
-        Me.MeasureLabel16.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel16.TabIndex = 20
-        Me.MeasureLabel16.Tag = "0"
-        Me.MeasureLabel16.Text = "名称 :"
-        Me.MeasureLabel16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM16.AutoEllipsis = True
+        Me.lblM16.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM16.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM16.Location = New System.Drawing.Point(-4, 492)
+        Me.lblM16.Name = "lblM16"
+        Me.lblM16.Size = New System.Drawing.Size(88, 16)
+        Me.lblM16.TabIndex = 20
+        Me.lblM16.Tag = "0"
+        Me.lblM16.Text = "名称 :"
+        Me.lblM16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel15
+        'lblM15
         '
-        Me.MeasureLabel15.AutoEllipsis = True
-        Me.MeasureLabel15.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel15.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel15.Location = New System.Drawing.Point(-4, 472)
-        Me.MeasureLabel15.Name = "lblM15"
-        Me.MeasureLabel15.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel15.TabIndex = 19
-        Me.MeasureLabel15.Tag = "0"
-        Me.MeasureLabel15.Text = "名称 :"
-        Me.MeasureLabel15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM15.AutoEllipsis = True
+        Me.lblM15.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM15.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM15.Location = New System.Drawing.Point(-4, 472)
+        Me.lblM15.Name = "lblM15"
+        Me.lblM15.Size = New System.Drawing.Size(88, 16)
+        Me.lblM15.TabIndex = 19
+        Me.lblM15.Tag = "0"
+        Me.lblM15.Text = "名称 :"
+        Me.lblM15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel14
+        'lblM14
         '
-        Me.MeasureLabel14.AutoEllipsis = True
-        Me.MeasureLabel14.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel14.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel14.Location = New System.Drawing.Point(-4, 452)
-        Me.MeasureLabel14.Name = "lblM14"
-        Me.MeasureLabel14.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel14.TabIndex = 18
-        Me.MeasureLabel14.Tag = "0"
-        Me.MeasureLabel14.Text = "名称 :"
-        Me.MeasureLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM14.AutoEllipsis = True
+        Me.lblM14.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM14.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM14.Location = New System.Drawing.Point(-4, 452)
+        Me.lblM14.Name = "lblM14"
+        Me.lblM14.Size = New System.Drawing.Size(88, 16)
+        Me.lblM14.TabIndex = 18
+        Me.lblM14.Tag = "0"
+        Me.lblM14.Text = "名称 :"
+        Me.lblM14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel13
+        'lblM13
         '
-        Me.MeasureLabel13.AutoEllipsis = True
-        Me.MeasureLabel13.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel13.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel13.Location = New System.Drawing.Point(-4, 432)
-        Me.MeasureLabel13.Name = "lblM13"
-        Me.MeasureLabel13.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel13.TabIndex = 17
-        Me.MeasureLabel13.Tag = "0"
-        Me.MeasureLabel13.Text = "名称 :"
-        Me.MeasureLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM13.AutoEllipsis = True
+        Me.lblM13.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM13.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM13.Location = New System.Drawing.Point(-4, 432)
+        Me.lblM13.Name = "lblM13"
+        Me.lblM13.Size = New System.Drawing.Size(88, 16)
+        Me.lblM13.TabIndex = 17
+        Me.lblM13.Tag = "0"
+        Me.lblM13.Text = "名称 :"
+        Me.lblM13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel12
+        'lblM12
         '
-        Me.MeasureLabel12.AutoEllipsis = True
-        Me.MeasureLabel12.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel12.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel12.Location = New System.Drawing.Point(-4, 412)
-        Me.MeasureLabel12.Name = "lblM12"
-        Me.MeasureLabel12.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel12.TabIndex = 16
-        Me.MeasureLabel12.Tag = "0"
-        Me.MeasureLabel12.Text = "名称 :"
-        Me.MeasureLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM12.AutoEllipsis = True
+        Me.lblM12.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM12.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM12.Location = New System.Drawing.Point(-4, 412)
+        Me.lblM12.Name = "lblM12"
+        Me.lblM12.Size = New System.Drawing.Size(88, 16)
+        Me.lblM12.TabIndex = 16
+        Me.lblM12.Tag = "0"
+        Me.lblM12.Text = "名称 :"
+        Me.lblM12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel11
+        'lblM11
         '
-        Me.MeasureLabel11.AutoEllipsis = True
-        Me.MeasureLabel11.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel11.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel11.Location = New System.Drawing.Point(-4, 392)
-        Me.MeasureLabel11.Name = "lblM11"
-        Me.MeasureLabel11.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel11.TabIndex = 15
-        Me.MeasureLabel11.Tag = "0"
-        Me.MeasureLabel11.Text = "名称 :"
-        Me.MeasureLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM11.AutoEllipsis = True
+        Me.lblM11.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM11.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM11.Location = New System.Drawing.Point(-4, 392)
+        Me.lblM11.Name = "lblM11"
+        Me.lblM11.Size = New System.Drawing.Size(88, 16)
+        Me.lblM11.TabIndex = 15
+        Me.lblM11.Tag = "0"
+        Me.lblM11.Text = "名称 :"
+        Me.lblM11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel10
+        'lblM10
         '
-        Me.MeasureLabel10.AutoEllipsis = True
-        Me.MeasureLabel10.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel10.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel10.Location = New System.Drawing.Point(-4, 366)
-        Me.MeasureLabel10.Name = "lblM10"
-        Me.MeasureLabel10.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel10.TabIndex = 14
-        Me.MeasureLabel10.Tag = "0"
-        Me.MeasureLabel10.Text = "名称 :"
-        Me.MeasureLabel10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM10.AutoEllipsis = True
+        Me.lblM10.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM10.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM10.Location = New System.Drawing.Point(-4, 366)
+        Me.lblM10.Name = "lblM10"
+        Me.lblM10.Size = New System.Drawing.Size(88, 16)
+        Me.lblM10.TabIndex = 14
+        Me.lblM10.Tag = "0"
+        Me.lblM10.Text = "名称 :"
+        Me.lblM10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel09
+        'lblM09
         '
-        Me.MeasureLabel09.AutoEllipsis = True
-        Me.MeasureLabel09.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel09.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel09.Location = New System.Drawing.Point(-4, 346)
-        Me.MeasureLabel09.Name = "lblM09"
-        Me.MeasureLabel09.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel09.TabIndex = 13
-        Me.MeasureLabel09.Tag = "0"
-        Me.MeasureLabel09.Text = "名称 :"
-        Me.MeasureLabel09.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM09.AutoEllipsis = True
+        Me.lblM09.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM09.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM09.Location = New System.Drawing.Point(-4, 346)
+        Me.lblM09.Name = "lblM09"
+        Me.lblM09.Size = New System.Drawing.Size(88, 16)
+        Me.lblM09.TabIndex = 13
+        Me.lblM09.Tag = "0"
+        Me.lblM09.Text = "名称 :"
+        Me.lblM09.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel20
+        'lblM20
         '
-        Me.MeasureLabel20.AutoEllipsis = True
-        Me.MeasureLabel20.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel20.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel20.Location = New System.Drawing.Point(-4, 572)
-        Me.MeasureLabel20.Name = "lblM20"
-        Me.MeasureLabel20.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel20.TabIndex = 24
-        Me.MeasureLabel20.Tag = "0"
-        Me.MeasureLabel20.Text = "名称 :"
-        Me.MeasureLabel20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM20.AutoEllipsis = True
+        Me.lblM20.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM20.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM20.Location = New System.Drawing.Point(-4, 572)
+        Me.lblM20.Name = "lblM20"
+        Me.lblM20.Size = New System.Drawing.Size(88, 16)
+        Me.lblM20.TabIndex = 24
+        Me.lblM20.Tag = "0"
+        Me.lblM20.Text = "名称 :"
+        Me.lblM20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel19
+        'lblM19
         '
-        Me.MeasureLabel19.AutoEllipsis = True
-        Me.MeasureLabel19.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel19.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel19.Location = New System.Drawing.Point(-4, 551)
-        Me.MeasureLabel19.Name = "lblM19"
-        Me.MeasureLabel19.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel19.TabIndex = 23
-        Me.MeasureLabel19.Tag = "0"
-        Me.MeasureLabel19.Text = "名称 :"
-        Me.MeasureLabel19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM19.AutoEllipsis = True
+        Me.lblM19.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM19.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM19.Location = New System.Drawing.Point(-4, 551)
+        Me.lblM19.Name = "lblM19"
+        Me.lblM19.Size = New System.Drawing.Size(88, 16)
+        Me.lblM19.TabIndex = 23
+        Me.lblM19.Tag = "0"
+        Me.lblM19.Text = "名称 :"
+        Me.lblM19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel18
+        'lblM18
         '
-        Me.MeasureLabel18.AutoEllipsis = True
-        Me.MeasureLabel18.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel18.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel18.Location = New System.Drawing.Point(-4, 532)
-        Me.MeasureLabel18.Name = "lblM18"
-        Me.MeasureLabel18.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel18.TabIndex = 22
-        Me.MeasureLabel18.Tag = "0"
-        Me.MeasureLabel18.Text = "名称 :"
-        Me.MeasureLabel18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM18.AutoEllipsis = True
+        Me.lblM18.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM18.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM18.Location = New System.Drawing.Point(-4, 532)
+        Me.lblM18.Name = "lblM18"
+        Me.lblM18.Size = New System.Drawing.Size(88, 16)
+        Me.lblM18.TabIndex = 22
+        Me.lblM18.Tag = "0"
+        Me.lblM18.Text = "名称 :"
+        Me.lblM18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel17
+        'lblM17
         '
-        Me.MeasureLabel17.AutoEllipsis = True
-        Me.MeasureLabel17.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel17.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel17.Location = New System.Drawing.Point(-4, 512)
-        Me.MeasureLabel17.Name = "lblM17"
-        Me.MeasureLabel17.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel17.TabIndex = 21
-        Me.MeasureLabel17.Tag = "0"
-        Me.MeasureLabel17.Text = "名称 :"
-        Me.MeasureLabel17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM17.AutoEllipsis = True
+        Me.lblM17.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM17.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM17.Location = New System.Drawing.Point(-4, 512)
+        Me.lblM17.Name = "lblM17"
+        Me.lblM17.Size = New System.Drawing.Size(88, 16)
+        Me.lblM17.TabIndex = 21
+        Me.lblM17.Tag = "0"
+        Me.lblM17.Text = "名称 :"
+        Me.lblM17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'TestCheckBox01
+        'ChkT01
         '
-        Me.TestCheckBox01.AutoSize = True
-        Me.TestCheckBox01.CausesValidation = False
-        Me.TestCheckBox01.Location = New System.Drawing.Point(622, 136)
-        Me.TestCheckBox01.Name = "ChkT01"
-        Me.TestCheckBox01.Size = New System.Drawing.Size(15, 14)
-        Me.TestCheckBox01.TabIndex = 4
-        Me.TestCheckBox01.Tag = "0"
-        Me.TestCheckBox01.UseVisualStyleBackColor = True
-        Me.TestCheckBox01.Visible = False
+        Me.ChkT01.AutoSize = True
+        Me.ChkT01.CausesValidation = False
+        Me.ChkT01.Location = New System.Drawing.Point(622, 136)
+        Me.ChkT01.Name = "ChkT01"
+        Me.ChkT01.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT01.TabIndex = 4
+        Me.ChkT01.Tag = "0"
+        Me.ChkT01.UseVisualStyleBackColor = True
+        Me.ChkT01.Visible = False
         '
-        'MeasureCheckBox01
+        'ChkM01
         '
-        Me.MeasureCheckBox01.AutoSize = True
-        Me.MeasureCheckBox01.CausesValidation = False
-        Me.MeasureCheckBox01.Location = New System.Drawing.Point(680, 134)
-        Me.MeasureCheckBox01.Name = "ChkM01"
-        Me.MeasureCheckBox01.Size = New System.Drawing.Size(15, 14)
-        Me.MeasureCheckBox01.TabIndex = 6
-        Me.MeasureCheckBox01.Tag = "0"
-        Me.MeasureCheckBox01.UseVisualStyleBackColor = True
-        Me.MeasureCheckBox01.Visible = False
+        Me.ChkM01.AutoSize = True
+        Me.ChkM01.CausesValidation = False
+        Me.ChkM01.Location = New System.Drawing.Point(680, 134)
+        Me.ChkM01.Name = "ChkM01"
+        Me.ChkM01.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM01.TabIndex = 6
+        Me.ChkM01.Tag = "0"
+        Me.ChkM01.UseVisualStyleBackColor = True
+        Me.ChkM01.Visible = False
         '
         'Label26
         '
@@ -886,39 +886,39 @@ Partial Class FrmH1280QFA_変更
         Me.Label28.Text = "対象"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureCheckBox21
+        'ChkM21
         '
-        Me.MeasureCheckBox21.AutoSize = True
-        Me.MeasureCheckBox21.Location = New System.Drawing.Point(146, 594)
-        Me.MeasureCheckBox21.Name = "ChkM21"
-        Me.MeasureCheckBox21.Size = New System.Drawing.Size(15, 14)
-        Me.MeasureCheckBox21.TabIndex = 66
-        Me.MeasureCheckBox21.Tag = "0"
-        Me.MeasureCheckBox21.UseVisualStyleBackColor = True
-        Me.MeasureCheckBox21.Visible = False
+        Me.ChkM21.AutoSize = True
+        Me.ChkM21.Location = New System.Drawing.Point(146, 594)
+        Me.ChkM21.Name = "ChkM21"
+        Me.ChkM21.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM21.TabIndex = 66
+        Me.ChkM21.Tag = "0"
+        Me.ChkM21.UseVisualStyleBackColor = True
+        Me.ChkM21.Visible = False
         '
-        'TestCheckBox21
+        'ChkT21
         '
-        Me.TestCheckBox21.AutoSize = True
-        Me.TestCheckBox21.Location = New System.Drawing.Point(88, 594)
-        Me.TestCheckBox21.Name = "ChkT21"
-        Me.TestCheckBox21.Size = New System.Drawing.Size(15, 14)
-        Me.TestCheckBox21.TabIndex = 64
-        Me.TestCheckBox21.Tag = "0"
-        Me.TestCheckBox21.UseVisualStyleBackColor = True
+        Me.ChkT21.AutoSize = True
+        Me.ChkT21.Location = New System.Drawing.Point(88, 594)
+        Me.ChkT21.Name = "ChkT21"
+        Me.ChkT21.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT21.TabIndex = 64
+        Me.ChkT21.Tag = "0"
+        Me.ChkT21.UseVisualStyleBackColor = True
         '
-        'MeasureLabel21
+        'lblM21
         '
-        Me.MeasureLabel21.AutoEllipsis = True
-        Me.MeasureLabel21.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel21.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel21.Location = New System.Drawing.Point(-4, 592)
-        Me.MeasureLabel21.Name = "lblM21"
-        Me.MeasureLabel21.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel21.TabIndex = 43
-        Me.MeasureLabel21.Tag = "0"
-        Me.MeasureLabel21.Text = "名称 :"
-        Me.MeasureLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM21.AutoEllipsis = True
+        Me.lblM21.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM21.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM21.Location = New System.Drawing.Point(-4, 592)
+        Me.lblM21.Name = "lblM21"
+        Me.lblM21.Size = New System.Drawing.Size(88, 16)
+        Me.lblM21.TabIndex = 43
+        Me.lblM21.Tag = "0"
+        Me.lblM21.Text = "名称 :"
+        Me.lblM21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label30
         '
@@ -959,39 +959,39 @@ Partial Class FrmH1280QFA_変更
         Me.Label32.Text = "対象"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureCheckBox61
+        'ChkM61
         '
-        Me.MeasureCheckBox61.AutoSize = True
-        Me.MeasureCheckBox61.Location = New System.Drawing.Point(544, 514)
-        Me.MeasureCheckBox61.Name = "ChkM61"
-        Me.MeasureCheckBox61.Size = New System.Drawing.Size(15, 14)
-        Me.MeasureCheckBox61.TabIndex = 187
-        Me.MeasureCheckBox61.Tag = "0"
-        Me.MeasureCheckBox61.UseVisualStyleBackColor = True
-        Me.MeasureCheckBox61.Visible = False
+        Me.ChkM61.AutoSize = True
+        Me.ChkM61.Location = New System.Drawing.Point(544, 514)
+        Me.ChkM61.Name = "ChkM61"
+        Me.ChkM61.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM61.TabIndex = 187
+        Me.ChkM61.Tag = "0"
+        Me.ChkM61.UseVisualStyleBackColor = True
+        Me.ChkM61.Visible = False
         '
-        'TestCheckBox61
+        'ChkT61
         '
-        Me.TestCheckBox61.AutoSize = True
-        Me.TestCheckBox61.Location = New System.Drawing.Point(488, 514)
-        Me.TestCheckBox61.Name = "ChkT61"
-        Me.TestCheckBox61.Size = New System.Drawing.Size(15, 14)
-        Me.TestCheckBox61.TabIndex = 185
-        Me.TestCheckBox61.Tag = "0"
-        Me.TestCheckBox61.UseVisualStyleBackColor = True
+        Me.ChkT61.AutoSize = True
+        Me.ChkT61.Location = New System.Drawing.Point(488, 514)
+        Me.ChkT61.Name = "ChkT61"
+        Me.ChkT61.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT61.TabIndex = 185
+        Me.ChkT61.Tag = "0"
+        Me.ChkT61.UseVisualStyleBackColor = True
         '
-        'MeasureLabel61
+        'lblM61
         '
-        Me.MeasureLabel61.AutoEllipsis = True
-        Me.MeasureLabel61.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel61.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel61.Location = New System.Drawing.Point(396, 512)
-        Me.MeasureLabel61.Name = "lblM61"
-        Me.MeasureLabel61.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel61.TabIndex = 50
-        Me.MeasureLabel61.Tag = "0"
-        Me.MeasureLabel61.Text = "名称 :"
-        Me.MeasureLabel61.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM61.AutoEllipsis = True
+        Me.lblM61.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM61.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM61.Location = New System.Drawing.Point(396, 512)
+        Me.lblM61.Name = "lblM61"
+        Me.lblM61.Size = New System.Drawing.Size(88, 16)
+        Me.lblM61.TabIndex = 50
+        Me.lblM61.Tag = "0"
+        Me.lblM61.Text = "名称 :"
+        Me.lblM61.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label34
         '
@@ -1035,72 +1035,72 @@ Partial Class FrmH1280QFA_変更
         Me.Label36.Text = "対象"
         Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureCheckBox41
+        'ChkM41
         '
-        Me.MeasureCheckBox41.AutoSize = True
-        Me.MeasureCheckBox41.Location = New System.Drawing.Point(342, 553)
-        Me.MeasureCheckBox41.Name = "ChkM41"
-        Me.MeasureCheckBox41.Size = New System.Drawing.Size(15, 14)
-        Me.MeasureCheckBox41.TabIndex = 126
-        Me.MeasureCheckBox41.Tag = "0"
-        Me.MeasureCheckBox41.UseVisualStyleBackColor = True
+        Me.ChkM41.AutoSize = True
+        Me.ChkM41.Location = New System.Drawing.Point(342, 553)
+        Me.ChkM41.Name = "ChkM41"
+        Me.ChkM41.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM41.TabIndex = 126
+        Me.ChkM41.Tag = "0"
+        Me.ChkM41.UseVisualStyleBackColor = True
         '
-        'TestCheckBox41
+        'ChkT41
         '
-        Me.TestCheckBox41.AutoSize = True
-        Me.TestCheckBox41.Location = New System.Drawing.Point(286, 553)
-        Me.TestCheckBox41.Name = "ChkT41"
-        Me.TestCheckBox41.Size = New System.Drawing.Size(15, 14)
-        Me.TestCheckBox41.TabIndex = 124
-        Me.TestCheckBox41.Tag = "0"
-        Me.TestCheckBox41.UseVisualStyleBackColor = True
+        Me.ChkT41.AutoSize = True
+        Me.ChkT41.Location = New System.Drawing.Point(286, 553)
+        Me.ChkT41.Name = "ChkT41"
+        Me.ChkT41.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT41.TabIndex = 124
+        Me.ChkT41.Tag = "0"
+        Me.ChkT41.UseVisualStyleBackColor = True
         '
-        'MeasureLabel41
+        'lblM41
         '
-        Me.MeasureLabel41.AutoEllipsis = True
-        Me.MeasureLabel41.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel41.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel41.Location = New System.Drawing.Point(194, 551)
-        Me.MeasureLabel41.Name = "lblM41"
-        Me.MeasureLabel41.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel41.TabIndex = 57
-        Me.MeasureLabel41.Tag = "0"
-        Me.MeasureLabel41.Text = "名称 :"
-        Me.MeasureLabel41.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM41.AutoEllipsis = True
+        Me.lblM41.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM41.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM41.Location = New System.Drawing.Point(194, 551)
+        Me.lblM41.Name = "lblM41"
+        Me.lblM41.Size = New System.Drawing.Size(88, 16)
+        Me.lblM41.TabIndex = 57
+        Me.lblM41.Tag = "0"
+        Me.lblM41.Text = "名称 :"
+        Me.lblM41.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel40
+        'lblM40
         '
-        Me.MeasureLabel40.AutoEllipsis = True
-        Me.MeasureLabel40.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel40.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel40.Location = New System.Drawing.Point(194, 532)
-        Me.MeasureLabel40.Name = "lblM40"
-        Me.MeasureLabel40.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel40.TabIndex = 82
-        Me.MeasureLabel40.Tag = "0"
-        Me.MeasureLabel40.Text = "名称 :"
-        Me.MeasureLabel40.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM40.AutoEllipsis = True
+        Me.lblM40.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM40.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM40.Location = New System.Drawing.Point(194, 532)
+        Me.lblM40.Name = "lblM40"
+        Me.lblM40.Size = New System.Drawing.Size(88, 16)
+        Me.lblM40.TabIndex = 82
+        Me.lblM40.Tag = "0"
+        Me.lblM40.Text = "名称 :"
+        Me.lblM40.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel39
+        'lblM39
         '
-        Me.MeasureLabel39.AutoEllipsis = True
-        Me.MeasureLabel39.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel39.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel39.Location = New System.Drawing.Point(194, 512)
-        Me.MeasureLabel39.Name = "lblM39"
-        Me.MeasureLabel39.Size = New System.Drawing.Size(88, 16)
-        Me.MeasureLabel39.TabIndex = 81
-        Me.MeasureLabel39.Tag = "0"
-        Me.MeasureLabel39.Text = "名称 :"
-        Me.MeasureLabel39.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM39.AutoEllipsis = True
+        Me.lblM39.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM39.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM39.Location = New System.Drawing.Point(194, 512)
+        Me.lblM39.Name = "lblM39"
+        Me.lblM39.Size = New System.Drawing.Size(88, 16)
+        Me.lblM39.TabIndex = 81
+        Me.lblM39.Tag = "0"
+        Me.lblM39.Text = "名称 :"
+        Me.lblM39.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MeasureLabel38
+        'lblM38
         '
-        Me.MeasureLabel38.AutoEllipsis = True
-        Me.MeasureLabel38.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MeasureLabel38.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MeasureLabel38.Location = New System.Drawing.Point(194, 492)
-        Me.MeasureLabel38.Name = "lblM38"
+        Me.lblM38.AutoEllipsis = True
+        Me.lblM38.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM38.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM38.Location = New System.Drawing.Point(194, 492)
+        Me.lblM38.Name = "lblM38"
         Call Me.InitializeComponentPart2()
         Call Me.InitializeComponentPart3()
         Call Me.InitializeComponentPart4()

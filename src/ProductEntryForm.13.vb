@@ -350,8 +350,8 @@ Partial Public Class ProductEntryForm
         txtCSV_File.Text = ""
 
         lblRead_Co.Text = ""
-        OkCountLabel.Text = ""
-        NgCountLabel.Text = ""
+        lblOK_Co.Text = ""
+        lblNG_Co.Text = ""
         lblTenpoNM.Text = ""
         lblSyori_Co.Text = ""
         lblTouroku_ICo.Text = ""

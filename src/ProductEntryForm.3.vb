@@ -359,8 +359,8 @@ Partial Public Class ProductEntryForm
                     '失敗したとき
                     sub画面初期化()
                 Else
-                    OkCountLabel.Text = Format(gintOK_Co, "#0")
-                    NgCountLabel.Text = Format(gintNG_Co, "#0")
+                    lblOK_Co.Text = Format(gintOK_Co, "#0")
+                    lblNG_Co.Text = Format(gintNG_Co, "#0")
                     Fkey(PC_FP_F1) = True
                     Fkey(PC_FP_F3) = True
 

@@ -415,10 +415,10 @@ Partial Public Class ProductEntryForm
                 ' The counters are repainted every 100 file lines, header lines included, to limit
                 ' redraws.
                 If intRecordCount Mod 100 = 0 Then
-                    OkCountLabel.Text = Format(gintOK_Co, "#,##0")
-                    NgCountLabel.Text = Format(gintNG_Co, "#,##0")
-                    OkCountLabel.Refresh()
-                    NgCountLabel.Refresh()
+                    lblOK_Co.Text = Format(gintOK_Co, "#,##0")
+                    lblNG_Co.Text = Format(gintNG_Co, "#,##0")
+                    lblOK_Co.Refresh()
+                    lblNG_Co.Refresh()
                 End If
 
                 CntFP.mcntFPintPbar(1) = intR

@@ -109,8 +109,8 @@ Public Class DefinitionTests
             WhenFileDialog(StartTests.CsvFile("種別", "商品,部門", Row("1001", 120, "10"), Row("1002", 120, "99")))
             PressKey(frm, Keys.F11)
             PressKey(frm, Keys.F10)
-            Assert.Equal("1", frm.OkCountLabel.Text)
-            Assert.Equal("1", frm.NgCountLabel.Text)
+            Assert.Equal("1", frm.lblOK_Co.Text)
+            Assert.Equal("1", frm.lblNG_Co.Text)
         Finally
             frm.Close()
         End Try
@@ -242,7 +242,7 @@ Public Class DefinitionTests
             PressKey(frm, Keys.F11)
             Assert.Equal("2", frm.lblRead_Co.Text)
             PressKey(frm, Keys.F10)
-            Assert.Equal("2", frm.OkCountLabel.Text)
+            Assert.Equal("2", frm.lblOK_Co.Text)
             Assert.StartsWith("20", CStr(gudtSYOHN(1).mlngCD))
             Assert.Equal(13, CStr(gudtSYOHN(2).mlngCD).Length)
             Assert.NotEqual(gudtSYOHN(1).mlngCD, gudtSYOHN(2).mlngCD)

@@ -16,7 +16,7 @@ Public Class ErrorListReportTests
         WhenFileDialog(StartTests.CsvFile("種別", "商品,部門", "1001,,商品Ａ,,,,10", "1002,,商品Ｂ,,,,99"))
         PressKey(frm, Keys.F11)
         PressKey(frm, Keys.F10)
-        Assert.NotEqual("0", frm.NgCountLabel.Text)
+        Assert.NotEqual("0", frm.lblNG_Co.Text)
         Return frm
     End Function
 
@@ -31,7 +31,7 @@ Public Class ErrorListReportTests
         Assert.Contains(Regex.Replace(gudt帳票ヘッダー項目Data(0).mstrHeaderNm1, "[ 　]", ""), strFlat)
         Assert.Contains(Regex.Replace(gudt帳票ヘッダー項目Data(0).mstrHeaderNm6, "[ 　]", ""), strFlat)
         Assert.Matches("(?m)^2 .*1002 +商品Ｂ +.*\(99\)", text)
-        Assert.Equal(CInt(frm.NgCountLabel.Text), Regex.Matches(text, "(?m)^[0-9]+ +[0-9]").Count)
+        Assert.Equal(CInt(frm.lblNG_Co.Text), Regex.Matches(text, "(?m)^[0-9]+ +[0-9]").Count)
     End Sub
 
     ''' <summary>Today's log of the program so far.</summary>

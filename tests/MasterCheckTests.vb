@@ -139,8 +139,8 @@ Public Class MasterCheckTests
                              Row("1010", 28, "abc"),
                              Row("1011", 3, New String("あ"c, 26))))
 
-            Assert.Equal("2", frm.OkCountLabel.Text)
-            Assert.Equal("9", frm.NgCountLabel.Text)
+            Assert.Equal("2", frm.lblOK_Co.Text)
+            Assert.Equal("9", frm.lblNG_Co.Text)
             Assert.Equal({0, 0, 1, 1, 1, 1, 1, 1, 1, 1, 1}, Enumerable.Range(1, 11).Select(Function(i) gudtSYOHN(i).mintERR))
             Assert.Equal({" ,店舗(9)", " ,部門(99)", " ,メーカー(999)", " ,クラス(99)", " ,仕入先(999)", " ,品番(ZZZ)",
                           " ,担当者(99)", " ,売価(税抜)(N)", " ,商品名漢字(B)"},
@@ -164,7 +164,7 @@ Public Class MasterCheckTests
         Try
             ReadCsv(frm, Csv(Row(""), Row("")))
 
-            Assert.Equal("2", frm.OkCountLabel.Text)
+            Assert.Equal("2", frm.lblOK_Co.Text)
             Assert.Equal(2000000000060L, gudtSYOHN(1).mlngCD)
             Assert.Equal(2000000000077L, gudtSYOHN(2).mlngCD)
 
@@ -193,7 +193,7 @@ Public Class MasterCheckTests
                                                    End Sub)
         Try
             ReadCsv(frm, Csv(Row("1001", 28, "105", 29, "108")))
-            Assert.Equal("1", frm.OkCountLabel.Text)
+            Assert.Equal("1", frm.lblOK_Co.Text)
 
             Dim shown As New List(Of String)
             WhenMessage(shown)

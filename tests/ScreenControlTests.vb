@@ -179,7 +179,7 @@ Public Class ScreenControlTests
             WhenShown(Of FrmH1280QFA_変更)(
                 Sub(f)
                     PressKey(f, Keys.F5)
-                    f.MeasureCheckBox03.Checked = False
+                    f.ChkM03.Checked = False
                     gtxtC(3).SelectAll()
                     TypeText(gtxtC(3), "1")
                     gChkT(5).Checked = True
@@ -203,7 +203,7 @@ Public Class ScreenControlTests
             WhenFileDialog(StartTests.CsvFile("種別", "ヘッダー", "1001,名Ａ", "1002,名Ｂ", "1003,名Ｃ"))
             PressKey(frm, Keys.F11)
             PressKey(frm, Keys.F10)
-            Assert.Equal("3", frm.OkCountLabel.Text)
+            Assert.Equal("3", frm.lblOK_Co.Text)
             Assert.Equal({3, 3}, {bar.Maximum, bar.Value})
             Dim shown As New List(Of String)
             WhenMessage(shown)

@@ -555,113 +555,113 @@ Partial Class FrmH1280QFA_変更
         Me.ChkM101.UseVisualStyleBackColor = True
         Me.ChkM101.Visible = False
         '
-        'TagCheckBox101
+        'ChkT101
         '
-        Me.TagCheckBox101.AutoSize = True
-        Me.TagCheckBox101.Location = New System.Drawing.Point(890, 434)
-        Me.TagCheckBox101.Name = "ChkT101"
-        Me.TagCheckBox101.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox101.TabIndex = 443
-        Me.TagCheckBox101.Tag = "0"
-        Me.TagCheckBox101.UseVisualStyleBackColor = True
+        Me.ChkT101.AutoSize = True
+        Me.ChkT101.Location = New System.Drawing.Point(890, 434)
+        Me.ChkT101.Name = "ChkT101"
+        Me.ChkT101.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT101.TabIndex = 443
+        Me.ChkT101.Tag = "0"
+        Me.ChkT101.UseVisualStyleBackColor = True
         '
-        'MarkLabel103
+        'lblM103
         '
-        Me.MarkLabel103.AutoEllipsis = True
-        Me.MarkLabel103.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel103.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel103.Location = New System.Drawing.Point(786, 471)
-        Me.MarkLabel103.Name = "lblM103"
-        Me.MarkLabel103.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel103.TabIndex = 454
-        Me.MarkLabel103.Tag = "0"
-        Me.MarkLabel103.Text = "名称 :"
-        Me.MarkLabel103.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM103.AutoEllipsis = True
+        Me.lblM103.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM103.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM103.Location = New System.Drawing.Point(786, 471)
+        Me.lblM103.Name = "lblM103"
+        Me.lblM103.Size = New System.Drawing.Size(100, 17)
+        Me.lblM103.TabIndex = 454
+        Me.lblM103.Tag = "0"
+        Me.lblM103.Text = "名称 :"
+        Me.lblM103.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MarkLabel102
+        'lblM102
         '
-        Me.MarkLabel102.AutoEllipsis = True
-        Me.MarkLabel102.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel102.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel102.Location = New System.Drawing.Point(786, 450)
-        Me.MarkLabel102.Name = "lblM102"
-        Me.MarkLabel102.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel102.TabIndex = 453
-        Me.MarkLabel102.Tag = "0"
-        Me.MarkLabel102.Text = "名称 :"
-        Me.MarkLabel102.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM102.AutoEllipsis = True
+        Me.lblM102.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM102.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM102.Location = New System.Drawing.Point(786, 450)
+        Me.lblM102.Name = "lblM102"
+        Me.lblM102.Size = New System.Drawing.Size(100, 17)
+        Me.lblM102.TabIndex = 453
+        Me.lblM102.Tag = "0"
+        Me.lblM102.Text = "名称 :"
+        Me.lblM102.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'MarkLabel101
+        'lblM101
         '
-        Me.MarkLabel101.AutoEllipsis = True
-        Me.MarkLabel101.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel101.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel101.Location = New System.Drawing.Point(786, 431)
-        Me.MarkLabel101.Name = "lblM101"
-        Me.MarkLabel101.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel101.TabIndex = 452
-        Me.MarkLabel101.Tag = "0"
-        Me.MarkLabel101.Text = "名称 :"
-        Me.MarkLabel101.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM101.AutoEllipsis = True
+        Me.lblM101.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM101.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM101.Location = New System.Drawing.Point(786, 431)
+        Me.lblM101.Name = "lblM101"
+        Me.lblM101.Size = New System.Drawing.Size(100, 17)
+        Me.lblM101.TabIndex = 452
+        Me.lblM101.Tag = "0"
+        Me.lblM101.Text = "名称 :"
+        Me.lblM101.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CodeTextBox104
+        'TxtC104
         '
-        Me.CodeTextBox104.Location = New System.Drawing.Point(906, 489)
-        Me.CodeTextBox104.Name = "TxtC104"
-        Me.CodeTextBox104.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox104.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox104.NnsDefault = ""
-        Me.CodeTextBox104.NnsErrValue = False
-        Me.CodeTextBox104.NnsExitCheck = True
-        Me.CodeTextBox104.NnsFormat = ""
-        Me.CodeTextBox104.NnsMaxByte = CType(3, Short)
-        Me.CodeTextBox104.NnsMaxValue = CType(999, Decimal)
-        Me.CodeTextBox104.NnsMinValue = CType(0, Decimal)
-        Me.CodeTextBox104.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
-        Me.CodeTextBox104.NnsMsg = ""
-        Me.CodeTextBox104.NnsNextFocus = True
-        Me.CodeTextBox104.NnsOnlyChar = ""
-        Me.CodeTextBox104.NnsSelAll = True
-        Me.CodeTextBox104.Nnsﾏｲﾅｽ = False
-        Me.CodeTextBox104.Size = New System.Drawing.Size(36, 19)
-        Me.CodeTextBox104.TabIndex = 456
-        Me.CodeTextBox104.Tag = "0"
-        Me.CodeTextBox104.Text = "123"
-        Me.CodeTextBox104.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TxtC104.Location = New System.Drawing.Point(906, 489)
+        Me.TxtC104.Name = "TxtC104"
+        Me.TxtC104.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC104.NnsDecimal = CType(0, Short)
+        Me.TxtC104.NnsDefault = ""
+        Me.TxtC104.NnsErrValue = False
+        Me.TxtC104.NnsExitCheck = True
+        Me.TxtC104.NnsFormat = ""
+        Me.TxtC104.NnsMaxByte = CType(3, Short)
+        Me.TxtC104.NnsMaxValue = CType(999, Decimal)
+        Me.TxtC104.NnsMinValue = CType(0, Decimal)
+        Me.TxtC104.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
+        Me.TxtC104.NnsMsg = ""
+        Me.TxtC104.NnsNextFocus = True
+        Me.TxtC104.NnsOnlyChar = ""
+        Me.TxtC104.NnsSelAll = True
+        Me.TxtC104.Nnsﾏｲﾅｽ = False
+        Me.TxtC104.Size = New System.Drawing.Size(36, 19)
+        Me.TxtC104.TabIndex = 456
+        Me.TxtC104.Tag = "0"
+        Me.TxtC104.Text = "123"
+        Me.TxtC104.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox104
+        'ChkM104
         '
-        Me.MarkCheckBox104.AutoSize = True
-        Me.MarkCheckBox104.Location = New System.Drawing.Point(946, 494)
-        Me.MarkCheckBox104.Name = "ChkM104"
-        Me.MarkCheckBox104.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox104.TabIndex = 457
-        Me.MarkCheckBox104.Tag = "0"
-        Me.MarkCheckBox104.UseVisualStyleBackColor = True
-        Me.MarkCheckBox104.Visible = False
+        Me.ChkM104.AutoSize = True
+        Me.ChkM104.Location = New System.Drawing.Point(946, 494)
+        Me.ChkM104.Name = "ChkM104"
+        Me.ChkM104.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM104.TabIndex = 457
+        Me.ChkM104.Tag = "0"
+        Me.ChkM104.UseVisualStyleBackColor = True
+        Me.ChkM104.Visible = False
         '
-        'TagCheckBox104
+        'ChkT104
         '
-        Me.TagCheckBox104.AutoSize = True
-        Me.TagCheckBox104.Location = New System.Drawing.Point(890, 494)
-        Me.TagCheckBox104.Name = "ChkT104"
-        Me.TagCheckBox104.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox104.TabIndex = 455
-        Me.TagCheckBox104.Tag = "0"
-        Me.TagCheckBox104.UseVisualStyleBackColor = True
+        Me.ChkT104.AutoSize = True
+        Me.ChkT104.Location = New System.Drawing.Point(890, 494)
+        Me.ChkT104.Name = "ChkT104"
+        Me.ChkT104.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT104.TabIndex = 455
+        Me.ChkT104.Tag = "0"
+        Me.ChkT104.UseVisualStyleBackColor = True
         '
-        'MarkLabel104
+        'lblM104
         '
-        Me.MarkLabel104.AutoEllipsis = True
-        Me.MarkLabel104.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel104.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel104.Location = New System.Drawing.Point(786, 491)
-        Me.MarkLabel104.Name = "lblM104"
-        Me.MarkLabel104.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel104.TabIndex = 458
-        Me.MarkLabel104.Tag = "0"
-        Me.MarkLabel104.Text = "名称 :"
-        Me.MarkLabel104.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM104.AutoEllipsis = True
+        Me.lblM104.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM104.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM104.Location = New System.Drawing.Point(786, 491)
+        Me.lblM104.Name = "lblM104"
+        Me.lblM104.Size = New System.Drawing.Size(100, 17)
+        Me.lblM104.TabIndex = 458
+        Me.lblM104.Tag = "0"
+        Me.lblM104.Text = "名称 :"
+        Me.lblM104.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtC105
         '
@@ -689,41 +689,41 @@ Partial Class FrmH1280QFA_変更
         Me.txtC105.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtC105.Visible = False
         '
-        'MarkCheckBox105
+        'ChkM105
         '
-        Me.MarkCheckBox105.AutoSize = True
-        Me.MarkCheckBox105.Location = New System.Drawing.Point(946, 514)
-        Me.MarkCheckBox105.Name = "ChkM105"
-        Me.MarkCheckBox105.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox105.TabIndex = 461
-        Me.MarkCheckBox105.Tag = "0"
-        Me.MarkCheckBox105.UseVisualStyleBackColor = True
-        Me.MarkCheckBox105.Visible = False
+        Me.ChkM105.AutoSize = True
+        Me.ChkM105.Location = New System.Drawing.Point(946, 514)
+        Me.ChkM105.Name = "ChkM105"
+        Me.ChkM105.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM105.TabIndex = 461
+        Me.ChkM105.Tag = "0"
+        Me.ChkM105.UseVisualStyleBackColor = True
+        Me.ChkM105.Visible = False
         '
-        'TagCheckBox105
+        'ChkT105
         '
-        Me.TagCheckBox105.AutoSize = True
-        Me.TagCheckBox105.Location = New System.Drawing.Point(890, 514)
-        Me.TagCheckBox105.Name = "chkT105"
-        Me.TagCheckBox105.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox105.TabIndex = 459
-        Me.TagCheckBox105.Tag = "0"
-        Me.TagCheckBox105.UseVisualStyleBackColor = True
-        Me.TagCheckBox105.Visible = False
+        Me.ChkT105.AutoSize = True
+        Me.ChkT105.Location = New System.Drawing.Point(890, 514)
+        Me.ChkT105.Name = "chkT105"
+        Me.ChkT105.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT105.TabIndex = 459
+        Me.ChkT105.Tag = "0"
+        Me.ChkT105.UseVisualStyleBackColor = True
+        Me.ChkT105.Visible = False
         '
-        'MarkLabel105
+        'lblM105
         '
-        Me.MarkLabel105.AutoEllipsis = True
-        Me.MarkLabel105.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel105.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel105.Location = New System.Drawing.Point(786, 511)
-        Me.MarkLabel105.Name = "lblM105"
-        Me.MarkLabel105.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel105.TabIndex = 462
-        Me.MarkLabel105.Tag = "0"
-        Me.MarkLabel105.Text = "名称 :"
-        Me.MarkLabel105.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MarkLabel105.Visible = False
+        Me.lblM105.AutoEllipsis = True
+        Me.lblM105.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM105.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM105.Location = New System.Drawing.Point(786, 511)
+        Me.lblM105.Name = "lblM105"
+        Me.lblM105.Size = New System.Drawing.Size(100, 17)
+        Me.lblM105.TabIndex = 462
+        Me.lblM105.Tag = "0"
+        Me.lblM105.Text = "名称 :"
+        Me.lblM105.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM105.Visible = False
         '
         'txtC106
         '
@@ -750,156 +750,156 @@ Partial Class FrmH1280QFA_変更
         Me.txtC106.Text = "123"
         Me.txtC106.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox106
+        'ChkM106
         '
-        Me.MarkCheckBox106.AutoSize = True
-        Me.MarkCheckBox106.Location = New System.Drawing.Point(946, 534)
-        Me.MarkCheckBox106.Name = "Chkm106"
-        Me.MarkCheckBox106.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox106.TabIndex = 465
-        Me.MarkCheckBox106.Tag = "0"
-        Me.MarkCheckBox106.UseVisualStyleBackColor = True
-        Me.MarkCheckBox106.Visible = False
+        Me.ChkM106.AutoSize = True
+        Me.ChkM106.Location = New System.Drawing.Point(946, 534)
+        Me.ChkM106.Name = "Chkm106"
+        Me.ChkM106.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM106.TabIndex = 465
+        Me.ChkM106.Tag = "0"
+        Me.ChkM106.UseVisualStyleBackColor = True
+        Me.ChkM106.Visible = False
         '
-        'TagCheckBox106
+        'ChkT106
         '
-        Me.TagCheckBox106.AutoSize = True
-        Me.TagCheckBox106.Location = New System.Drawing.Point(890, 534)
-        Me.TagCheckBox106.Name = "ChkT106"
-        Me.TagCheckBox106.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox106.TabIndex = 463
-        Me.TagCheckBox106.Tag = "0"
-        Me.TagCheckBox106.UseVisualStyleBackColor = True
+        Me.ChkT106.AutoSize = True
+        Me.ChkT106.Location = New System.Drawing.Point(890, 534)
+        Me.ChkT106.Name = "ChkT106"
+        Me.ChkT106.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT106.TabIndex = 463
+        Me.ChkT106.Tag = "0"
+        Me.ChkT106.UseVisualStyleBackColor = True
         '
-        'MarkLabel106
+        'lblM106
         '
-        Me.MarkLabel106.AutoEllipsis = True
-        Me.MarkLabel106.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel106.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel106.Location = New System.Drawing.Point(786, 531)
-        Me.MarkLabel106.Name = "lblM106"
-        Me.MarkLabel106.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel106.TabIndex = 466
-        Me.MarkLabel106.Tag = "0"
-        Me.MarkLabel106.Text = "名称 :"
-        Me.MarkLabel106.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM106.AutoEllipsis = True
+        Me.lblM106.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM106.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM106.Location = New System.Drawing.Point(786, 531)
+        Me.lblM106.Name = "lblM106"
+        Me.lblM106.Size = New System.Drawing.Size(100, 17)
+        Me.lblM106.TabIndex = 466
+        Me.lblM106.Tag = "0"
+        Me.lblM106.Text = "名称 :"
+        Me.lblM106.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CodeTextBox107
+        'TxtC107
         '
-        Me.CodeTextBox107.Location = New System.Drawing.Point(906, 548)
-        Me.CodeTextBox107.Name = "TxtC107"
-        Me.CodeTextBox107.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox107.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox107.NnsDefault = ""
-        Me.CodeTextBox107.NnsErrValue = False
-        Me.CodeTextBox107.NnsExitCheck = True
-        Me.CodeTextBox107.NnsFormat = ""
-        Me.CodeTextBox107.NnsMaxByte = CType(3, Short)
-        Me.CodeTextBox107.NnsMaxValue = CType(999, Decimal)
-        Me.CodeTextBox107.NnsMinValue = CType(0, Decimal)
-        Me.CodeTextBox107.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
-        Me.CodeTextBox107.NnsMsg = ""
-        Me.CodeTextBox107.NnsNextFocus = True
-        Me.CodeTextBox107.NnsOnlyChar = ""
-        Me.CodeTextBox107.NnsSelAll = True
-        Me.CodeTextBox107.Nnsﾏｲﾅｽ = False
-        Me.CodeTextBox107.Size = New System.Drawing.Size(36, 19)
-        Me.CodeTextBox107.TabIndex = 468
-        Me.CodeTextBox107.Tag = "0"
-        Me.CodeTextBox107.Text = "123"
-        Me.CodeTextBox107.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TxtC107.Location = New System.Drawing.Point(906, 548)
+        Me.TxtC107.Name = "TxtC107"
+        Me.TxtC107.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC107.NnsDecimal = CType(0, Short)
+        Me.TxtC107.NnsDefault = ""
+        Me.TxtC107.NnsErrValue = False
+        Me.TxtC107.NnsExitCheck = True
+        Me.TxtC107.NnsFormat = ""
+        Me.TxtC107.NnsMaxByte = CType(3, Short)
+        Me.TxtC107.NnsMaxValue = CType(999, Decimal)
+        Me.TxtC107.NnsMinValue = CType(0, Decimal)
+        Me.TxtC107.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
+        Me.TxtC107.NnsMsg = ""
+        Me.TxtC107.NnsNextFocus = True
+        Me.TxtC107.NnsOnlyChar = ""
+        Me.TxtC107.NnsSelAll = True
+        Me.TxtC107.Nnsﾏｲﾅｽ = False
+        Me.TxtC107.Size = New System.Drawing.Size(36, 19)
+        Me.TxtC107.TabIndex = 468
+        Me.TxtC107.Tag = "0"
+        Me.TxtC107.Text = "123"
+        Me.TxtC107.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox107
+        'ChkM107
         '
-        Me.MarkCheckBox107.AutoSize = True
-        Me.MarkCheckBox107.Location = New System.Drawing.Point(946, 553)
-        Me.MarkCheckBox107.Name = "ChkM107"
-        Me.MarkCheckBox107.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox107.TabIndex = 469
-        Me.MarkCheckBox107.Tag = "0"
-        Me.MarkCheckBox107.UseVisualStyleBackColor = True
-        Me.MarkCheckBox107.Visible = False
+        Me.ChkM107.AutoSize = True
+        Me.ChkM107.Location = New System.Drawing.Point(946, 553)
+        Me.ChkM107.Name = "ChkM107"
+        Me.ChkM107.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM107.TabIndex = 469
+        Me.ChkM107.Tag = "0"
+        Me.ChkM107.UseVisualStyleBackColor = True
+        Me.ChkM107.Visible = False
         '
-        'TagCheckBox107
+        'ChkT107
         '
-        Me.TagCheckBox107.AutoSize = True
-        Me.TagCheckBox107.Location = New System.Drawing.Point(890, 553)
-        Me.TagCheckBox107.Name = "ChkT107"
-        Me.TagCheckBox107.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox107.TabIndex = 467
-        Me.TagCheckBox107.Tag = "0"
-        Me.TagCheckBox107.UseVisualStyleBackColor = True
+        Me.ChkT107.AutoSize = True
+        Me.ChkT107.Location = New System.Drawing.Point(890, 553)
+        Me.ChkT107.Name = "ChkT107"
+        Me.ChkT107.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT107.TabIndex = 467
+        Me.ChkT107.Tag = "0"
+        Me.ChkT107.UseVisualStyleBackColor = True
         '
-        'MarkLabel107
+        'lblM107
         '
-        Me.MarkLabel107.AutoEllipsis = True
-        Me.MarkLabel107.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel107.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel107.Location = New System.Drawing.Point(786, 551)
-        Me.MarkLabel107.Name = "lblM107"
-        Me.MarkLabel107.Size = New System.Drawing.Size(100, 16)
-        Me.MarkLabel107.TabIndex = 470
-        Me.MarkLabel107.Tag = "0"
-        Me.MarkLabel107.Text = "名称 :"
-        Me.MarkLabel107.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM107.AutoEllipsis = True
+        Me.lblM107.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM107.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM107.Location = New System.Drawing.Point(786, 551)
+        Me.lblM107.Name = "lblM107"
+        Me.lblM107.Size = New System.Drawing.Size(100, 16)
+        Me.lblM107.TabIndex = 470
+        Me.lblM107.Tag = "0"
+        Me.lblM107.Text = "名称 :"
+        Me.lblM107.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CodeTextBox108
+        'TxtC108
         '
-        Me.CodeTextBox108.Location = New System.Drawing.Point(906, 569)
-        Me.CodeTextBox108.Name = "TxtC108"
-        Me.CodeTextBox108.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
-        Me.CodeTextBox108.NnsDecimal = CType(0, Short)
-        Me.CodeTextBox108.NnsDefault = ""
-        Me.CodeTextBox108.NnsErrValue = False
-        Me.CodeTextBox108.NnsExitCheck = True
-        Me.CodeTextBox108.NnsFormat = ""
-        Me.CodeTextBox108.NnsMaxByte = CType(3, Short)
-        Me.CodeTextBox108.NnsMaxValue = CType(999, Decimal)
-        Me.CodeTextBox108.NnsMinValue = CType(0, Decimal)
-        Me.CodeTextBox108.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
-        Me.CodeTextBox108.NnsMsg = ""
-        Me.CodeTextBox108.NnsNextFocus = True
-        Me.CodeTextBox108.NnsOnlyChar = ""
-        Me.CodeTextBox108.NnsSelAll = True
-        Me.CodeTextBox108.Nnsﾏｲﾅｽ = False
-        Me.CodeTextBox108.Size = New System.Drawing.Size(36, 19)
-        Me.CodeTextBox108.TabIndex = 472
-        Me.CodeTextBox108.Tag = "0"
-        Me.CodeTextBox108.Text = "123"
-        Me.CodeTextBox108.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TxtC108.Location = New System.Drawing.Point(906, 569)
+        Me.TxtC108.Name = "TxtC108"
+        Me.TxtC108.NnsCharMode = CType(0, NnsTextBox.NnsTextBox.CHAR_MODE)
+        Me.TxtC108.NnsDecimal = CType(0, Short)
+        Me.TxtC108.NnsDefault = ""
+        Me.TxtC108.NnsErrValue = False
+        Me.TxtC108.NnsExitCheck = True
+        Me.TxtC108.NnsFormat = ""
+        Me.TxtC108.NnsMaxByte = CType(3, Short)
+        Me.TxtC108.NnsMaxValue = CType(999, Decimal)
+        Me.TxtC108.NnsMinValue = CType(0, Decimal)
+        Me.TxtC108.NnsMode = CType(1, NnsTextBox.NnsTextBox.USE_MODE)
+        Me.TxtC108.NnsMsg = ""
+        Me.TxtC108.NnsNextFocus = True
+        Me.TxtC108.NnsOnlyChar = ""
+        Me.TxtC108.NnsSelAll = True
+        Me.TxtC108.Nnsﾏｲﾅｽ = False
+        Me.TxtC108.Size = New System.Drawing.Size(36, 19)
+        Me.TxtC108.TabIndex = 472
+        Me.TxtC108.Tag = "0"
+        Me.TxtC108.Text = "123"
+        Me.TxtC108.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox108
+        'ChkM108
         '
-        Me.MarkCheckBox108.AutoSize = True
-        Me.MarkCheckBox108.Location = New System.Drawing.Point(946, 574)
-        Me.MarkCheckBox108.Name = "ChkM108"
-        Me.MarkCheckBox108.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox108.TabIndex = 473
-        Me.MarkCheckBox108.Tag = "0"
-        Me.MarkCheckBox108.UseVisualStyleBackColor = True
+        Me.ChkM108.AutoSize = True
+        Me.ChkM108.Location = New System.Drawing.Point(946, 574)
+        Me.ChkM108.Name = "ChkM108"
+        Me.ChkM108.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM108.TabIndex = 473
+        Me.ChkM108.Tag = "0"
+        Me.ChkM108.UseVisualStyleBackColor = True
         '
-        'TagCheckBox108
+        'ChkT108
         '
-        Me.TagCheckBox108.AutoSize = True
-        Me.TagCheckBox108.Location = New System.Drawing.Point(890, 574)
-        Me.TagCheckBox108.Name = "ChkT108"
-        Me.TagCheckBox108.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox108.TabIndex = 471
-        Me.TagCheckBox108.Tag = "0"
-        Me.TagCheckBox108.UseVisualStyleBackColor = True
+        Me.ChkT108.AutoSize = True
+        Me.ChkT108.Location = New System.Drawing.Point(890, 574)
+        Me.ChkT108.Name = "ChkT108"
+        Me.ChkT108.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT108.TabIndex = 471
+        Me.ChkT108.Tag = "0"
+        Me.ChkT108.UseVisualStyleBackColor = True
         '
-        'MarkLabel108
+        'lblM108
         '
-        Me.MarkLabel108.AutoEllipsis = True
-        Me.MarkLabel108.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel108.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel108.Location = New System.Drawing.Point(786, 571)
-        Me.MarkLabel108.Name = "lblM108"
-        Me.MarkLabel108.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel108.TabIndex = 474
-        Me.MarkLabel108.Tag = "0"
-        Me.MarkLabel108.Text = "名称 :"
-        Me.MarkLabel108.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM108.AutoEllipsis = True
+        Me.lblM108.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM108.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM108.Location = New System.Drawing.Point(786, 571)
+        Me.lblM108.Name = "lblM108"
+        Me.lblM108.Size = New System.Drawing.Size(100, 17)
+        Me.lblM108.TabIndex = 474
+        Me.lblM108.Tag = "0"
+        Me.lblM108.Text = "名称 :"
+        Me.lblM108.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtC109
         '
@@ -926,39 +926,39 @@ Partial Class FrmH1280QFA_変更
         Me.txtC109.Text = "123"
         Me.txtC109.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox109
+        'ChkM109
         '
-        Me.MarkCheckBox109.AutoSize = True
-        Me.MarkCheckBox109.Location = New System.Drawing.Point(946, 594)
-        Me.MarkCheckBox109.Name = "ChkM109"
-        Me.MarkCheckBox109.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox109.TabIndex = 477
-        Me.MarkCheckBox109.Tag = "0"
-        Me.MarkCheckBox109.UseVisualStyleBackColor = True
-        Me.MarkCheckBox109.Visible = False
+        Me.ChkM109.AutoSize = True
+        Me.ChkM109.Location = New System.Drawing.Point(946, 594)
+        Me.ChkM109.Name = "ChkM109"
+        Me.ChkM109.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM109.TabIndex = 477
+        Me.ChkM109.Tag = "0"
+        Me.ChkM109.UseVisualStyleBackColor = True
+        Me.ChkM109.Visible = False
         '
-        'TagCheckBox109
+        'ChkT109
         '
-        Me.TagCheckBox109.AutoSize = True
-        Me.TagCheckBox109.Location = New System.Drawing.Point(890, 594)
-        Me.TagCheckBox109.Name = "ChkT109"
-        Me.TagCheckBox109.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox109.TabIndex = 475
-        Me.TagCheckBox109.Tag = "0"
-        Me.TagCheckBox109.UseVisualStyleBackColor = True
+        Me.ChkT109.AutoSize = True
+        Me.ChkT109.Location = New System.Drawing.Point(890, 594)
+        Me.ChkT109.Name = "ChkT109"
+        Me.ChkT109.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT109.TabIndex = 475
+        Me.ChkT109.Tag = "0"
+        Me.ChkT109.UseVisualStyleBackColor = True
         '
-        'MarkLabel109
+        'lblM109
         '
-        Me.MarkLabel109.AutoEllipsis = True
-        Me.MarkLabel109.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel109.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel109.Location = New System.Drawing.Point(786, 591)
-        Me.MarkLabel109.Name = "lblM109"
-        Me.MarkLabel109.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel109.TabIndex = 478
-        Me.MarkLabel109.Tag = "0"
-        Me.MarkLabel109.Text = "名称 :"
-        Me.MarkLabel109.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM109.AutoEllipsis = True
+        Me.lblM109.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM109.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM109.Location = New System.Drawing.Point(786, 591)
+        Me.lblM109.Name = "lblM109"
+        Me.lblM109.Size = New System.Drawing.Size(100, 17)
+        Me.lblM109.TabIndex = 478
+        Me.lblM109.Tag = "0"
+        Me.lblM109.Text = "名称 :"
+        Me.lblM109.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtC110
         '
@@ -985,39 +985,39 @@ Partial Class FrmH1280QFA_変更
         Me.txtC110.Text = "123"
         Me.txtC110.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MarkCheckBox110
+        'ChkM110
         '
-        Me.MarkCheckBox110.AutoSize = True
-        Me.MarkCheckBox110.Location = New System.Drawing.Point(946, 614)
-        Me.MarkCheckBox110.Name = "ChkM110"
-        Me.MarkCheckBox110.Size = New System.Drawing.Size(15, 14)
-        Me.MarkCheckBox110.TabIndex = 481
-        Me.MarkCheckBox110.Tag = "0"
-        Me.MarkCheckBox110.UseVisualStyleBackColor = True
-        Me.MarkCheckBox110.Visible = False
+        Me.ChkM110.AutoSize = True
+        Me.ChkM110.Location = New System.Drawing.Point(946, 614)
+        Me.ChkM110.Name = "ChkM110"
+        Me.ChkM110.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM110.TabIndex = 481
+        Me.ChkM110.Tag = "0"
+        Me.ChkM110.UseVisualStyleBackColor = True
+        Me.ChkM110.Visible = False
         '
-        'TagCheckBox110
+        'ChkT110
         '
-        Me.TagCheckBox110.AutoSize = True
-        Me.TagCheckBox110.Location = New System.Drawing.Point(890, 614)
-        Me.TagCheckBox110.Name = "ChkT110"
-        Me.TagCheckBox110.Size = New System.Drawing.Size(15, 14)
-        Me.TagCheckBox110.TabIndex = 479
-        Me.TagCheckBox110.Tag = "0"
-        Me.TagCheckBox110.UseVisualStyleBackColor = True
+        Me.ChkT110.AutoSize = True
+        Me.ChkT110.Location = New System.Drawing.Point(890, 614)
+        Me.ChkT110.Name = "ChkT110"
+        Me.ChkT110.Size = New System.Drawing.Size(15, 14)
+        Me.ChkT110.TabIndex = 479
+        Me.ChkT110.Tag = "0"
+        Me.ChkT110.UseVisualStyleBackColor = True
         '
-        'MarkLabel110
+        'lblM110
         '
-        Me.MarkLabel110.AutoEllipsis = True
-        Me.MarkLabel110.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.MarkLabel110.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.MarkLabel110.Location = New System.Drawing.Point(786, 611)
-        Me.MarkLabel110.Name = "lblM110"
-        Me.MarkLabel110.Size = New System.Drawing.Size(100, 17)
-        Me.MarkLabel110.TabIndex = 482
-        Me.MarkLabel110.Tag = "0"
-        Me.MarkLabel110.Text = "名称 :"
-        Me.MarkLabel110.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblM110.AutoEllipsis = True
+        Me.lblM110.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.lblM110.Font = New System.Drawing.Font("MS UI Gothic", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblM110.Location = New System.Drawing.Point(786, 611)
+        Me.lblM110.Name = "lblM110"
+        Me.lblM110.Size = New System.Drawing.Size(100, 17)
+        Me.lblM110.TabIndex = 482
+        Me.lblM110.Tag = "0"
+        Me.lblM110.Text = "名称 :"
+        Me.lblM110.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'FrmH1280QFA_変更
         '
@@ -1026,33 +1026,33 @@ Partial Class FrmH1280QFA_変更
         Me.ClientSize = New System.Drawing.Size(1011, 732)
         Me.ControlBox = False
         Me.Controls.Add(Me.txtC110)
-        Me.Controls.Add(Me.MarkCheckBox110)
-        Me.Controls.Add(Me.TagCheckBox110)
-        Me.Controls.Add(Me.MarkLabel110)
+        Me.Controls.Add(Me.ChkM110)
+        Me.Controls.Add(Me.ChkT110)
+        Me.Controls.Add(Me.lblM110)
         Me.Controls.Add(Me.txtC109)
-        Me.Controls.Add(Me.MarkCheckBox109)
-        Me.Controls.Add(Me.TagCheckBox109)
-        Me.Controls.Add(Me.MarkLabel109)
-        Me.Controls.Add(Me.CodeTextBox108)
-        Me.Controls.Add(Me.MarkCheckBox108)
-        Me.Controls.Add(Me.TagCheckBox108)
-        Me.Controls.Add(Me.MarkLabel108)
-        Me.Controls.Add(Me.CodeTextBox107)
-        Me.Controls.Add(Me.MarkCheckBox107)
-        Me.Controls.Add(Me.TagCheckBox107)
-        Me.Controls.Add(Me.MarkLabel107)
+        Me.Controls.Add(Me.ChkM109)
+        Me.Controls.Add(Me.ChkT109)
+        Me.Controls.Add(Me.lblM109)
+        Me.Controls.Add(Me.TxtC108)
+        Me.Controls.Add(Me.ChkM108)
+        Me.Controls.Add(Me.ChkT108)
+        Me.Controls.Add(Me.lblM108)
+        Me.Controls.Add(Me.TxtC107)
+        Me.Controls.Add(Me.ChkM107)
+        Me.Controls.Add(Me.ChkT107)
+        Me.Controls.Add(Me.lblM107)
         Me.Controls.Add(Me.txtC106)
-        Me.Controls.Add(Me.MarkCheckBox106)
-        Me.Controls.Add(Me.TagCheckBox106)
-        Me.Controls.Add(Me.MarkLabel106)
+        Me.Controls.Add(Me.ChkM106)
+        Me.Controls.Add(Me.ChkT106)
+        Me.Controls.Add(Me.lblM106)
         Me.Controls.Add(Me.txtC105)
-        Me.Controls.Add(Me.MarkCheckBox105)
-        Me.Controls.Add(Me.TagCheckBox105)
-        Me.Controls.Add(Me.MarkLabel105)
-        Me.Controls.Add(Me.CodeTextBox104)
-        Me.Controls.Add(Me.MarkCheckBox104)
-        Me.Controls.Add(Me.TagCheckBox104)
-        Me.Controls.Add(Me.MarkLabel104)
+        Me.Controls.Add(Me.ChkM105)
+        Me.Controls.Add(Me.ChkT105)
+        Me.Controls.Add(Me.lblM105)
+        Me.Controls.Add(Me.TxtC104)
+        Me.Controls.Add(Me.ChkM104)
+        Me.Controls.Add(Me.ChkT104)
+        Me.Controls.Add(Me.lblM104)
         Me.Controls.Add(Me.TxtC103)
         Me.Controls.Add(Me.TxtC102)
         Me.Controls.Add(Me.TxtC101)
@@ -1061,10 +1061,10 @@ Partial Class FrmH1280QFA_変更
         Me.Controls.Add(Me.ChkM102)
         Me.Controls.Add(Me.ChkT102)
         Me.Controls.Add(Me.ChkM101)
-        Me.Controls.Add(Me.TagCheckBox101)
-        Me.Controls.Add(Me.MarkLabel103)
-        Me.Controls.Add(Me.MarkLabel102)
-        Me.Controls.Add(Me.MarkLabel101)
+        Me.Controls.Add(Me.ChkT101)
+        Me.Controls.Add(Me.lblM103)
+        Me.Controls.Add(Me.lblM102)
+        Me.Controls.Add(Me.lblM101)
         Me.Controls.Add(Me.lblSyohnAuto)
         Me.Controls.Add(Me.chkSyohnAuto)
         Me.Controls.Add(Me.TxtC100)
