@@ -76,7 +76,7 @@ Partial Public Class FrmH1280QFA_変更
     '------------------------------------------------------------------------------------
     '備考：
     '------------------------------------------------------------------------------------
-    Private Sub ParseCommandItemDefinition(ByVal strData() As String)
+    Private Sub subＣｏｍｍａｎｄ項目定義変換処理(ByVal strData() As String)
         '  Ｃｏｍｍａｎｄ項目定義変換処理
     End Sub
 

@@ -228,9 +228,9 @@ Partial Public Class ProductEntryForm
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
 
         Dim hRptPrint As mFrmRptPrint
-        Dim hFrmH1280QFA_Core As FrmH1280QFA_変更
+        Dim hFrmH1280QFA_確認 As FrmH1280QFA_変更
         Dim hFrmH1280QFA_設定 As FrmH1280QFA_設定
-        Dim hFrmH1280QFA_Detail1 As FrmH1280QFA_変更
+        Dim hFrmH1280QFA_変更 As FrmH1280QFA_変更
         Dim intP As Integer
 
         Select Case e
@@ -315,14 +315,14 @@ Partial Public Class ProductEntryForm
 
             Case PC_FP_F9                             '定義確認
 
-                hFrmH1280QFA_Core = New FrmH1280QFA_変更
+                hFrmH1280QFA_確認 = New FrmH1280QFA_変更
 
                 ' Opens the layout in view-only mode. Unlike F9 with Shift, no definition fields
                 ' are copied in first.
-                hFrmH1280QFA_Core.gblnRead_only = True
+                hFrmH1280QFA_確認.gblnRead_only = True
 
-                hFrmH1280QFA_Core.ShowDialog()
-                hFrmH1280QFA_Core = Nothing
+                hFrmH1280QFA_確認.ShowDialog()
+                hFrmH1280QFA_確認 = Nothing
 
                 CntFP.cntsubFP_Disp(1)
 
@@ -413,131 +413,131 @@ Partial Public Class ProductEntryForm
                 CntFP.cntsubFP_Disp(1)
             Case PC_FP_F9_SHIFT                             '定義変更
 
-                hFrmH1280QFA_Detail1 = New FrmH1280QFA_変更
+                hFrmH1280QFA_変更 = New FrmH1280QFA_変更
 
                 ' Every field of the definition is copied one by one, so a field added to XmlData
                 ' must also be added here, or the editor will not receive its value.
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml名称 = mXml画面定義.Xml名称
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlタイトル = mXml画面定義.Xmlタイトル
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml種別 = mXml画面定義.Xml種別
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlヘダー = mXml画面定義.Xmlヘダー
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml店舗 = mXml画面定義.Xml店舗
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml商品 = mXml画面定義.Xml商品
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlサブ = mXml画面定義.Xmlサブ
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml漢字 = mXml画面定義.Xml漢字
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlカナ = mXml画面定義.Xmlカナ
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml規格 = mXml画面定義.Xml規格
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml部門 = mXml画面定義.Xml部門
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlメーカー = mXml画面定義.Xmlメーカー
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlクラス = mXml画面定義.Xmlクラス
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlレポ = mXml画面定義.Xmlレポ
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml品番 = mXml画面定義.Xml品番
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlカラー = mXml画面定義.Xmlカラー
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlサイズ = mXml画面定義.Xmlサイズ
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml税売上 = mXml画面定義.Xml税売上
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml税仕入 = mXml画面定義.Xml税仕入
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml委託 = mXml画面定義.Xml委託
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlセット = mXml画面定義.Xmlセット
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml値引1 = mXml画面定義.Xml値引1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml値引2 = mXml画面定義.Xml値引2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlポイント = mXml画面定義.Xmlポイント
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlミックス = mXml画面定義.Xmlミックス
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml棚番 = mXml画面定義.Xml棚番
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml担当者 = mXml画面定義.Xml担当者
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml酒級 = mXml画面定義.Xml酒級
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml度数 = mXml画面定義.Xml度数
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml容量 = mXml画面定義.Xml容量
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml入り数 = mXml画面定義.Xml入り数
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml単位 = mXml画面定義.Xml単位
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml定価 = mXml画面定義.Xml定価
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml移動平均 = mXml画面定義.Xml移動平均
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml仕入先 = mXml画面定義.Xml仕入先
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価込 = mXml画面定義.Xml売価込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価 = mXml画面定義.Xml売価
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価込 = mXml画面定義.Xml原価込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価 = mXml画面定義.Xml原価
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml特売価込 = mXml画面定義.Xml特売価込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml特売価 = mXml画面定義.Xml特売価
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml特原価込 = mXml画面定義.Xml特原価込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml特原価 = mXml画面定義.Xml特原価
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml仕入先1 = mXml画面定義.Xml仕入先1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価1込 = mXml画面定義.Xml売価1込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価1 = mXml画面定義.Xml売価1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価1込 = mXml画面定義.Xml原価1込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価1 = mXml画面定義.Xml原価1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml仕入先2 = mXml画面定義.Xml仕入先2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価2込 = mXml画面定義.Xml売価2込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売価2 = mXml画面定義.Xml売価2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価2込 = mXml画面定義.Xml原価2込
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価2 = mXml画面定義.Xml原価2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客単価1 = mXml画面定義.Xml顧客単価1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客単価2 = mXml画面定義.Xml顧客単価2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客単価3 = mXml画面定義.Xml顧客単価3
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml最終売上 = mXml画面定義.Xml最終売上
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml最初仕入 = mXml画面定義.Xml最初仕入
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml最終仕入 = mXml画面定義.Xml最終仕入
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlカラー番 = mXml画面定義.Xmlカラー番
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlサイズ番 = mXml画面定義.Xmlサイズ番
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml季節 = mXml画面定義.Xml季節
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml原価金額 = mXml画面定義.Xml原価金額
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlプレス = mXml画面定義.Xmlプレス
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画1 = mXml画面定義.Xml企画1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画2 = mXml画面定義.Xml企画2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画3 = mXml画面定義.Xml企画3
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画4 = mXml画面定義.Xml企画4
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画5 = mXml画面定義.Xml企画5
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml企画6 = mXml画面定義.Xml企画6
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml品番1 = mXml画面定義.Xml品番1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml品番2 = mXml画面定義.Xml品番2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml在庫数量 = mXml画面定義.Xml在庫数量
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml在庫下代 = mXml画面定義.Xml在庫下代
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml在庫上代 = mXml画面定義.Xml在庫上代
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml自由1 = mXml画面定義.Xml自由1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml緊急登録 = mXml画面定義.Xml緊急登録
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml決済日付 = mXml画面定義.Xml決済日付
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価1 = mXml画面定義.Xml顧客売価1
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価2 = mXml画面定義.Xml顧客売価2
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価3 = mXml画面定義.Xml顧客売価3
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価4 = mXml画面定義.Xml顧客売価4
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価5 = mXml画面定義.Xml顧客売価5
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価6 = mXml画面定義.Xml顧客売価6
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価7 = mXml画面定義.Xml顧客売価7
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価8 = mXml画面定義.Xml顧客売価8
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価9 = mXml画面定義.Xml顧客売価9
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価10 = mXml画面定義.Xml顧客売価10
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価1S = mXml画面定義.Xml顧客売価1S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価2S = mXml画面定義.Xml顧客売価2S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価3S = mXml画面定義.Xml顧客売価3S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価4S = mXml画面定義.Xml顧客売価4S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価5S = mXml画面定義.Xml顧客売価5S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価6S = mXml画面定義.Xml顧客売価6S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価7S = mXml画面定義.Xml顧客売価7S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価8S = mXml画面定義.Xml顧客売価8S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価9S = mXml画面定義.Xml顧客売価9S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml顧客売価10S = mXml画面定義.Xml顧客売価10S
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml発売日 = mXml画面定義.Xml発売日
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml締切日 = mXml画面定義.Xml締切日
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlメモ = mXml画面定義.Xmlメモ
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml売上値引率 = mXml画面定義.Xml売上値引率
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml最小発注数 = mXml画面定義.Xml最小発注数
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml最大発注数 = mXml画面定義.Xml最大発注数
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml画像ファイル名 = mXml画面定義.Xml画像ファイル名
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml免税区分 = mXml画面定義.Xml免税区分
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml付与ポイント = mXml画面定義.Xml付与ポイント
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml発注区分 = mXml画面定義.Xml発注区分
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml発注単位 = mXml画面定義.Xml発注単位
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml発注停止 = mXml画面定義.Xml発注停止
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml発注点 = mXml画面定義.Xml発注点
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml適正在庫 = mXml画面定義.Xml適正在庫
-                hFrmH1280QFA_Detail1.hXml画面定義.Xml帳票ヘッダーA = mXml画面定義.Xml帳票ヘッダーA
-                hFrmH1280QFA_Detail1.hXml画面定義.Xmlプリンター = mXml画面定義.Xmlプリンター
+                hFrmH1280QFA_変更.hXml画面定義.Xml名称 = mXml画面定義.Xml名称
+                hFrmH1280QFA_変更.hXml画面定義.Xmlタイトル = mXml画面定義.Xmlタイトル
+                hFrmH1280QFA_変更.hXml画面定義.Xml種別 = mXml画面定義.Xml種別
+                hFrmH1280QFA_変更.hXml画面定義.Xmlヘダー = mXml画面定義.Xmlヘダー
+                hFrmH1280QFA_変更.hXml画面定義.Xml店舗 = mXml画面定義.Xml店舗
+                hFrmH1280QFA_変更.hXml画面定義.Xml商品 = mXml画面定義.Xml商品
+                hFrmH1280QFA_変更.hXml画面定義.Xmlサブ = mXml画面定義.Xmlサブ
+                hFrmH1280QFA_変更.hXml画面定義.Xml漢字 = mXml画面定義.Xml漢字
+                hFrmH1280QFA_変更.hXml画面定義.Xmlカナ = mXml画面定義.Xmlカナ
+                hFrmH1280QFA_変更.hXml画面定義.Xml規格 = mXml画面定義.Xml規格
+                hFrmH1280QFA_変更.hXml画面定義.Xml部門 = mXml画面定義.Xml部門
+                hFrmH1280QFA_変更.hXml画面定義.Xmlメーカー = mXml画面定義.Xmlメーカー
+                hFrmH1280QFA_変更.hXml画面定義.Xmlクラス = mXml画面定義.Xmlクラス
+                hFrmH1280QFA_変更.hXml画面定義.Xmlレポ = mXml画面定義.Xmlレポ
+                hFrmH1280QFA_変更.hXml画面定義.Xml品番 = mXml画面定義.Xml品番
+                hFrmH1280QFA_変更.hXml画面定義.Xmlカラー = mXml画面定義.Xmlカラー
+                hFrmH1280QFA_変更.hXml画面定義.Xmlサイズ = mXml画面定義.Xmlサイズ
+                hFrmH1280QFA_変更.hXml画面定義.Xml税売上 = mXml画面定義.Xml税売上
+                hFrmH1280QFA_変更.hXml画面定義.Xml税仕入 = mXml画面定義.Xml税仕入
+                hFrmH1280QFA_変更.hXml画面定義.Xml委託 = mXml画面定義.Xml委託
+                hFrmH1280QFA_変更.hXml画面定義.Xmlセット = mXml画面定義.Xmlセット
+                hFrmH1280QFA_変更.hXml画面定義.Xml値引1 = mXml画面定義.Xml値引1
+                hFrmH1280QFA_変更.hXml画面定義.Xml値引2 = mXml画面定義.Xml値引2
+                hFrmH1280QFA_変更.hXml画面定義.Xmlポイント = mXml画面定義.Xmlポイント
+                hFrmH1280QFA_変更.hXml画面定義.Xmlミックス = mXml画面定義.Xmlミックス
+                hFrmH1280QFA_変更.hXml画面定義.Xml棚番 = mXml画面定義.Xml棚番
+                hFrmH1280QFA_変更.hXml画面定義.Xml担当者 = mXml画面定義.Xml担当者
+                hFrmH1280QFA_変更.hXml画面定義.Xml酒級 = mXml画面定義.Xml酒級
+                hFrmH1280QFA_変更.hXml画面定義.Xml度数 = mXml画面定義.Xml度数
+                hFrmH1280QFA_変更.hXml画面定義.Xml容量 = mXml画面定義.Xml容量
+                hFrmH1280QFA_変更.hXml画面定義.Xml入り数 = mXml画面定義.Xml入り数
+                hFrmH1280QFA_変更.hXml画面定義.Xml単位 = mXml画面定義.Xml単位
+                hFrmH1280QFA_変更.hXml画面定義.Xml定価 = mXml画面定義.Xml定価
+                hFrmH1280QFA_変更.hXml画面定義.Xml移動平均 = mXml画面定義.Xml移動平均
+                hFrmH1280QFA_変更.hXml画面定義.Xml仕入先 = mXml画面定義.Xml仕入先
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価込 = mXml画面定義.Xml売価込
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価 = mXml画面定義.Xml売価
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価込 = mXml画面定義.Xml原価込
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価 = mXml画面定義.Xml原価
+                hFrmH1280QFA_変更.hXml画面定義.Xml特売価込 = mXml画面定義.Xml特売価込
+                hFrmH1280QFA_変更.hXml画面定義.Xml特売価 = mXml画面定義.Xml特売価
+                hFrmH1280QFA_変更.hXml画面定義.Xml特原価込 = mXml画面定義.Xml特原価込
+                hFrmH1280QFA_変更.hXml画面定義.Xml特原価 = mXml画面定義.Xml特原価
+                hFrmH1280QFA_変更.hXml画面定義.Xml仕入先1 = mXml画面定義.Xml仕入先1
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価1込 = mXml画面定義.Xml売価1込
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価1 = mXml画面定義.Xml売価1
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価1込 = mXml画面定義.Xml原価1込
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価1 = mXml画面定義.Xml原価1
+                hFrmH1280QFA_変更.hXml画面定義.Xml仕入先2 = mXml画面定義.Xml仕入先2
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価2込 = mXml画面定義.Xml売価2込
+                hFrmH1280QFA_変更.hXml画面定義.Xml売価2 = mXml画面定義.Xml売価2
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価2込 = mXml画面定義.Xml原価2込
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価2 = mXml画面定義.Xml原価2
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客単価1 = mXml画面定義.Xml顧客単価1
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客単価2 = mXml画面定義.Xml顧客単価2
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客単価3 = mXml画面定義.Xml顧客単価3
+                hFrmH1280QFA_変更.hXml画面定義.Xml最終売上 = mXml画面定義.Xml最終売上
+                hFrmH1280QFA_変更.hXml画面定義.Xml最初仕入 = mXml画面定義.Xml最初仕入
+                hFrmH1280QFA_変更.hXml画面定義.Xml最終仕入 = mXml画面定義.Xml最終仕入
+                hFrmH1280QFA_変更.hXml画面定義.Xmlカラー番 = mXml画面定義.Xmlカラー番
+                hFrmH1280QFA_変更.hXml画面定義.Xmlサイズ番 = mXml画面定義.Xmlサイズ番
+                hFrmH1280QFA_変更.hXml画面定義.Xml季節 = mXml画面定義.Xml季節
+                hFrmH1280QFA_変更.hXml画面定義.Xml原価金額 = mXml画面定義.Xml原価金額
+                hFrmH1280QFA_変更.hXml画面定義.Xmlプレス = mXml画面定義.Xmlプレス
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画1 = mXml画面定義.Xml企画1
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画2 = mXml画面定義.Xml企画2
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画3 = mXml画面定義.Xml企画3
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画4 = mXml画面定義.Xml企画4
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画5 = mXml画面定義.Xml企画5
+                hFrmH1280QFA_変更.hXml画面定義.Xml企画6 = mXml画面定義.Xml企画6
+                hFrmH1280QFA_変更.hXml画面定義.Xml品番1 = mXml画面定義.Xml品番1
+                hFrmH1280QFA_変更.hXml画面定義.Xml品番2 = mXml画面定義.Xml品番2
+                hFrmH1280QFA_変更.hXml画面定義.Xml在庫数量 = mXml画面定義.Xml在庫数量
+                hFrmH1280QFA_変更.hXml画面定義.Xml在庫下代 = mXml画面定義.Xml在庫下代
+                hFrmH1280QFA_変更.hXml画面定義.Xml在庫上代 = mXml画面定義.Xml在庫上代
+                hFrmH1280QFA_変更.hXml画面定義.Xml自由1 = mXml画面定義.Xml自由1
+                hFrmH1280QFA_変更.hXml画面定義.Xml緊急登録 = mXml画面定義.Xml緊急登録
+                hFrmH1280QFA_変更.hXml画面定義.Xml決済日付 = mXml画面定義.Xml決済日付
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価1 = mXml画面定義.Xml顧客売価1
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価2 = mXml画面定義.Xml顧客売価2
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価3 = mXml画面定義.Xml顧客売価3
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価4 = mXml画面定義.Xml顧客売価4
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価5 = mXml画面定義.Xml顧客売価5
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価6 = mXml画面定義.Xml顧客売価6
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価7 = mXml画面定義.Xml顧客売価7
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価8 = mXml画面定義.Xml顧客売価8
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価9 = mXml画面定義.Xml顧客売価9
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価10 = mXml画面定義.Xml顧客売価10
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価1S = mXml画面定義.Xml顧客売価1S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価2S = mXml画面定義.Xml顧客売価2S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価3S = mXml画面定義.Xml顧客売価3S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価4S = mXml画面定義.Xml顧客売価4S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価5S = mXml画面定義.Xml顧客売価5S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価6S = mXml画面定義.Xml顧客売価6S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価7S = mXml画面定義.Xml顧客売価7S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価8S = mXml画面定義.Xml顧客売価8S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価9S = mXml画面定義.Xml顧客売価9S
+                hFrmH1280QFA_変更.hXml画面定義.Xml顧客売価10S = mXml画面定義.Xml顧客売価10S
+                hFrmH1280QFA_変更.hXml画面定義.Xml発売日 = mXml画面定義.Xml発売日
+                hFrmH1280QFA_変更.hXml画面定義.Xml締切日 = mXml画面定義.Xml締切日
+                hFrmH1280QFA_変更.hXml画面定義.Xmlメモ = mXml画面定義.Xmlメモ
+                hFrmH1280QFA_変更.hXml画面定義.Xml売上値引率 = mXml画面定義.Xml売上値引率
+                hFrmH1280QFA_変更.hXml画面定義.Xml最小発注数 = mXml画面定義.Xml最小発注数
+                hFrmH1280QFA_変更.hXml画面定義.Xml最大発注数 = mXml画面定義.Xml最大発注数
+                hFrmH1280QFA_変更.hXml画面定義.Xml画像ファイル名 = mXml画面定義.Xml画像ファイル名
+                hFrmH1280QFA_変更.hXml画面定義.Xml免税区分 = mXml画面定義.Xml免税区分
+                hFrmH1280QFA_変更.hXml画面定義.Xml付与ポイント = mXml画面定義.Xml付与ポイント
+                hFrmH1280QFA_変更.hXml画面定義.Xml発注区分 = mXml画面定義.Xml発注区分
+                hFrmH1280QFA_変更.hXml画面定義.Xml発注単位 = mXml画面定義.Xml発注単位
+                hFrmH1280QFA_変更.hXml画面定義.Xml発注停止 = mXml画面定義.Xml発注停止
+                hFrmH1280QFA_変更.hXml画面定義.Xml発注点 = mXml画面定義.Xml発注点
+                hFrmH1280QFA_変更.hXml画面定義.Xml適正在庫 = mXml画面定義.Xml適正在庫
+                hFrmH1280QFA_変更.hXml画面定義.Xml帳票ヘッダーA = mXml画面定義.Xml帳票ヘッダーA
+                hFrmH1280QFA_変更.hXml画面定義.Xmlプリンター = mXml画面定義.Xmlプリンター
 
-                hFrmH1280QFA_Detail1.gblnRead_only = False
+                hFrmH1280QFA_変更.gblnRead_only = False
 
-                hFrmH1280QFA_Detail1.ShowDialog()
+                hFrmH1280QFA_変更.ShowDialog()
 
                 ' The screen is reset only when the editor reports that it saved a change.
-                If hFrmH1280QFA_Detail1.gblnSetFlag = True Then
+                If hFrmH1280QFA_変更.gblnSetFlag = True Then
                     sub画面初期化()
 
                 End If
@@ -553,7 +553,7 @@ Partial Public Class ProductEntryForm
                     lblTenpoNM.Visible = True
                 End If
 
-                hFrmH1280QFA_Detail1 = Nothing
+                hFrmH1280QFA_変更 = Nothing
 
                 CntFP.cntsubFP_Disp(1)
 
