@@ -3,7 +3,7 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' F5 エラー表示, F6 エラー印字 and F7 エラーＰＤＦ (issue 7): the rows F10 found in error, shown,
+''' F5 エラー表示, F6 エラー印字 and F7 エラーＰＤＦ: the rows F10 found in error, shown,
 ''' printed and written to PDF by mFrmRptPrint through the error list RptH1280QFA_Out.
 ''' </summary>
 Public Class ErrorListReportTests

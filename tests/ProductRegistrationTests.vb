@@ -2,7 +2,7 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' F12 実行 (issue 6): the rows checked by F10 registered in the product master through
+''' F12 実行: the rows checked by F10 registered in the product master through
 ''' clsSYOHN配列, with the counts on the screen and the rows in the database.
 ''' </summary>
 Public Class ProductRegistrationTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The screen controls and dialogs (issue 5) as the program uses them: the header and F-key
+''' The screen controls and dialogs as the program uses them: the header and F-key
 ''' panels, the keyboard and mouse on the keys, Shift's second page, the staff picker with its
 ''' password, the store selection, the settings screen's administrator password, and the
 ''' definition editor's text boxes.
