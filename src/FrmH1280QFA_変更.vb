@@ -15,35 +15,35 @@ Partial Public Class FrmH1280QFA_変更
 
         'CntFP
         CntFP.mcntFPintF_FUNC(0) = True         '１
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"          '戻る
-        CntFP.mcntFPstrB_NAME(1) = "戻る"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F戻る) = True
+        CntFP.mcntFPstrL_NAME(C_F戻る) = "F1"          '戻る
+        CntFP.mcntFPstrB_NAME(C_F戻る) = "戻る"
+        CntFP.mcntFPcolBColor(C_F戻る) = Color.LightCoral
+        CntFP.mcntFPcolFColor(C_F戻る) = Color.Black
 
-        CntFP.mcntFPintF_FUNC(3) = True         '３
-        CntFP.mcntFPstrL_NAME(3) = "F3"          '中止
-        CntFP.mcntFPstrB_NAME(3) = "中止"
-        CntFP.mcntFPcolBColor(3) = Color.LightPink
-        CntFP.mcntFPcolFColor(3) = Color.Red
+        CntFP.mcntFPintF_FUNC(C_F中止) = True         '３
+        CntFP.mcntFPstrL_NAME(C_F中止) = "F3"          '中止
+        CntFP.mcntFPstrB_NAME(C_F中止) = "中止"
+        CntFP.mcntFPcolBColor(C_F中止) = Color.LightPink
+        CntFP.mcntFPcolFColor(C_F中止) = Color.Red
 
-        CntFP.mcntFPintF_FUNC(8) = True         '８
-        CntFP.mcntFPstrL_NAME(8) = "F8"          '検索処理
-        CntFP.mcntFPstrB_NAME(8) = "読込"
-        CntFP.mcntFPcolBColor(8) = gcolB新規
-        CntFP.mcntFPcolFColor(8) = gcolF新規
+        CntFP.mcntFPintF_FUNC(C_F読込) = True         '８
+        CntFP.mcntFPstrL_NAME(C_F読込) = "F8"          '検索処理
+        CntFP.mcntFPstrB_NAME(C_F読込) = "読込"
+        CntFP.mcntFPcolBColor(C_F読込) = gcolB新規
+        CntFP.mcntFPcolFColor(C_F読込) = gcolF新規
 
-        CntFP.mcntFPintF_FUNC(9) = True         '９
-        CntFP.mcntFPstrL_NAME(9) = "F9"          '定義書出
-        CntFP.mcntFPstrB_NAME(9) = "書出"
-        CntFP.mcntFPcolBColor(9) = gcolB削除
-        CntFP.mcntFPcolFColor(9) = gcolF削除
+        CntFP.mcntFPintF_FUNC(C_F書出) = True         '９
+        CntFP.mcntFPstrL_NAME(C_F書出) = "F9"          '定義書出
+        CntFP.mcntFPstrB_NAME(C_F書出) = "書出"
+        CntFP.mcntFPcolBColor(C_F書出) = gcolB削除
+        CntFP.mcntFPcolFColor(C_F書出) = gcolF削除
 
-        CntFP.mcntFPintF_FUNC(5) = True         '５
-        CntFP.mcntFPstrL_NAME(5) = "F5"          '初期化
-        CntFP.mcntFPstrB_NAME(5) = "初期化"
-        CntFP.mcntFPcolBColor(5) = Color.LightGray
-        CntFP.mcntFPcolFColor(5) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F初期化) = True         '５
+        CntFP.mcntFPstrL_NAME(C_F初期化) = "F5"          '初期化
+        CntFP.mcntFPstrB_NAME(C_F初期化) = "初期化"
+        CntFP.mcntFPcolBColor(C_F初期化) = Color.LightGray
+        CntFP.mcntFPcolFColor(C_F初期化) = Color.Black
 
         CntFP.mcntFPintF_FUNC(C_F確定) = True         '１２
         CntFP.mcntFPstrL_NAME(C_F確定) = "F12"         '確定
@@ -101,27 +101,27 @@ Partial Public Class FrmH1280QFA_変更
     Private Sub CntFP_cntFkey_Down(e As Integer) Handles CntFP.cntFkey_Down
         Dim L_blnRtn As Boolean
         Select Case e
-            Case 1
+            Case C_F戻る
                 ' The caller sees False here, and True only after a successful F12.
                 gblnSetFlag = False
                 Me.Close()
-            Case 3
+            Case C_F中止
                 ' Redisplaying from the stored values throws away unsaved edits.
                 Call sub定義_Disp()
 
-            Case 8
+            Case C_F読込
                 L_blnRtn = Fnc定義検索処理_Main()
 
                 Me.Refresh()
-            Case 9
+            Case C_F書出
                 L_blnRtn = Fnc定義書出処理_Main()
 
                 Me.Refresh()
-            Case 5
+            Case C_F初期化
                 Call sub初期化_Disp()
 
                 Me.Refresh()
-            Case 12
+            Case C_F確定
                 ' Nothing is saved and the form stays open unless the check passes.
                 If Fnc設定_Check() = True Then
                     Call Sub確定処理()
@@ -205,20 +205,20 @@ Partial Public Class FrmH1280QFA_変更
     Private Sub sub処理開始()
         ' Read-only mode leaves only F1 (戻る) active.
         If gblnRead_only = True Then
-            Fkey(1) = True         '１
-            Fkey(3) = False   '3
-            Fkey(5) = False         '5
-            Fkey(8) = False
-            Fkey(9) = False
-            Fkey(12) = False   '12
+            Fkey(C_F戻る) = True         '１
+            Fkey(C_F中止) = False   '3
+            Fkey(C_F初期化) = False         '5
+            Fkey(C_F読込) = False
+            Fkey(C_F書出) = False
+            Fkey(C_F確定) = False   '12
 
         Else
-            Fkey(1) = True         '１
-            Fkey(3) = True   '3
-            Fkey(5) = True         '5
-            Fkey(8) = True
-            Fkey(9) = True
-            Fkey(12) = True   '12
+            Fkey(C_F戻る) = True         '１
+            Fkey(C_F中止) = True   '3
+            Fkey(C_F初期化) = True         '5
+            Fkey(C_F読込) = True
+            Fkey(C_F書出) = True
+            Fkey(C_F確定) = True   '12
 
         End If
         subFkey_Function()
