@@ -172,16 +172,8 @@ Partial Public Class FrmH1280QFA_変更
     ''' </summary>
     Private Function Fnc文字列(ByVal strdata As String, ByVal intI As Integer) As String
 
-        Dim intj As Integer
-
-        Dim strDat As String = ""
-        Dim tmp As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
-
-        intj = tmp.GetByteCount(strdata)
-        Dim bytReadData As Byte() = tmp.GetBytes(strdata)
-        strDat = tmp.GetString(bytReadData, 0, intI)
-
-        Fnc文字列 = strDat
+        Dim bytReadData As Byte() = Shift_JIS.GetBytes(strdata)
+        Fnc文字列 = Shift_JIS.GetString(bytReadData, 0, intI)
 
 
     End Function
